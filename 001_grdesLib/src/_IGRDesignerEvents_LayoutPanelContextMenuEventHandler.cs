@@ -1,0 +1,10 @@
+using System.Runtime.InteropServices;
+
+namespace grdesLib
+{
+    /// <summary>
+    /// Takes no arguments, because LayoutPanelContextMenu passes none.
+    /// </summary>
+    [System.Runtime.InteropServices.ComVisible(false)]
+    public delegate void _IGRDesignerEvents_LayoutPanelContextMenuEventHandler();
+}

@@ -1,0 +1,103 @@
+namespace zenroTro {
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+    using System;
+    
+    
+    /// <summary>
+    /// The CoClass GRDisplayViewerClass.
+    /// </summary>
+    [ComSourceInterfaces(typeof(zenroTro._IGRDisplayViewerEvents))]
+    [ClassInterface(ClassInterfaceType.None)]
+    [TypeLibType(((short)(2)))]
+    [Guid("613F3AE0-D4EB-4F9F-B750-576C0970034E")]
+    [ComImport()]
+    public class GRDisplayViewerClass : IGRDisplayViewer, GRDisplayViewer, _IGRDisplayViewerEvents_Event {
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(21)]
+        public virtual extern void Refresh();
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(22)]
+        public virtual extern void Start();
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(23)]
+        public virtual extern void Stop();
+        
+        /// <summary>
+        /// The four hit-test methods take 16-bit coordinates, so a position outside the short range
+        /// (-32768 to 32767) cannot be passed without truncation.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(24)]
+        [return: MarshalAs(UnmanagedType.Interface)]
+        public virtual extern IGRControl GetControlFromPos([In()] [MarshalAs(UnmanagedType.I2)] short xPos, [In()] [MarshalAs(UnmanagedType.I2)] short yPos);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(25)]
+        [return: MarshalAs(UnmanagedType.Interface)]
+        public virtual extern IGRSection GetSectionFromPos([In()] [MarshalAs(UnmanagedType.I2)] short xPos, [In()] [MarshalAs(UnmanagedType.I2)] short yPos);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(26)]
+        [return: MarshalAs(UnmanagedType.Interface)]
+        public virtual extern IGRColumnContentCell GetContentCellFromPos([In()] [MarshalAs(UnmanagedType.I2)] short xPos, [In()] [MarshalAs(UnmanagedType.I2)] short yPos);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(27)]
+        [return: MarshalAs(UnmanagedType.Interface)]
+        public virtual extern IGRColumnTitleCell GetTitleCellFromPos([In()] [MarshalAs(UnmanagedType.I2)] short xPos, [In()] [MarshalAs(UnmanagedType.I2)] short yPos);
+        
+        /// <summary>
+        /// Any change made with SetColumnVisible or another column-layout change is expected to be
+        /// applied through this call.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(28)]
+        public virtual extern void PostColumnLayout();
+        
+        /// <summary>
+        /// ColumnName is marshalled as a BSTR; a null string reaches the component as a null BSTR.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(29)]
+        public virtual extern bool GetColumnVisible([In()] [MarshalAs(UnmanagedType.BStr)] string ColumnName);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(30)]
+        public virtual extern void SetColumnVisible([In()] [MarshalAs(UnmanagedType.BStr)] string ColumnName, [In()] bool Visible);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(31)]
+        public virtual extern void UpdateView();
+        
+        /// <summary>
+        /// DispIds 32 to 35 are not declared here, so the numbering runs straight from 31 to 36.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(36)]
+        public virtual extern void ResortRefresh();
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(37)]
+        public virtual extern void UpdateSelCell();
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(38)]
+        public virtual extern void UpdateSelRow();
+        
+        /// <summary>
+        /// pControl is passed as a COM interface pointer, so it must be an object obtained from
+        /// this component, such as one returned by GetControlFromPos.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(39)]
+        public virtual extern void UpdateControl([In()] [MarshalAs(UnmanagedType.Interface)] IGRControl pControl);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(40)]
+        public virtual extern void Update();
+    }
+}

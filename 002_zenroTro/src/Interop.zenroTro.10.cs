@@ -1,0 +1,805 @@
+#pragma warning disable 1591
+
+namespace zenroTro
+{
+    #region Enumerations
+
+    #region GRFieldType
+
+    /// <remarks/>
+    public enum GRFieldType
+    {
+
+        /// <remarks/>
+        grftLong,
+
+        /// <remarks/>
+        grftDouble,
+
+        /// <remarks/>
+        grftChar,
+
+        /// <remarks/>
+        grftBoolean,
+
+        /// <remarks/>
+        grftMemo,
+
+        /// <remarks/>
+        grftImageFile,
+
+        /// <remarks/>
+        grftImageBlob,
+
+        /// <remarks/>
+        grftBarCode,
+
+        /// <remarks/>
+        grftDateTime,
+    }
+
+    #endregion
+
+    #region GRPrintRangeType
+
+    /// <remarks/>
+    public enum GRPrintRangeType
+    {
+
+        /// <remarks/>
+        grprRangeAll,
+
+        /// <remarks/>
+        grprRangePages,
+    }
+
+    #endregion
+
+    #region GRPrintPageType
+
+    /// <remarks/>
+    public enum GRPrintPageType
+    {
+
+        /// <remarks/>
+        grppAllPages,
+
+        /// <remarks/>
+        grppOdd,
+
+        /// <remarks/>
+        grppEven,
+    }
+
+    #endregion
+
+    #region GRPaperOrientation
+
+    /// <remarks/>
+    public enum GRPaperOrientation
+    {
+
+        /// <remarks/>
+        grpoPortrait,
+
+        /// <remarks/>
+        grpoLandscape,
+    }
+
+    #endregion
+
+    #region GRPaperSourceKind
+
+    /// <remarks/>
+    public enum GRPaperSourceKind
+    {
+
+        /// <remarks/>
+        grpskUpper,
+
+        /// <remarks/>
+        grpskLower,
+
+        /// <remarks/>
+        grpskMiddle,
+
+        /// <remarks/>
+        grpskManual,
+
+        /// <remarks/>
+        grpskEnvelope,
+
+        /// <remarks/>
+        grpskEnvelopeManual,
+
+        /// <remarks/>
+        grpskAutomatic,
+
+        /// <remarks/>
+        grpskTractor,
+
+        /// <remarks/>
+        grpskSmallFormat,
+
+        /// <remarks/>
+        grpskLargeFormat,
+
+        /// <remarks/>
+        grpskLargeCapacity,
+
+        /// <remarks/>
+        grpskCassette,
+    }
+
+    #endregion
+
+    #region GRToolControlType
+
+    /// <remarks/>
+    public enum GRToolControlType
+    {
+
+        /// <remarks/>
+        grtctToolButton,
+
+        /// <remarks/>
+        grtctButton,
+
+        /// <remarks/>
+        grtctCheckBox,
+
+        /// <remarks/>
+        grtctComboBox,
+
+        /// <remarks/>
+        grtctLabel,
+
+        /// <remarks/>
+        grtctTrackBar,
+
+        /// <remarks/>
+        grtctSeparator,
+    }
+
+    #endregion
+
+    #endregion
+
+    #region Interfaces
+
+    #region IGRObject interface
+
+    /// <remarks/>
+    [System.Runtime.InteropServices.ComImport()]
+    [System.Runtime.InteropServices.GuidAttribute("7D3ED546-3B9A-434F-B79C-0D8E886853CD")]
+    public interface IGRObject
+    {
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(1000)]
+        void _ObjSave();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(1001)]
+        void _ObjLoad();
+    }
+
+    #endregion
+
+    #region IGRPrintViewer interface
+
+    /// <remarks/>
+    [System.Runtime.InteropServices.ComImport()]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.GuidAttribute("0574ABEB-B0DA-465D-9EB7-286C00F3628F")]
+    public interface IGRPrintViewer
+    {
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(50)]
+        void NextPage();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(51)]
+        void PriorPage();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(52)]
+        void Print([System.Runtime.InteropServices.In()] bool ShowPrintDialog);
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(53)]
+        void Refresh();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(54)]
+        void Start();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(55)]
+        void Stop();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(57)]
+        void ZoomToHeight();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(58)]
+        void ZoomIn();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(59)]
+        void ZoomOut();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(60)]
+        void ZoomToFit();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(61)]
+        void ZoomToWidth();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(62)]
+        void AddToolbarControl([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.ComAliasName("zenroTro.GRToolControlType")] GRToolControlType ControlType);
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(63)]
+        void ResetToolbarContent();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(64)]
+        void UpdateToolbar();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(65)]
+        void LoadFromDocumentFile([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string FileName);
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(66)]
+        void ResortRefresh();
+    }
+
+    #endregion
+
+    #region IGRPrinter interface
+
+    /// <remarks/>
+    [System.Runtime.InteropServices.ComImport()]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.GuidAttribute("17B23325-7316-4098-9FE3-B5A1C24DB296")]
+    public interface IGRPrinter
+    {
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(1)]
+        [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintRangeType")]
+        GRPrintRangeType PrintRangeType
+        {
+            // The getter and setter repeat the property's DispId because callers reach this member
+            // by dispatch id; if any of these ids drifts from the component's own, calls hit a
+            // different member or fail.
+            [System.Runtime.InteropServices.DispId(1)]
+            [return: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintRangeType")]
+            get;
+            // ComAliasName keeps the type library's enum name on the value passed in, so the value
+            // is exchanged as the underlying integer and the enum's member order must stay as
+            // declared.
+            [System.Runtime.InteropServices.DispId(1)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintRangeType")]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(2)]
+        [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintPageType")]
+        GRPrintPageType PrintPageType
+        {
+            // Same dispatch id as the property; the getter and setter must never carry different
+            // ids.
+            [System.Runtime.InteropServices.DispId(2)]
+            [return: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintPageType")]
+            get;
+            // The enum travels as its integer value, so reordering GRPrintPageType members would
+            // change what the component receives.
+            [System.Runtime.InteropServices.DispId(2)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintPageType")]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(3)]
+        string SelectionPrintPages
+        {
+            // The string is marshalled as a BSTR, so the component gets its own copy of the text.
+            [System.Runtime.InteropServices.DispId(3)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+            // A null string is passed as a null BSTR rather than an empty one.
+            [System.Runtime.InteropServices.DispId(3)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(6)]
+        short PageCount
+        {
+            // PageCount is a 16-bit short, so it holds at most 32767.
+            [System.Runtime.InteropServices.DispId(6)]
+            get;
+            // A value outside the short range cannot be passed at all; it must be narrowed before
+            // the call.
+            [System.Runtime.InteropServices.DispId(6)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(9)]
+        short Copies
+        {
+            // Copies is also a short, giving the same upper limit of 32767.
+            [System.Runtime.InteropServices.DispId(9)]
+            get;
+            [System.Runtime.InteropServices.DispId(9)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(10)]
+        bool Collate
+        {
+            // The bool is marshalled with the default COM boolean conversion for this interface.
+            [System.Runtime.InteropServices.DispId(10)]
+            get;
+            [System.Runtime.InteropServices.DispId(10)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(11)]
+        double LeftMargin
+        {
+            // The margins are doubles carried without conversion, so their unit is whatever the
+            // component uses.
+            [System.Runtime.InteropServices.DispId(11)]
+            get;
+            [System.Runtime.InteropServices.DispId(11)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(12)]
+        double RightMargin
+        {
+            [System.Runtime.InteropServices.DispId(12)]
+            get;
+            [System.Runtime.InteropServices.DispId(12)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(13)]
+        double TopMargin
+        {
+            // Same dispatch rule as the other margins; each side has its own id from 11 to 14.
+            [System.Runtime.InteropServices.DispId(13)]
+            get;
+            [System.Runtime.InteropServices.DispId(13)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(14)]
+        double BottomMargin
+        {
+            [System.Runtime.InteropServices.DispId(14)]
+            get;
+            [System.Runtime.InteropServices.DispId(14)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(15)]
+        double PaperWidth
+        {
+            // PaperWidth and PaperLength carry doubles as given; nothing on this side checks them
+            // against the paper size.
+            [System.Runtime.InteropServices.DispId(15)]
+            get;
+            [System.Runtime.InteropServices.DispId(15)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(16)]
+        double PaperLength
+        {
+            [System.Runtime.InteropServices.DispId(16)]
+            get;
+            [System.Runtime.InteropServices.DispId(16)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(17)]
+        [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperOrientation")]
+        GRPaperOrientation PaperOrientation
+        {
+            // The getter returns the integer stored by the component, cast to GRPaperOrientation;
+            // a number outside the two members still comes back as a value of that enum.
+            [System.Runtime.InteropServices.DispId(17)]
+            [return: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperOrientation")]
+            get;
+            [System.Runtime.InteropServices.DispId(17)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperOrientation")]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(18)]
+        short PaperSize
+        {
+            // PaperSize is a plain short code rather than an enum, so any value in the short range
+            // can be sent.
+            [System.Runtime.InteropServices.DispId(18)]
+            get;
+            [System.Runtime.InteropServices.DispId(18)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(19)]
+        string PaperName
+        {
+            // The paper name is exchanged as a BSTR; the caller owns the managed string it
+            // receives.
+            [System.Runtime.InteropServices.DispId(19)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+            [System.Runtime.InteropServices.DispId(19)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(20)]
+        string PrinterName
+        {
+            // The printer name is exchanged the same way as the paper name.
+            [System.Runtime.InteropServices.DispId(20)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+            [System.Runtime.InteropServices.DispId(20)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(22)]
+        [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperSourceKind")]
+        GRPaperSourceKind PaperSource
+        {
+            // The integer read back is cast to GRPaperSourceKind, so reordering that enum would
+            // change how it is read.
+            [System.Runtime.InteropServices.DispId(22)]
+            [return: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperSourceKind")]
+            get;
+            [System.Runtime.InteropServices.DispId(22)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperSourceKind")]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(51)]
+        bool PrintDialog();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(52)]
+        bool PrinterSetupDialog();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(53)]
+        bool PageSetupDialog();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(60)]
+        uint _PrinterDC
+        {
+            // TypeLibFunc value 64 marks the member as hidden in the type library; it is still
+            // callable but is not listed to browsers.
+            [System.Runtime.InteropServices.DispId(60)]
+            [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+            get;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(61)]
+        uint _PrinterHandle
+        {
+            // This getter is hidden in the same way as _PrinterDC and is read-only because it has
+            // no setter.
+            [System.Runtime.InteropServices.DispId(61)]
+            [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+            get;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(64)]
+        short _CurPageNo
+        {
+            // _CurPageNo has a setter and no getter, so the value can be written but never read
+            // back through this interface.
+            [System.Runtime.InteropServices.DispId(64)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(71)]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        void _OpenPrinter();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(72)]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        void _ClosePrinter();
+    }
+
+    #endregion
+
+    #region IGRField interface
+
+    /// <remarks/>
+    [System.Runtime.InteropServices.ComImport()]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.GuidAttribute("C2E6099E-7BF3-44F0-85DB-F400511FA15E")]
+    public interface IGRField
+    {
+    }
+
+    #endregion
+
+    #region IGRFields interface
+
+    /// <remarks/>
+    [System.Runtime.InteropServices.ComImport()]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.GuidAttribute("BCF5A5C4-A743-4097-9A68-3C6133F793DE")]
+    public interface IGRFields
+    {
+    }
+
+    #endregion
+
+    #region IGRRecordset interface
+
+    /// <remarks/>
+    [System.Runtime.InteropServices.ComImport()]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.GuidAttribute("93CD76F7-5439-437F-8FA5-A650F2CA773C")]
+    public interface IGRRecordset : zenroTro.IGRObject
+    {
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(1000)]
+        new void _ObjSave();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(1001)]
+        new void _ObjLoad();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(1)]
+        IGRFields Fields
+        {
+            // Fields is returned as an interface pointer, which the runtime wraps in a managed
+            // object; there is no setter, so the collection itself cannot be replaced.
+            [System.Runtime.InteropServices.DispId(1)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+            get;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(2)]
+        string ConnectionString
+        {
+            // The connection string is exchanged as a BSTR, both when read and when written.
+            [System.Runtime.InteropServices.DispId(2)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+            [System.Runtime.InteropServices.DispId(2)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(3)]
+        string QuerySQL
+        {
+            // The query text is exchanged as a BSTR in the same way as the connection string.
+            [System.Runtime.InteropServices.DispId(3)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+            [System.Runtime.InteropServices.DispId(3)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(4)]
+        bool SkipQuery
+        {
+            // Same dispatch id on both accessors, as with every other property here.
+            [System.Runtime.InteropServices.DispId(4)]
+            get;
+            [System.Runtime.InteropServices.DispId(4)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(5)]
+        int RecordCount
+        {
+            // RecordCount has only a getter, so the count changes only through the recordset's own
+            // methods.
+            [System.Runtime.InteropServices.DispId(5)]
+            get;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(6)]
+        int RecordNo
+        {
+            // RecordNo is read-only here; moving to a record goes through MoveTo or MoveBy.
+            [System.Runtime.InteropServices.DispId(6)]
+            get;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(7)]
+        string SortFields
+        {
+            // The sort field list is exchanged as a BSTR, both when read and when written.
+            [System.Runtime.InteropServices.DispId(7)]
+            [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            get;
+            [System.Runtime.InteropServices.DispId(7)]
+            [param: System.Runtime.InteropServices.In()]
+            [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(8)]
+        bool SortAsc
+        {
+            // SortAsc uses the same dispatch id for reading and writing.
+            [System.Runtime.InteropServices.DispId(8)]
+            get;
+            [System.Runtime.InteropServices.DispId(8)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(9)]
+        bool SortCaseSensitive
+        {
+            // SortCaseSensitive follows the same dispatch rule.
+            [System.Runtime.InteropServices.DispId(9)]
+            get;
+            [System.Runtime.InteropServices.DispId(9)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(10)]
+        bool Editable
+        {
+            // Editable is read and written through dispatch id 10; the id must stay unique within
+            // this interface.
+            [System.Runtime.InteropServices.DispId(10)]
+            get;
+            [System.Runtime.InteropServices.DispId(10)]
+            [param: System.Runtime.InteropServices.In()]
+            set;
+        }
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(20)]
+        void Append();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(21)]
+        void Edit();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(22)]
+        void Cancel();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(23)]
+        void Post();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(24)]
+        void First();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(25)]
+        void Next();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(26)]
+        void Prior();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(27)]
+        void Last();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(28)]
+        void MoveBy([System.Runtime.InteropServices.In()] int Delta);
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(29)]
+        bool Bof();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(30)]
+        bool Eof();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(31)]
+        void MoveTo([System.Runtime.InteropServices.In()] int RecordNo);
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(32)]
+        void _KeepValue();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(33)]
+        void Empty();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(34)]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+        IGRField AddField([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.ComAliasName("zenroTro.GRFieldType")] GRFieldType FieldType);
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(35)]
+        void RemoveAllFields();
+
+        /// <remarks/>
+        [System.Runtime.InteropServices.DispId(36)]
+        bool Resort([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Fields, [System.Runtime.InteropServices.In()] bool Ascending, [System.Runtime.InteropServices.In()] bool CaseSensitive);
+    }
+
+    #endregion
+
+    #endregion
+}
+
+#pragma warning restore 1591
