@@ -1,0 +1,23 @@
+' Stand-in for the ActiveX button 工程1.CandyButton (Ax工程1.AxCandyButton), which cannot be hosted here:
+' a plain WinForms button that raises ClickEvent when it is clicked. OcxState is kept but not read.
+Namespace Ax工程1
+    Public Class AxCandyButton
+        Inherits Button
+        Implements System.ComponentModel.ISupportInitialize
+
+        Public Event ClickEvent As EventHandler
+
+        Public Property OcxState As AxHost.State
+
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            MyBase.OnClick(e)
+            RaiseEvent ClickEvent(Me, e)
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,22 @@
+#!/usr/bin/env bash
+# Builds everything and runs all tests: the SQL Server stand-in is started on a new database for them,
+# the tests run under Mono in a virtual X display. Ends with the line "N passed, N failed".
+set -euo pipefail
+cd "$(dirname "$0")"
+bash build.sh
+export MONO_IOMAP=all
+work=$(mktemp -d)
+port=$(grep -o 'ip=127.0.0.1,[0-9]*' 003_part/src/config.ini | cut -d, -f2)
+dotnet stubs/sqlserver/bin/Debug/net10.0/sqlserver.dll --port "$port" --db "$work/factory.db" --schema 003_part/src/schema.sql > "$work/server.log" 2>&1 &
+server=$!
+trap 'kill $server 2>/dev/null' EXIT
+for i in $(seq 100); do grep -q listening "$work/server.log" && break; sleep 0.2; done
+status=0
+xvfb-run -a mono out/tests/part/xunit.console.exe out/tests/part/PartTests.dll -parallel none -noshadow -xml "$work/part.xml" || status=1
+passed=0 failed=0
+for xml in "$work"/*.xml; do
+    passed=$((passed + $(grep -o 'passed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)))
+    failed=$((failed + $(grep -o 'failed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9) + $(grep -o 'errors="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)))
+done
+echo "$passed passed, $failed failed"
+exit $status
