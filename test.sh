@@ -13,6 +13,8 @@ trap 'kill $server 2>/dev/null' EXIT
 for i in $(seq 100); do grep -q listening "$work/server.log" && break; sleep 0.2; done
 status=0
 xvfb-run -a mono out/tests/part/xunit.console.exe out/tests/part/PartTests.dll -parallel none -noshadow -xml "$work/part.xml" || status=1
+xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
+    tests/interop/bin/Debug/net48/InteropTests.dll -parallel none -xml "$work/interop.xml" || status=1
 passed=0 failed=0
 for xml in "$work"/*.xml; do
     passed=$((passed + $(grep -o 'passed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)))

@@ -46,5 +46,11 @@ namespace grdesLib
         public extern virtual void EnableAllPublished();
         [System.Runtime.InteropServices.DispId(77)]
         public extern virtual void DisableAllPublished();
+        /// <summary>
+        /// The events of _IGRDesignerEvents_Event, extern like the methods above.
+        /// </summary>
+        public extern virtual event _IGRDesignerEvents_LayoutPanelContextMenuEventHandler LayoutPanelContextMenu;
+        public extern virtual event _IGRDesignerEvents_InspectorContextMenuEventHandler InspectorContextMenu;
+        public extern virtual event _IGRDesignerEvents_ExplorerContextMenuEventHandler ExplorerContextMenu;
     }
 }

@@ -14,6 +14,23 @@ namespace zenroTro {
     [ComImport()]
     public class GRDisplayViewerClass : IGRDisplayViewer, GRDisplayViewer, _IGRDisplayViewerEvents_Event {
         
+        [DispId(1)]
+        public virtual extern GridppReport Report { [DispId(1)] [return: MarshalAs(UnmanagedType.Interface)] get; [DispId(1)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+        [DispId(4)]
+        public virtual extern int SelRowNo { [DispId(4)] get; [DispId(4)] [param: In] set; }
+        [DispId(5)]
+        public virtual extern int SelColumnNo { [DispId(5)] get; [DispId(5)] [param: In] set; }
+        [DispId(6)]
+        public virtual extern int VScrollPos { [DispId(6)] get; [DispId(6)] [param: In] set; }
+        [DispId(7)]
+        public virtual extern int HScrollPos { [DispId(7)] get; [DispId(7)] [param: In] set; }
+        [DispId(8)]
+        public virtual extern int RowCount { [DispId(8)] get; }
+        [DispId(9)]
+        public virtual extern int SortColumnNo { [DispId(9)] get; [DispId(9)] [param: In] set; }
+        [DispId(-504), ComAliasName("zenroTro.GRViewerBorderStyle")]
+        public virtual extern GRViewerBorderStyle BorderStyle { [DispId(-504)] [return: ComAliasName("zenroTro.GRViewerBorderStyle")] get; [DispId(-504)] [param: In, ComAliasName("zenroTro.GRViewerBorderStyle")] set; }
+        
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(21)]
         public virtual extern void Refresh();
@@ -99,5 +116,52 @@ namespace zenroTro {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(40)]
         public virtual extern void Update();
+        
+        [DispId(50)]
+        public virtual extern bool ShowHeader { [DispId(50)] get; [DispId(50)] [param: In] set; }
+        [DispId(51)]
+        public virtual extern bool ShowFooter { [DispId(51)] get; [DispId(51)] [param: In] set; }
+        [DispId(52)]
+        public virtual extern short LeftGap { [DispId(52)] get; [DispId(52)] [param: In] set; }
+        [DispId(53)]
+        public virtual extern short RightGap { [DispId(53)] get; [DispId(53)] [param: In] set; }
+        [DispId(54)]
+        public virtual extern short TopGap { [DispId(54)] get; [DispId(54)] [param: In] set; }
+        [DispId(55)]
+        public virtual extern short BottomGap { [DispId(55)] get; [DispId(55)] [param: In] set; }
+        [DispId(56)]
+        public virtual extern bool Resortable { [DispId(56)] get; [DispId(56)] [param: In] set; }
+        [DispId(57)]
+        public virtual extern bool ResortCaseSensitive { [DispId(57)] get; [DispId(57)] [param: In] set; }
+        [DispId(60)]
+        public virtual extern bool ResortDefaultAsc { [DispId(60)] get; [DispId(60)] [param: In] set; }
+        [DispId(61)]
+        public virtual extern bool GridTitle3D { [DispId(61)] get; [DispId(61)] [param: In] set; }
+        
+        /// <summary>
+        /// The events of the events interface, extern like the methods above.
+        /// </summary>
+        public virtual extern event _IGRDisplayViewerEvents_ClickEventHandler Click;
+        public virtual extern event _IGRDisplayViewerEvents_DblClickEventHandler DblClick;
+        public virtual extern event _IGRDisplayViewerEvents_KeyDownEventHandler KeyDown;
+        public virtual extern event _IGRDisplayViewerEvents_KeyPressEventHandler KeyPress;
+        public virtual extern event _IGRDisplayViewerEvents_KeyUpEventHandler KeyUp;
+        public virtual extern event _IGRDisplayViewerEvents_MouseDownEventHandler MouseDown;
+        public virtual extern event _IGRDisplayViewerEvents_MouseUpEventHandler MouseUp;
+        public virtual extern event _IGRDisplayViewerEvents_MouseMoveEventHandler MouseMove;
+        public virtual extern event _IGRDisplayViewerEvents_ControlClickEventHandler ControlClick;
+        public virtual extern event _IGRDisplayViewerEvents_ControlDblClickEventHandler ControlDblClick;
+        public virtual extern event _IGRDisplayViewerEvents_SectionClickEventHandler SectionClick;
+        public virtual extern event _IGRDisplayViewerEvents_SectionDblClickEventHandler SectionDblClick;
+        public virtual extern event _IGRDisplayViewerEvents_ContentCellClickEventHandler ContentCellClick;
+        public virtual extern event _IGRDisplayViewerEvents_ContentCellDblClickEventHandler ContentCellDblClick;
+        public virtual extern event _IGRDisplayViewerEvents_TitleCellClickEventHandler TitleCellClick;
+        public virtual extern event _IGRDisplayViewerEvents_TitleCellDblClickEventHandler TitleCellDblClick;
+        public virtual extern event _IGRDisplayViewerEvents_ChartClickSeriesEventHandler ChartClickSeries;
+        public virtual extern event _IGRDisplayViewerEvents_ChartDblClickSeriesEventHandler ChartDblClickSeries;
+        public virtual extern event _IGRDisplayViewerEvents_ChartClickLegendEventHandler ChartClickLegend;
+        public virtual extern event _IGRDisplayViewerEvents_ChartDblClickLegendEventHandler ChartDblClickLegend;
+        public virtual extern event _IGRDisplayViewerEvents_ColumnLayoutChangeEventHandler ColumnLayoutChange;
+        public virtual extern event _IGRDisplayViewerEvents_SelectionCellChangeEventHandler SelectionCellChange;
     }
 }

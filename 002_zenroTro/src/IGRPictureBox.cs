@@ -44,7 +44,7 @@ namespace zenroTro
         [DispId(11)]
         double Height { [DispId(11)] get; [DispId(11)] [param: In] set; }
         [ComAliasName("zenroTro.GRAnchorStyles"), DispId(12)]
-        GRAnchorStyles Anchor { [DispId(12)] [return: ComAliasName("zenroTro.GRAnchorStyles")] get; [DispId(12)] [param: In, ComAliasName("zenroTro.GRAnchorStyles")] set; }
+        tagGRAnchorStyle Anchor { [DispId(12)] [return: ComAliasName("zenroTro.GRAnchorStyles")] get; [DispId(12)] [param: In, ComAliasName("zenroTro.GRAnchorStyles")] set; }
         [ComAliasName("zenroTro.GRDockStyle"), DispId(13)]
         GRDockStyle Dock { [DispId(13)] [return: ComAliasName("zenroTro.GRDockStyle")] get; [DispId(13)] [param: In, ComAliasName("zenroTro.GRDockStyle")] set; }
         [ComAliasName("zenroTro.GRCenterStyle"), DispId(14)]
@@ -82,11 +82,11 @@ namespace zenroTro
         [DispId(30)]
         string Tag { [DispId(30)] [return: MarshalAs(UnmanagedType.BStr)] get; [DispId(30)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
         [ComAliasName("zenroTro.GRBackStyle"), DispId(31)]
-        GRBackStyle BackStyle { [DispId(31)] [return: ComAliasName("zenroTro.GRBackStyle")] get; [DispId(31)] [param: ComAliasName("zenroTro.GRBackStyle"), In] set; }
+        tagGRBackStyle BackStyle { [DispId(31)] [return: ComAliasName("zenroTro.GRBackStyle")] get; [DispId(31)] [param: ComAliasName("zenroTro.GRBackStyle"), In] set; }
         [ComAliasName("zenroTro.GRPrintType"), DispId(32)]
         GRPrintType PrintType { [DispId(32)] [return: ComAliasName("zenroTro.GRPrintType")] get; [DispId(32)] [param: In, ComAliasName("zenroTro.GRPrintType")] set; }
         [ComAliasName("zenroTro.GRAlignColumnStyle"), DispId(33)]
-        GRAlignColumnStyle AlignColumnSide { [DispId(33)] [return: ComAliasName("zenroTro.GRAlignColumnStyle")] get; [DispId(33)] [param: In, ComAliasName("zenroTro.GRAlignColumnStyle")] set; }
+        tagGRAlignColumnSideStyle AlignColumnSide { [DispId(33)] [return: ComAliasName("zenroTro.GRAlignColumnStyle")] get; [DispId(33)] [param: In, ComAliasName("zenroTro.GRAlignColumnStyle")] set; }
         [DispId(34)]
         bool Visible { [DispId(34)] get; [DispId(34)] [param: In] set; }
         [DispId(35)]

@@ -132,7 +132,7 @@ namespace zenroTro
         }
 
         [DispId(12), ComAliasName("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor
+        tagGRAnchorStyle Anchor
         {
             [MethodImpl(MethodImplOptions.InternalCall), DispId(12)]
             [return: ComAliasName("zenroTro.GRAnchorStyles")]
@@ -295,7 +295,7 @@ namespace zenroTro
         }
 
         [ComAliasName("zenroTro.GRBackStyle"), DispId(31)]
-        GRBackStyle BackStyle
+        tagGRBackStyle BackStyle
         {
             [MethodImpl(MethodImplOptions.InternalCall), DispId(31)]
             [return: ComAliasName("zenroTro.GRBackStyle")]
@@ -317,7 +317,7 @@ namespace zenroTro
         }
 
         [DispId(33), ComAliasName("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide
+        tagGRAlignColumnSideStyle AlignColumnSide
         {
             [MethodImpl(MethodImplOptions.InternalCall), DispId(33)]
             [return: ComAliasName("zenroTro.GRAlignColumnStyle")]

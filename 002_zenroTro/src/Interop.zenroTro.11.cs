@@ -130,7 +130,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(12)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
-        zenroTro.GRAnchorStyles Anchor {
+        zenroTro.tagGRAnchorStyle Anchor {
             [System.Runtime.InteropServices.DispIdAttribute(12)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
             get;
@@ -290,7 +290,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(31)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
-        zenroTro.GRBackStyle BackStyle {
+        zenroTro.tagGRBackStyle BackStyle {
             [System.Runtime.InteropServices.DispIdAttribute(31)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
             get;
@@ -314,7 +314,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(33)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]
-        zenroTro.GRAlignColumnStyle AlignColumnSide {
+        zenroTro.tagGRAlignColumnSideStyle AlignColumnSide {
             [System.Runtime.InteropServices.DispIdAttribute(33)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]
             get;

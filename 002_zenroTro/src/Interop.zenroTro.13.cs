@@ -158,7 +158,7 @@ namespace zenroTro
 
         [DispId(12)]
         [ComAliasName("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor
+        tagGRAnchorStyle Anchor
         {
             [DispId(12)]
             [MethodImpl(MethodImplOptions.InternalCall)]
@@ -357,7 +357,7 @@ namespace zenroTro
 
         [DispId(31)]
         [ComAliasName("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle
+        tagGRBackStyle BackStyle
         {
             [DispId(31)]
             [MethodImpl(MethodImplOptions.InternalCall)]
@@ -387,7 +387,7 @@ namespace zenroTro
 
         [DispId(33)]
         [ComAliasName("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide
+        tagGRAlignColumnSideStyle AlignColumnSide
         {
             [DispId(33)]
             [MethodImpl(MethodImplOptions.InternalCall)]
@@ -609,7 +609,7 @@ namespace zenroTro
 
         [DispId(108)]
         [ComAliasName("zenroTro.GRBackStyle")]
-        GRBackStyle FillStyle
+        tagGRBackStyle FillStyle
         {
             [DispId(108)]
             [MethodImpl(MethodImplOptions.InternalCall)]

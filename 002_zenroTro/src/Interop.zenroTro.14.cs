@@ -158,7 +158,7 @@ namespace zenroTro
         
         [DispId(12)]
         [ComAliasName("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor
+        tagGRAnchorStyle Anchor
         {
             [MethodImpl(MethodImplOptions.InternalCall)]
             [DispId(12)]
@@ -353,7 +353,7 @@ namespace zenroTro
         
         [DispId(31)]
         [ComAliasName("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle
+        tagGRBackStyle BackStyle
         {
             [MethodImpl(MethodImplOptions.InternalCall)]
             [DispId(31)]
@@ -383,7 +383,7 @@ namespace zenroTro
         
         [DispId(33)]
         [ComAliasName("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide
+        tagGRAlignColumnSideStyle AlignColumnSide
         {
             [MethodImpl(MethodImplOptions.InternalCall)]
             [DispId(33)]

@@ -170,7 +170,7 @@ namespace zenroTro
         /// <summary>Getting or setting the anchor style(s) that control its size in relation to the anchors.</summary>
         [DispId(((int)(12)))]
         [ComAliasName("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor
+        tagGRAnchorStyle Anchor
         {
             // GRAnchorStyles is a flags-style enum marshalled as its underlying integer.
             [DispId(((int)(12)))]
@@ -395,7 +395,7 @@ namespace zenroTro
         /// <summary>Getting or setting the back style of the control.</summary>
         [DispId(((int)(31)))]
         [ComAliasName("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle
+        tagGRBackStyle BackStyle
         {
             // BackStyle decides whether BackColor is painted at all.
             [DispId(((int)(31)))]
@@ -429,7 +429,7 @@ namespace zenroTro
         /// <summary>Getting or setting the control such as a field box control will align to the left or the right margin of the page. It is only applicable for the field box control objects in report designer</summary>
         [ComAliasName("zenroTro.GRAlignColumnStyle")]
         [DispId(((int)(33)))]
-        GRAlignColumnStyle AlignColumnSide
+        tagGRAlignColumnSideStyle AlignColumnSide
         {
             // AlignColumnSide works together with AlignColumn.
             [DispId(((int)(33)))]

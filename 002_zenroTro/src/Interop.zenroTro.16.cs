@@ -53,7 +53,7 @@ namespace zenroTro
         [DispId(11)]
         double Height { [DispId(11), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In] [DispId(11), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(12), ComAliasName("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor { [return: ComAliasName("zenroTro.GRAnchorStyles")] [DispId(12), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRAnchorStyles")] [DispId(12), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
+        tagGRAnchorStyle Anchor { [return: ComAliasName("zenroTro.GRAnchorStyles")] [DispId(12), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRAnchorStyles")] [DispId(12), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(13), ComAliasName("zenroTro.GRDockStyle")]
         GRDockStyle Dock { [return: ComAliasName("zenroTro.GRDockStyle")] [DispId(13), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRDockStyle")] [DispId(13), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(14), ComAliasName("zenroTro.GRCenterStyle")]
@@ -97,11 +97,11 @@ namespace zenroTro
         [DispId(30)]
         string Tag { [return: MarshalAs(UnmanagedType.BStr)] [DispId(30), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, MarshalAs(UnmanagedType.BStr)] [DispId(30), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(0x1f), ComAliasName("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle { [return: ComAliasName("zenroTro.GRBackStyle")] [DispId(0x1f), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRBackStyle")] [DispId(0x1f), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
+        tagGRBackStyle BackStyle { [return: ComAliasName("zenroTro.GRBackStyle")] [DispId(0x1f), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRBackStyle")] [DispId(0x1f), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(0x20), ComAliasName("zenroTro.GRPrintType")]
         GRPrintType PrintType { [return: ComAliasName("zenroTro.GRPrintType")] [DispId(0x20), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRPrintType")] [DispId(0x20), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(0x21), ComAliasName("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide { [return: ComAliasName("zenroTro.GRAlignColumnStyle")] [DispId(0x21), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRAlignColumnStyle")] [DispId(0x21), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
+        tagGRAlignColumnSideStyle AlignColumnSide { [return: ComAliasName("zenroTro.GRAlignColumnStyle")] [DispId(0x21), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In, ComAliasName("zenroTro.GRAlignColumnStyle")] [DispId(0x21), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(0x22)]
         bool Visible { [DispId(0x22), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get; [param: In] [DispId(0x22), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] set; }
         [DispId(0x23)]

@@ -124,7 +124,7 @@ namespace zenroTro {
 
         [System.Runtime.InteropServices.DispIdAttribute(12)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor {
+        tagGRAnchorStyle Anchor {
             [System.Runtime.InteropServices.DispIdAttribute(12)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
             get;
@@ -283,7 +283,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(31)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle {
+        tagGRBackStyle BackStyle {
             [System.Runtime.InteropServices.DispIdAttribute(31)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
             get;
@@ -307,7 +307,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(33)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide {
+        tagGRAlignColumnSideStyle AlignColumnSide {
             [System.Runtime.InteropServices.DispIdAttribute(33)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]
             get;

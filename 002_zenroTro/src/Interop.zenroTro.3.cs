@@ -138,7 +138,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(12)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor
+        tagGRAnchorStyle Anchor
         {
             [System.Runtime.InteropServices.DispIdAttribute(12)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
@@ -308,7 +308,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(31)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle
+        tagGRBackStyle BackStyle
         {
             [System.Runtime.InteropServices.DispIdAttribute(31)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
@@ -334,7 +334,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(33)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide
+        tagGRAlignColumnSideStyle AlignColumnSide
         {
             [System.Runtime.InteropServices.DispIdAttribute(33)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]

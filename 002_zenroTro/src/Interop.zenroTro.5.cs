@@ -157,7 +157,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(12)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
-        zenroTro.GRAnchorStyles Anchor {
+        zenroTro.tagGRAnchorStyle Anchor {
             [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
             [System.Runtime.InteropServices.DispIdAttribute(12)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
@@ -346,7 +346,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(31)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
-        zenroTro.GRBackStyle BackStyle {
+        zenroTro.tagGRBackStyle BackStyle {
             [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
             [System.Runtime.InteropServices.DispIdAttribute(31)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
@@ -374,7 +374,7 @@ namespace zenroTro {
         
         [System.Runtime.InteropServices.DispIdAttribute(33)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]
-        zenroTro.GRAlignColumnStyle AlignColumnSide {
+        zenroTro.tagGRAlignColumnSideStyle AlignColumnSide {
             [System.Runtime.CompilerServices.MethodImplAttribute(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
             [System.Runtime.InteropServices.DispIdAttribute(33)]
             [return: System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]

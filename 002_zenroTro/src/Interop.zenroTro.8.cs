@@ -187,7 +187,7 @@ namespace zenroTro
 
         [ComAliasName("zenroTro.GRAnchorStyles")]
         [DispId(12)]
-        GRAnchorStyles Anchor
+        tagGRAnchorStyle Anchor
         {
             // The anchor value is a GRAnchorStyles value that is passed through as the underlying
             // integer. Combined flag values travel unchanged.
@@ -416,7 +416,7 @@ namespace zenroTro
 
         [DispId(31)]
         [ComAliasName("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle
+        tagGRBackStyle BackStyle
         {
             [DispId(31)]
             [MethodImpl(MethodImplOptions.InternalCall)]
@@ -452,7 +452,7 @@ namespace zenroTro
 
         [DispId(33)]
         [ComAliasName("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide
+        tagGRAlignColumnSideStyle AlignColumnSide
         {
             [DispId(33)]
             [MethodImpl(MethodImplOptions.InternalCall)]

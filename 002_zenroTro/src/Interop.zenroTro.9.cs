@@ -216,7 +216,7 @@ namespace zenroTro
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(12)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAnchorStyles")]
-        GRAnchorStyles Anchor
+        tagGRAnchorStyle Anchor
         {
 #pragma warning disable XC0034
             [System.Runtime.InteropServices.DispIdAttribute(12)]
@@ -481,7 +481,7 @@ namespace zenroTro
         
         [System.Runtime.InteropServices.DispIdAttribute(31)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRBackStyle")]
-        GRBackStyle BackStyle
+        tagGRBackStyle BackStyle
         {
 #pragma warning disable XC0034
             [System.Runtime.InteropServices.DispIdAttribute(31)]
@@ -521,7 +521,7 @@ namespace zenroTro
         
         [System.Runtime.InteropServices.DispIdAttribute(33)]
         [System.Runtime.InteropServices.ComAliasNameAttribute("zenroTro.GRAlignColumnStyle")]
-        GRAlignColumnStyle AlignColumnSide
+        tagGRAlignColumnSideStyle AlignColumnSide
         {
 #pragma warning disable XC0034
             [System.Runtime.InteropServices.DispIdAttribute(33)]
