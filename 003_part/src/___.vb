@@ -457,7 +457,8 @@ Public Class 主程序
         ' Setting a My.Forms default instance to Nothing disposes it, so the next user gets a
         ' freshly built 权限设定 form.
         My.Forms.权限设定 = Nothing
-        ' The main form is only hidden, not closed. The login form is expected to bring it back.
+        ' The main form is only hidden, not closed. The login form disposes it and shows a new one
+        ' for the next account.
         Me.Hide()
         My.Forms.软件登陆.Show()
     End Sub
@@ -535,8 +536,8 @@ Public Class 主程序
             关于AToolStripMenuItem.Enabled = False
             软件注册RToolStripMenuItem.Visible = True
         Else
-            ' 注册成功检查 makes this enabling block run once per instance of this form. After that,
-            ' later ticks leave menu state to 更新菜单项权限.
+            ' 注册成功检查 makes this enabling block run once per instance of this form. It ends by
+            ' applying the account's rights again; later ticks leave menu state to 更新菜单项权限.
             If 注册成功检查 = False Then
                 注册成功检查 = True
                 客户资料KToolStripMenuItem.Enabled = True
@@ -592,6 +593,7 @@ Public Class 主程序
                         Me.Text = GetINI("product", "name", "", Environ("windir") & "\system32\SHELLO.dll")
                     End If
                 End If
+                更新菜单项权限()
             End If
         End If
         ' Another form can request shutdown by setting 不用弹出询问退出. The exit handler then ends
