@@ -63,7 +63,7 @@ Public Class 库存材料
             Me.DataGridView2.Columns(10).Width = 90
             ' When there are no movements, all four totals are cleared.
             If Me.DataGridView2.Rows.Count > 0 Then
-                Dim zjcl As Integer
+                Dim zjcl As Decimal
                 Dim jlcs As Integer
                 Dim JLCJDJ As Decimal
                 Dim CGSZL As Decimal
@@ -74,8 +74,6 @@ Public Class 库存材料
                     ' deleted. A DBNull type reads as "" and falls in no total. Val gives 0 for
                     ' empty or non-numeric weight and price cells.
                     If Me.DataGridView2.Rows(k).Cells(11).Value.ToString = "0" Then
-                        ' zjcl is an Integer, so this sum is rounded to a whole number each time
-                        ' it is stored. The other totals are Decimal.
                         zjcl = zjcl + Val(Me.DataGridView2.Rows(k).Cells(3).Value.ToString)
                         ' The average price is a plain mean of the price cells of received rows,
                         ' not weighted by weight: prices 4 and 6 give 5.00 whatever the weights.
@@ -167,7 +165,7 @@ Public Class 库存材料
             ' These totals follow the same rules as in the double-click handler. With no
             ' movements, the boxes are cleared instead.
             If Me.DataGridView2.Rows.Count > 0 Then
-                Dim zjcl As Integer
+                Dim zjcl As Decimal
                 Dim jlcs As Integer
                 Dim JLCJDJ As Decimal
                 Dim CGSZL As Decimal
