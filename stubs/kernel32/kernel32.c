@@ -44,6 +44,15 @@ static int is_section(char *line, const char *section)
     return strcasecmp(trim(s + 1), section) == 0;
 }
 
+/* Mono hands a VB "ByVal String" back after the call by reading as many bytes as the string has
+ * characters, which would cut a multi-byte UTF-8 character (an error): such an argument is blanked. */
+static void blank_multibyte(const char *s)
+{
+    size_t i, n = s ? strlen(s) : 0;
+    for (i = 0; i < n; i++)
+        if ((unsigned char)s[i] >= 0x80) { memset((char *)s, ' ', n); return; }
+}
+
 int GetPrivateProfileStringA(const char *app, const char *key, const char *def, char *ret, int size, const char *file)
 {
     char path[4096], *text, *line, *save = NULL;
@@ -62,6 +71,7 @@ int GetPrivateProfileStringA(const char *app, const char *key, const char *def, 
     if (n > size - 1) n = size - 1;
     if (size > 0) { memcpy(ret, value, n); ret[n] = 0; }
     free(text);
+    blank_multibyte(app); blank_multibyte(key); blank_multibyte(def); blank_multibyte(file);
     return n;
 }
 
@@ -72,7 +82,11 @@ int WritePrivateProfileStringA(const char *app, const char *key, const char *val
     int in_section = 0, written = 0;
     unix_path(file, path, sizeof path);
     text = read_all(path);
-    if (!(f = fopen(path, "wb"))) { free(text); return 0; }
+    if (!(f = fopen(path, "wb"))) {
+        free(text);
+        blank_multibyte(app); blank_multibyte(key); blank_multibyte(value); blank_multibyte(file);
+        return 0;
+    }
     for (line = text; *line; line = next) {
         char copy[4096], *eq, *s;
         size_t len = strcspn(line, "\n");
@@ -95,5 +109,6 @@ int WritePrivateProfileStringA(const char *app, const char *key, const char *val
     }
     fclose(f);
     free(text);
+    blank_multibyte(app); blank_multibyte(key); blank_multibyte(value); blank_multibyte(file);
     return 1;
 }

@@ -69,6 +69,15 @@ Public Class StartupTests
     End Sub
 
     <Fact>
+    Public Sub 修改系统信息_writes_the_product_name_into_the_third_licence_file()
+        Dim form = Open(Of 修改系统信息)()
+        form.TextBox1.Text = "某某织布厂"
+        Assert.Equal({"修改成功！"}, Answering(Sub() form.AxCandyButton1.PerformClick()))
+        Assert.Equal("某某织布厂", GetINI("product", "name", "", windir & "\system32\SHELLO.dll"))
+        form.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub the_menus_follow_the_rights_of_an_account_without_the_basic_data_right()
         用户帐号 = "clerk"
         需要重新更新菜单项权限帐号 = ""
