@@ -26,13 +26,13 @@ Public Class StartupTests
         Assert.Equal(rows + 1, CInt(Sql("select count(*) from systemdl where username=@p0", "admin")))
         Assert.Equal(1, 帐号类型)
 
-        If CInt(Sql("select count(*) from systemuser where 用户帐号=@p0", "clerk")) = 0 Then
-            Sql("insert into systemuser(用户帐号,password,leixing) values(@p0,@p1,0)", "clerk", "c")
+        If CInt(Sql("select count(*) from systemuser where 用户帐号=@p0", "startup_clerk")) = 0 Then
+            Sql("insert into systemuser(用户帐号,password,leixing) values(@p0,@p1,0)", "startup_clerk", "c")
         End If
-        Assert.Empty(LogIn("clerk", "c"))
+        Assert.Empty(LogIn("startup_clerk", "c"))
         Assert.False(main.Visible)
         main = 管理系统.My.MyProject.Forms.主程序
-        Assert.Equal("操作员：clerk", main.StatusStrip1.Items(1).Text)
+        Assert.Equal("操作员：startup_clerk", main.StatusStrip1.Items(1).Text)
         Assert.Equal(0, 权限(13))
         管理系统.My.MyProject.Forms.主程序 = Nothing
     End Sub
