@@ -4,15 +4,16 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 bash build.sh
-export MONO_IOMAP=all
+export MONO_IOMAP=all PATH=$PWD/stubs/bin:$PATH
 work=$(mktemp -d)
 port=$(grep -o 'ip=127.0.0.1,[0-9]*' 003_part/src/config.ini | cut -d, -f2)
 dotnet stubs/sqlserver/bin/Debug/net10.0/sqlserver.dll --port "$port" --db "$work/factory.db" --schema 003_part/src/schema.sql > "$work/server.log" 2>&1 &
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
 for i in $(seq 100); do grep -q listening "$work/server.log" && break; sleep 0.2; done
+grep -q listening "$work/server.log" || { cat "$work/server.log"; exit 1; }
 status=0
-xvfb-run -a mono out/tests/part/xunit.console.exe out/tests/part/PartTests.dll -parallel none -noshadow -xml "$work/part.xml" || status=1
+timeout 1200 xvfb-run -a mono out/tests/part/xunit.console.exe out/tests/part/PartTests.dll -parallel none -noshadow -xml "$work/part.xml" || status=1
 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
     tests/interop/bin/Debug/net48/InteropTests.dll -parallel none -xml "$work/interop.xml" || status=1
 passed=0 failed=0

@@ -339,8 +339,9 @@ Public Class 主程序
     End Sub
 
     Private Sub 内容CToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 内容CToolStripMenuItem.Click
-        ' Expects the help file in the startup folder. Process.Start throws if it is missing.
-        Process.Start(Application.StartupPath & "\" & "zbcchm.chm")
+        ' Expects the help file in the startup folder and opens it in the help viewer hh.exe, the
+        ' program Windows opens .chm files with (Mono hands no document to a viewer by itself).
+        Process.Start("hh.exe", """" & Application.StartupPath & "\" & "zbcchm.chm""")
     End Sub
 
     Private Sub 关于AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关于AToolStripMenuItem.Click

@@ -21,9 +21,13 @@ Public Module TestSupport
         End Using
     End Function
 
-    ''' <summary>Runs action and closes every message box it shows; returns their texts in order.</summary>
-    Public Function Answering(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK) As List(Of String)
+    ''' <summary>
+    ''' Runs action and closes every message box it shows; returns their texts in order. Input boxes are
+    ''' given the texts of inputs in turn.
+    ''' </summary>
+    Public Function Answering(ByVal action As Action, Optional ByVal answer As DialogResult = DialogResult.OK, Optional ByVal inputs As String() = Nothing) As List(Of String)
         Dim texts As New List(Of String)
+        Dim typed As Integer = 0
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
@@ -32,6 +36,14 @@ Public Module TestSupport
                         texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                         f.DialogResult = answer
                         Exit For
+                    End If
+                    If f.Modal AndAlso inputs IsNot Nothing AndAlso typed < inputs.Length Then
+                        For Each box In f.Controls.OfType(Of TextBox)()
+                            box.Text = inputs(typed)
+                            typed += 1
+                            f.AcceptButton.PerformClick()
+                            Exit Sub
+                        Next
                     End If
                 Next
             End Sub
