@@ -137,31 +137,5 @@ namespace zenroTro {
         public virtual extern bool ResortDefaultAsc { [DispId(60)] get; [DispId(60)] [param: In] set; }
         [DispId(61)]
         public virtual extern bool GridTitle3D { [DispId(61)] get; [DispId(61)] [param: In] set; }
-        
-        /// <summary>
-        /// The events of the events interface, extern like the methods above.
-        /// </summary>
-        public virtual extern event _IGRDisplayViewerEvents_ClickEventHandler Click;
-        public virtual extern event _IGRDisplayViewerEvents_DblClickEventHandler DblClick;
-        public virtual extern event _IGRDisplayViewerEvents_KeyDownEventHandler KeyDown;
-        public virtual extern event _IGRDisplayViewerEvents_KeyPressEventHandler KeyPress;
-        public virtual extern event _IGRDisplayViewerEvents_KeyUpEventHandler KeyUp;
-        public virtual extern event _IGRDisplayViewerEvents_MouseDownEventHandler MouseDown;
-        public virtual extern event _IGRDisplayViewerEvents_MouseUpEventHandler MouseUp;
-        public virtual extern event _IGRDisplayViewerEvents_MouseMoveEventHandler MouseMove;
-        public virtual extern event _IGRDisplayViewerEvents_ControlClickEventHandler ControlClick;
-        public virtual extern event _IGRDisplayViewerEvents_ControlDblClickEventHandler ControlDblClick;
-        public virtual extern event _IGRDisplayViewerEvents_SectionClickEventHandler SectionClick;
-        public virtual extern event _IGRDisplayViewerEvents_SectionDblClickEventHandler SectionDblClick;
-        public virtual extern event _IGRDisplayViewerEvents_ContentCellClickEventHandler ContentCellClick;
-        public virtual extern event _IGRDisplayViewerEvents_ContentCellDblClickEventHandler ContentCellDblClick;
-        public virtual extern event _IGRDisplayViewerEvents_TitleCellClickEventHandler TitleCellClick;
-        public virtual extern event _IGRDisplayViewerEvents_TitleCellDblClickEventHandler TitleCellDblClick;
-        public virtual extern event _IGRDisplayViewerEvents_ChartClickSeriesEventHandler ChartClickSeries;
-        public virtual extern event _IGRDisplayViewerEvents_ChartDblClickSeriesEventHandler ChartDblClickSeries;
-        public virtual extern event _IGRDisplayViewerEvents_ChartClickLegendEventHandler ChartClickLegend;
-        public virtual extern event _IGRDisplayViewerEvents_ChartDblClickLegendEventHandler ChartDblClickLegend;
-        public virtual extern event _IGRDisplayViewerEvents_ColumnLayoutChangeEventHandler ColumnLayoutChange;
-        public virtual extern event _IGRDisplayViewerEvents_SelectionCellChangeEventHandler SelectionCellChange;
     }
 }

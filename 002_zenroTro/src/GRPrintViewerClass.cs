@@ -92,23 +92,5 @@ namespace zenroTro {
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(66)]
         public virtual extern void ResortRefresh();
-        
-        /// <summary>
-        /// The events of the events interface, extern like the methods above.
-        /// </summary>
-        public virtual extern event _IGRPrintViewerEvents_ClickEventHandler Click;
-        public virtual extern event _IGRPrintViewerEvents_DblClickEventHandler DblClick;
-        public virtual extern event _IGRPrintViewerEvents_KeyDownEventHandler KeyDown;
-        public virtual extern event _IGRPrintViewerEvents_KeyPressEventHandler KeyPress;
-        public virtual extern event _IGRPrintViewerEvents_KeyUpEventHandler KeyUp;
-        public virtual extern event _IGRPrintViewerEvents_MouseDownEventHandler MouseDown;
-        public virtual extern event _IGRPrintViewerEvents_MouseUpEventHandler MouseUp;
-        public virtual extern event _IGRPrintViewerEvents_MouseMoveEventHandler MouseMove;
-        public virtual extern event _IGRPrintViewerEvents_CurPageChangeEventHandler CurPageChange;
-        public virtual extern event _IGRPrintViewerEvents_StatusChangeEventHandler StatusChange;
-        public virtual extern event _IGRPrintViewerEvents_RulerClickEventHandler RulerClick;
-        public virtual extern event _IGRPrintViewerEvents_RulerDblClickEventHandler RulerDblClick;
-        public virtual extern event _IGRPrintViewerEvents_PageClickEventHandler PageClick;
-        public virtual extern event _IGRPrintViewerEvents_PageDblClickEventHandler PageDblClick;
     }
 }

@@ -5,7 +5,7 @@ namespace zenroTro
     using System.Runtime.InteropServices;
 
     /// <summary>
-    /// Dispatch interface for the viewer. Members are bound by DispId, and the method ids run from
+    /// Dispatch interface for the viewer. Members are bound by DispId, and the hex ids run from
     /// 0x15 to 40 with gaps, which must be kept as declared.
     /// </summary>
     [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible), Guid("FBA070AB-385F-4988-B7A1-CE6B72799B48")]

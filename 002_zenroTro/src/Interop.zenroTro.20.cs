@@ -26,54 +26,18 @@ namespace zenroTro
     }
 
     /// <summary>
-    /// The viewers' .NET events, one per method of the source interface. No event provider is in
-    /// these files, so a host takes the events through a connection point sink (as
-    /// AxGRDisplayViewer does with its multicaster) rather than through these events.
+    /// The viewers' events interfaces, named by the coclass interfaces. No event provider is in these
+    /// files, so a host takes the events through a connection point sink (as AxGRDisplayViewer does
+    /// with its multicaster); no event is declared here.
     /// </summary>
     [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface _IGRDisplayViewerEvents_Event
     {
-        event _IGRDisplayViewerEvents_ClickEventHandler Click;
-        event _IGRDisplayViewerEvents_DblClickEventHandler DblClick;
-        event _IGRDisplayViewerEvents_KeyDownEventHandler KeyDown;
-        event _IGRDisplayViewerEvents_KeyPressEventHandler KeyPress;
-        event _IGRDisplayViewerEvents_KeyUpEventHandler KeyUp;
-        event _IGRDisplayViewerEvents_MouseDownEventHandler MouseDown;
-        event _IGRDisplayViewerEvents_MouseUpEventHandler MouseUp;
-        event _IGRDisplayViewerEvents_MouseMoveEventHandler MouseMove;
-        event _IGRDisplayViewerEvents_ControlClickEventHandler ControlClick;
-        event _IGRDisplayViewerEvents_ControlDblClickEventHandler ControlDblClick;
-        event _IGRDisplayViewerEvents_SectionClickEventHandler SectionClick;
-        event _IGRDisplayViewerEvents_SectionDblClickEventHandler SectionDblClick;
-        event _IGRDisplayViewerEvents_ContentCellClickEventHandler ContentCellClick;
-        event _IGRDisplayViewerEvents_ContentCellDblClickEventHandler ContentCellDblClick;
-        event _IGRDisplayViewerEvents_TitleCellClickEventHandler TitleCellClick;
-        event _IGRDisplayViewerEvents_TitleCellDblClickEventHandler TitleCellDblClick;
-        event _IGRDisplayViewerEvents_ChartClickSeriesEventHandler ChartClickSeries;
-        event _IGRDisplayViewerEvents_ChartDblClickSeriesEventHandler ChartDblClickSeries;
-        event _IGRDisplayViewerEvents_ChartClickLegendEventHandler ChartClickLegend;
-        event _IGRDisplayViewerEvents_ChartDblClickLegendEventHandler ChartDblClickLegend;
-        event _IGRDisplayViewerEvents_ColumnLayoutChangeEventHandler ColumnLayoutChange;
-        event _IGRDisplayViewerEvents_SelectionCellChangeEventHandler SelectionCellChange;
     }
 
     [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface _IGRPrintViewerEvents_Event
     {
-        event _IGRPrintViewerEvents_ClickEventHandler Click;
-        event _IGRPrintViewerEvents_DblClickEventHandler DblClick;
-        event _IGRPrintViewerEvents_KeyDownEventHandler KeyDown;
-        event _IGRPrintViewerEvents_KeyPressEventHandler KeyPress;
-        event _IGRPrintViewerEvents_KeyUpEventHandler KeyUp;
-        event _IGRPrintViewerEvents_MouseDownEventHandler MouseDown;
-        event _IGRPrintViewerEvents_MouseUpEventHandler MouseUp;
-        event _IGRPrintViewerEvents_MouseMoveEventHandler MouseMove;
-        event _IGRPrintViewerEvents_CurPageChangeEventHandler CurPageChange;
-        event _IGRPrintViewerEvents_StatusChangeEventHandler StatusChange;
-        event _IGRPrintViewerEvents_RulerClickEventHandler RulerClick;
-        event _IGRPrintViewerEvents_RulerDblClickEventHandler RulerDblClick;
-        event _IGRPrintViewerEvents_PageClickEventHandler PageClick;
-        event _IGRPrintViewerEvents_PageDblClickEventHandler PageDblClick;
     }
 
     /// <summary>

@@ -228,6 +228,7 @@ Partial Class 布料分类
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.DataGridView1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
         Me.Name = "布料分类"
         Me.Text = "布料名称"
         Me.TabControl1.ResumeLayout(False)

@@ -304,7 +304,7 @@ Public Class 布料分类
         Dim dr1 As SqlDataReader = mycmd1.ExecuteReader
         While dr1.Read
             If dr1("id") > 0 Then
-                MsgBox("此仓库已经存在！", vbOKOnly + vbInformation, "提示")
+                MsgBox("此布料分类已经存在！", vbOKOnly + vbInformation, "提示")
                 dr1.Close()
                 myCon1.Close()
                 Exit Sub

@@ -196,7 +196,11 @@ Public Class 库存材料
                     End If
                 Next
                 Me.TextBox1.Text = Val((zjcl - CGCLTHL - CGSZL + CGSCL)) & " 公斤"
-                Me.TextBox2.Text = Math.Round((JLCJDJ / jlcs), 2).ToString & " 元/公斤"
+                If jlcs > 0 Then
+                    Me.TextBox2.Text = Math.Round((JLCJDJ / jlcs), 2).ToString & " 元/公斤"
+                Else
+                    Me.TextBox2.Text = ""
+                End If
                 Me.TextBox3.Text = CGSZL - CGSCL & " 公斤"
                 Me.TextBox4.Text = CGCLTHL & " 公斤"
             Else

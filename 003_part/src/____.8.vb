@@ -338,7 +338,7 @@ Public Class 材料分类
             ' Any existing row with the new name stops the rename, including the row being
             ' renamed.
             If dr("id") > 0 Then
-                MsgBox("此仓库已经存在！", MsgBoxStyle.Information, "提示")
+                MsgBox("此材料分类已经存在！", MsgBoxStyle.Information, "提示")
                 dr.Close()
                 cn.Close()
                 Exit Sub

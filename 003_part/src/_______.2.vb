@@ -79,6 +79,6 @@ Public Class 材料库存的报表
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        CrystalReportViewer1.ShowLastPage()
+        CrystalReportViewer1.ShowPreviousPage()
     End Sub
 End Class

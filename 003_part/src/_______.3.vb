@@ -20,7 +20,7 @@ Public Class 生产库存的报表
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
 
-        CrystalReportViewer1.ShowLastPage()
+        CrystalReportViewer1.ShowPreviousPage()
     End Sub
 
     Private Sub CrystalReportViewer1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles CrystalReportViewer1.Load

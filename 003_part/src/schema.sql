@@ -27,9 +27,9 @@ CREATE TABLE systemcc (id int IDENTITY(1,1) PRIMARY KEY, bh nvarchar(50), bl nva
 CREATE TABLE systemscd (id int IDENTITY(1,1) PRIMARY KEY, mc nvarchar(50), bh nvarchar(50), fzr nvarchar(50), szc nvarchar(50), yanse nvarchar(50),
   starttime datetime, endtime datetime, time int, rse decimal(18,2), zg decimal(18,2), rs decimal(18,2),
   clnum decimal(18,2), cljia decimal(18,2), cpnum decimal(18,2), cpjia decimal(18,2), zs decimal(18,2),
-  cai1 nvarchar(50), caibl1 decimal(18,2), cai2 nvarchar(50), caibl2 decimal(18,2), cai3 nvarchar(50), caibl3 decimal(18,2),
-  cai4 nvarchar(50), caibl4 decimal(18,2), cai5 nvarchar(50), caibl5 decimal(18,2), cai6 nvarchar(50), caibl6 decimal(18,2),
-  cai7 nvarchar(50), caibl7 decimal(18,2), cai8 nvarchar(50), caibl8 decimal(18,2), cai9 nvarchar(50), caibl9 decimal(18,2), cai10 nvarchar(50), caibl10 decimal(18,2),
+  cai1 nvarchar(50), caibl1 nvarchar(50), cai2 nvarchar(50), caibl2 nvarchar(50), cai3 nvarchar(50), caibl3 nvarchar(50),
+  cai4 nvarchar(50), caibl4 nvarchar(50), cai5 nvarchar(50), caibl5 nvarchar(50), cai6 nvarchar(50), caibl6 nvarchar(50),
+  cai7 nvarchar(50), caibl7 nvarchar(50), cai8 nvarchar(50), caibl8 nvarchar(50), cai9 nvarchar(50), caibl9 nvarchar(50), cai10 nvarchar(50), caibl10 nvarchar(50),
   bz nvarchar(200), czy nvarchar(50), zjia decimal(18,2));
 -- suppliers, customers, processors
 CREATE TABLE systemgyszl (id int IDENTITY(1,1) PRIMARY KEY, mc nvarchar(50), lxr nvarchar(50), dh nvarchar(50), dz nvarchar(100), bz nvarchar(200));

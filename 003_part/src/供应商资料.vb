@@ -161,7 +161,6 @@ Public Class 供应商资料
     End Sub
 
     Private Sub AxCandyButton7_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AxCandyButton7.ClickEvent
-        If id = 0 Then Exit Sub
         Dim conn As SqlConnection = 连接()
         If conn Is Nothing Then Exit Sub
         Dim cmd As New SqlCommand("delete from systemgyszl where id=@id", conn)

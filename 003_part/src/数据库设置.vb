@@ -8,7 +8,7 @@ Imports System.Data.SqlClient
 Public Class 数据库设置
 
     Private Sub 数据库设置_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' A missing config.ini reads as empty keys; the connect button writes the file.
+        ' A missing config.ini reads as empty keys; the connect button writes the file once the settings connect.
         Dim configpath As String = Application.StartupPath & "\config.ini"
         TextBox1.Text = GetINI("system", "ip", "", configpath)
         TextBox2.Text = GetINI("system", "db", "", configpath)
@@ -29,11 +29,7 @@ Public Class 数据库设置
             Exit Sub
         End If
         Dim configpath As String = Application.StartupPath & "\config.ini"
-        WriteINI("system", "ip", TextBox1.Text.Trim, configpath)
-        WriteINI("system", "db", TextBox2.Text.Trim, configpath)
-        WriteINI("system", "uid", TextBox3.Text.Trim, configpath)
-        WriteINI("system", "pwd", TextBox4.Text.Trim, configpath)
-        Dim conn As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
+        Dim conn As New SqlConnection("server=" & TextBox1.Text.Trim & ";database=" & TextBox2.Text.Trim & ";uid=" & TextBox3.Text.Trim & ";pwd=" & TextBox4.Text.Trim & ";")
         Try
             conn.Open()
             conn.Close()
@@ -43,6 +39,11 @@ Public Class 数据库设置
             MsgBox("数据库连接失败！" & ex.Message, MsgBoxStyle.Critical, "错误")
             Exit Sub
         End Try
+        ' Only settings that connect are kept.
+        WriteINI("system", "ip", TextBox1.Text.Trim, configpath)
+        WriteINI("system", "db", TextBox2.Text.Trim, configpath)
+        WriteINI("system", "uid", TextBox3.Text.Trim, configpath)
+        WriteINI("system", "pwd", TextBox4.Text.Trim, configpath)
         何种方式关闭数据连接设置窗口 = 1
         MsgBox("数据库连接成功！", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "提示")
         Me.Close()

@@ -6,10 +6,11 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class 生产明细show
     Dim 文字列 As String() = {"bh", "mc", "fzr", "szc", "yanse", "bz", "cai1", "cai2", "cai3", "cai4", "cai5", "cai6", "cai7", "cai8", "cai9", "cai10"}
-    Dim 数字列 As String() = {"time", "clnum", "cljia", "cpnum", "cpjia", "zjia", "rse", "zg", "rs", "zs", _
-        "caibl1", "caibl2", "caibl3", "caibl4", "caibl5", "caibl6", "caibl7", "caibl8", "caibl9", "caibl10"}
+    Dim 数字列 As String() = {"time", "clnum", "cljia", "cpnum", "cpjia", "zjia", "rse", "zg", "rs", "zs"}
+    ' The shares are numbers kept as text like cai1..cai10, so a slot with no share stays "" and prints blank.
+    Dim 比例列 As String() = {"caibl1", "caibl2", "caibl3", "caibl4", "caibl5", "caibl6", "caibl7", "caibl8", "caibl9", "caibl10"}
     ' Every column 报表指定生产单 prints is written (text "" and number 0 when empty), since it cannot print a NULL.
-    Dim 列 As String() = 文字列.Concat(数字列).Concat({"starttime", "endtime"}).ToArray
+    Dim 列 As String() = 文字列.Concat(比例列).Concat(数字列).Concat({"starttime", "endtime"}).ToArray
     Dim cnstr As String
 
     Private Function 控件(ByVal name As String) As Control
@@ -97,7 +98,7 @@ Public Class 生产明细show
             mc.Focus()
             Exit Sub
         End If
-        For Each c As String In 数字列
+        For Each c As String In 数字列.Concat(比例列)
             If 重量价钱(控件(c).Text, 控件(c), "请输入正确的数字！") Then Exit Sub
         Next
         Dim cl As Decimal
@@ -111,7 +112,7 @@ Public Class 生产明细show
         Dim conn As New SqlConnection(cnstr)
         Dim cmd As New SqlCommand("insert into systemscd(czy," & Join(列, ",") & ") values(@czy,@" & Join(列, ",@") & ")", conn)
         cmd.Parameters.AddWithValue("@czy", 用户帐号)
-        For Each c As String In 文字列
+        For Each c As String In 文字列.Concat(比例列)
             cmd.Parameters.AddWithValue("@" & c, 控件(c).Text.Trim)
         Next
         For Each c As String In 数字列

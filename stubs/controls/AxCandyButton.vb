@@ -1,5 +1,7 @@
 ' Stand-in for the ActiveX button 工程1.CandyButton (Ax工程1.AxCandyButton), which cannot be hosted here:
-' a plain WinForms button that raises ClickEvent when it is clicked. OcxState is kept but not read.
+' a plain WinForms button that raises ClickEvent when it is clicked. OcxState is kept but not read: once sited
+' on its form (EndInit), the button takes its caption from the form's resources under "<Name>.Text", where
+' the form's .resx holds such an entry.
 Namespace Ax工程1
     Public Class AxCandyButton
         Inherits Button
@@ -18,6 +20,10 @@ Namespace Ax工程1
         End Sub
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+            Dim form As Form = FindForm()
+            If form Is Nothing OrElse form.GetType().Assembly.GetManifestResourceInfo(form.GetType().FullName & ".resources") Is Nothing Then Exit Sub
+            Dim caption As String = New System.ComponentModel.ComponentResourceManager(form.GetType()).GetString(Name & ".Text")
+            If caption IsNot Nothing Then Text = caption
         End Sub
     End Class
 End Namespace

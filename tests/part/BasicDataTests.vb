@@ -1,19 +1,6 @@
 Public Class BasicDataTests
     Public Sub New()
-        For i = 1 To 40
-            权限(i) = 1
-        Next
-    End Sub
-
-    ''' <summary>Clicks the grid row whose column 1 holds name, as the user does to pick it.</summary>
-    Private Shared Sub ClickRow(ByVal grid As DataGridView, ByVal name As String)
-        For Each row As DataGridViewRow In grid.Rows
-            If CStr(row.Cells(1).Value) = name Then
-                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(1, row.Index)})
-                Exit Sub
-            End If
-        Next
-        Throw New Exception(name & " is not in the grid")
+        AllRights()
     End Sub
 
     <Fact>

@@ -22,6 +22,11 @@ Friend Module FormDriving
         button.PerformClick()
     End Sub
 
+    ''' <summary>Presses a key in a control as the keyboard does: its form sees the key first only when KeyPreview is on.</summary>
+    Sub PressKey(ByVal target As Control, ByVal key As Keys)
+        target.GetType().GetMethod("ProcessKeyMessage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {Message.Create(target.Handle, &H100, New IntPtr(key), IntPtr.Zero)})
+    End Sub
+
     Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
@@ -40,6 +45,11 @@ End Module
 Public Class DataFormsTests
     Public Sub New()
         AllRights()
+    End Sub
+
+    <Fact>
+    Public Sub 颜色_buttons_show_their_captions()
+        Assert.Equal("添加", Open(Of 颜色)().AxCandyButton4.Text)
     End Sub
 
     <Fact>
@@ -76,7 +86,7 @@ Public Class DataFormsTests
         Dim name = Unique("n"), renamed = Unique("r")
         Dim count = Function(n As String) CInt(Sql("select count(*) from " & table & " where " & column & "=@p0", n))
         Ctl(f, "TextBox4").Text = name
-        Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        PressKey(Ctl(f, "TextBox4"), Keys.Enter)
         Assert.Equal(1, count(name))
 
         Ctl(f, "TextBox4").Text = name

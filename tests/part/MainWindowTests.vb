@@ -1,11 +1,8 @@
 ''' <summary>The main window's own commands, with the account and Timer2 set as a registered admin's would be.</summary>
 Public Class MainWindowTests
     Private Shared Function OpenMain() As 主程序
-        用户帐号 = "admin"
+        AllRights()
         需要重新更新菜单项权限帐号 = ""
-        For i = 1 To 40
-            权限(i) = 1
-        Next
         Dim main As New 主程序
         main.Timer2.Enabled = False
         main.Show()

@@ -1,16 +1,17 @@
 Public Class ProductionTests
+    Public Sub New()
+        AllRights()
+    End Sub
+
     ''' <summary>Opens 库存材料 and double-clicks the row of the material, as a user does to see its stock.</summary>
     Private Function 库存(ByVal material As String) As 库存材料
         Dim f = Open(Of 库存材料)()
-        Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = material)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(1, row.Index)})
+        ClickRow(f.DataGridView1, material, True)
         Return f
     End Function
 
     <Fact>
     Public Sub 生产单_saves_is_found_again_by_recordid_takes_its_material_from_stock_and_gives_it_back_when_deleted()
-        For i = 0 To 41 : 权限(i) = 1 : Next
         Sql("insert into systemclmc(材料分类名称) values(@p0)", "生产测试纱")
         Sql("insert into systemcgjc(bh,ys,zl,dj,jclx) values('CG1',@p0,1000,'10',0)", "生产测试纱")
         Dim f = Open(Of 生产明细show)()
@@ -37,17 +38,38 @@ Public Class ProductionTests
     End Sub
 
     <Fact>
-    Public Sub 生产单打印选择_sets_打印记录的id_and_opens_the_report()
-        Sql("insert into systemscd(bh,mc,fzr,szc,yanse,bz,czy,starttime,endtime,time,clnum,cljia,cpnum,cpjia,zjia,rse,zg,rs,zs," &
-            "cai1,cai2,cai3,cai4,cai5,cai6,cai7,cai8,cai9,cai10,caibl1,caibl2,caibl3,caibl4,caibl5,caibl6,caibl7,caibl8,caibl9,caibl10) " &
-            "values(@p0,'','','','','','','2024-01-01','2024-01-02',1,0,0,0,0,0,0,0,0,0,'','','','','','','','','','',0,0,0,0,0,0,0,0,0,0)", "SCP1")
+    Public Sub 生产单打印选择_prints_the_chosen_order_with_its_material_share_and_blank_unused_ones()
+        Dim show = Open(Of 生产明细show)()
+        show.AxCandyButton3.PerformClick()
+        show.mc.Text = "打印测试布" : show.cai1.Text = "打印测试纱" : show.caibl1.Text = "60"
+        show.AxCandyButton4.PerformClick()
+        Dim bh = show.bh.Text
+        show.Close()
         Dim f = Open(Of 生产单打印选择)()
-        Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = "SCP1")
-        f.DataGridView1.CurrentCell = row.Cells(1)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(1).Value.ToString = bh).Cells(1)
         f.AxCandyButton1.PerformClick()
         Application.DoEvents()
-        Assert.Equal(CInt(Sql("select id from systemscd where bh='SCP1'")), 打印记录的id)
+        Assert.Equal(CInt(Sql("select id from systemscd where bh=@p0", bh)), 打印记录的id)
         Dim report = Application.OpenForms.OfType(Of 报表指定生产单).Single()
+        Raise(report, "OnActivated", EventArgs.Empty)
+        Dim texts = ReportsTests.Shown(report).Section2.ReportObjects
+        Assert.Equal("60%", texts("Text22").Text)
+        Assert.Equal("", texts("Text42").Text)
         report.Close()
+    End Sub
+
+    <Fact>
+    Public Sub 生产明细_opens_the_order_of_the_double_clicked_row_and_closes()
+        Sql("insert into systemscd(mc,bh) values(@p0,@p1)", "列表测试布", "SCL1")
+        Dim main = Global.管理系统.My.MyProject.Forms.主程序
+        main.Timer2.Enabled = False
+        main.Show()
+        Dim list = Open(Of 生产明细)()
+        ClickRow(list.DataGridView1, "列表测试布", True)
+        Application.DoEvents()
+        Assert.True(list.IsDisposed)
+        Assert.Equal("SCL1", main.MdiChildren.OfType(Of 生产明细show).Single().bh.Text)
+        main.Dispose()
+        Sql("delete from systemscd where bh=@p0", "SCL1")
     End Sub
 End Class

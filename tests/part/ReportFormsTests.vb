@@ -3,18 +3,14 @@ Public Class ReportFormsTests
         AllRights()
     End Sub
 
-    Private Shared Function Report(ByVal f As Form) As 系统报表
-        Return CType(Ctl(f, "CrystalReportViewer1"), CrystalDecisions.Windows.Forms.CrystalReportViewer).ReportSource
-    End Function
-
     Private Shared Function Rows(ByVal f As Form, ByVal table As String, ByVal filter As String) As DataRow()
-        Return Report(f).DataSource.Tables(table).Select(filter)
+        Return ReportsTests.Shown(f).DataSource.Tables(table).Select(filter)
     End Function
 
     ''' <summary>Text12, Text16, Text17, Text18 of a stock report as numbers.</summary>
     Private Shared Function Totals(Of T As {Form, New})() As Decimal()
         Dim f = Open(Of T)()
-        Dim o = Report(f).Section2.ReportObjects
+        Dim o = ReportsTests.Shown(f).Section2.ReportObjects
         Totals = {CDec(o("Text12").Text), CDec(o("Text16").Text), CDec(o("Text17").Text), CDec(o("Text18").Text)}
         f.Close()
     End Function
@@ -72,7 +68,7 @@ Public Class ReportFormsTests
         打印记录的id = CInt(Sql("select id from systemscd where bh=@p0", bh))
         Dim f = Open(Of 报表指定生产单)()
         Raise(f, "OnActivated", EventArgs.Empty) ' it fills the report on activation; Xvfb has no window manager to activate it
-        Dim o = Report(f).Section2.ReportObjects
+        Dim o = ReportsTests.Shown(f).Section2.ReportObjects
         Assert.Equal({"布A", bh, "张三", "5天", "棉", "无"}, {o("Text3").Text, o("Text4").Text, o("Text6").Text, o("Text15").Text, o("Text19").Text, o("Text97").Text})
         Dim amount = Function(name As String, unit As String) As Decimal
                          Assert.EndsWith(unit, o(name).Text)

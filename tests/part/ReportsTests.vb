@@ -1,23 +1,8 @@
 ''' <summary>The report windows of the 报表打印 menu, opened directly against the database.</summary>
 Public Class ReportsTests
-    Private Shared Function Shown(ByVal form As Form) As 系统报表
+    Friend Shared Function Shown(ByVal form As Form) As 系统报表
         Return CType(form.Controls.Find("CrystalReportViewer1", True)(0), CrystalDecisions.Windows.Forms.CrystalReportViewer).ReportSource
     End Function
-
-    <Fact>
-    Public Sub 报表采购退货_shows_the_returned_purchases_only()
-        Dim mark = "cgt" & Now.Ticks
-        Sql("insert into systemcgjc(bh, ys, zl, jclx) values(@p0, @p1, @p2, @p3)", mark, "棉纱", 100, 0)
-        Sql("insert into systemcgjc(bh, ys, zl, jclx) values(@p0, @p1, @p2, @p3)", mark, "棉纱", 30, 1)
-        Dim form = Open(Of 报表采购退货)()
-        Dim report = Shown(form)
-        Dim rows = report.DataSource.Tables("systemcgjc")
-        Assert.Equal(30D, CDec(Assert.Single(rows.Select("bh = '" & mark & "'"))("zl")))
-        Assert.Empty(rows.Select("jclx <> 1"))
-        Assert.EndsWith("\report\采购退货报表.rpt", report.FileName)
-        form.Close()
-        Sql("delete from systemcgjc where bh=@p0", mark)
-    End Sub
 
     <Fact>
     Public Sub The_toolbar_zooms_turns_pages_and_prints()
@@ -39,6 +24,28 @@ Public Class ReportsTests
         Assert.True(IO.File.Exists(printed))
         form.Close()
         Sql("delete from systemys where 颜色名称 like @p0", "报表色%")
+    End Sub
+
+    <Fact>
+    Public Sub The_stock_reports_open_on_page_1_and_上一页_goes_back_one_page()
+        Dim mark = Unique("pg")
+        For i = 0 To CrystalDecisions.Windows.Forms.CrystalReportViewer.RowsPerPage
+            Sql("insert into systemcgjc(bh,ys,zl,jclx) values(@p0,@p0,0,9)", mark)
+            Sql("insert into systemcc(bh,bl,cczl,lx) values(@p0,@p0,0,9)", mark)
+        Next
+        Dim check = Sub(f As Form, viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer, nextPage As ToolStripButton, previousPage As ToolStripButton)
+                        Assert.Equal(1, viewer.CurrentPageNumber)
+                        nextPage.PerformClick()
+                        previousPage.PerformClick()
+                        Assert.Equal(1, viewer.CurrentPageNumber)
+                        f.Close()
+                    End Sub
+        Dim materials = Open(Of 材料库存的报表)()
+        check(materials, materials.CrystalReportViewer1, materials.ToolStripButton2, materials.ToolStripButton1)
+        Dim products = Open(Of 生产库存的报表)()
+        check(products, products.CrystalReportViewer1, products.ToolStripButton2, products.ToolStripButton1)
+        Sql("delete from systemcgjc where bh=@p0", mark)
+        Sql("delete from systemcc where bh=@p0", mark)
     End Sub
 
     ''' <summary>Inserts a marked row (and one of the kind the window leaves out), finds it once in the window, deletes both.</summary>

@@ -1,9 +1,7 @@
 ''' <summary>采购进仓, 采购退货, 出仓 and 退货 driven through their own controls, checked in the stock windows.</summary>
 Public Class StockFormsTests
     Public Sub New()
-        For i = 0 To 41
-            权限(i) = 1
-        Next
+        AllRights()
         If Sql("select count(*) from systemclmc") = 0 Then Sql("insert into systemclmc(材料分类名称) values(@p0)", "棉纱")
         If Sql("select count(*) from systemgyszl") = 0 Then Sql("insert into systemgyszl(mc) values(@p0)", "纱厂")
         If Sql("select count(*) from systemblmc") = 0 Then Sql("insert into systemblmc(布料分类名称) values(@p0)", "平纹布")

@@ -16,6 +16,18 @@ Public Class StockTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub 库存材料_opens_without_an_error_when_its_first_material_was_used_before_any_receipt()
+        Dim material = Unique("cl")
+        Sql("insert into systemclmc(id,材料分类名称) select coalesce(min(id),1)-1,@p0 from systemclmc", material)
+        Sql("insert into systemcgjc(ys,jclx,zl,dj) values(@p0,2,30,'生产使用')", material)
+        Dim f As 库存材料 = Nothing
+        Assert.Empty(Answering(Sub() f = Open(Of 库存材料)()))
+        Assert.Equal({"-30 公斤", "", "30 公斤"}, {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text})
+        f.Close()
+        Sql("delete from systemclmc where 材料分类名称=@p0", material)
+    End Sub
+
     ''' <summary>Made (every order's cpnum), shipped (lx 0), returned (lx 1) and stock = made - shipped + returned, over all cloths.</summary>
     <Fact>
     Public Sub 库存成品_totals_production_shipments_and_returns()

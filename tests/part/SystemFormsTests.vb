@@ -1,24 +1,23 @@
 Public Class SystemFormsTests
     <Fact>
-    Public Sub 数据库设置_writes_config_ini_and_reports_a_failed_then_a_working_connection()
+    Public Sub 数据库设置_keeps_config_ini_after_a_wrong_password_and_writes_settings_that_connect()
         Dim file = ConfigPath.Replace("\", "/")
         Dim saved = IO.File.ReadAllText(file)
-        Dim ip = GetINI("system", "ip", "", ConfigPath)
+        Dim pwd = GetINI("system", "pwd", "", ConfigPath)
         Try
             Dim f = Open(Of 数据库设置)()
-            Assert.Equal(ip, f.TextBox1.Text)
-            f.TextBox1.Text = "127.0.0.1,1"
-            f.TextBox2.Text = "nodb"
+            Assert.Equal(pwd, f.TextBox4.Text)
+            f.TextBox4.Text = pwd & "wrong"
             Dim shown = Answering(Sub() f.AxCandyButton1.PerformClick())
             Assert.StartsWith("数据库连接失败！", shown(0))
             Assert.Equal(2, 何种方式关闭数据连接设置窗口)
-            Assert.Equal("127.0.0.1,1", GetINI("system", "ip", "", ConfigPath))
-            Assert.Equal("nodb", GetINI("system", "db", "", ConfigPath))
+            Assert.Equal(saved, IO.File.ReadAllText(file))
 
-            f.TextBox1.Text = ip
-            f.TextBox2.Text = "factory"
+            f.TextBox4.Text = pwd
+            f.TextBox2.Text = "FACTORY"
             Assert.Equal({"数据库连接成功！"}, Answering(Sub() f.AxCandyButton1.PerformClick()))
             Assert.Equal(1, 何种方式关闭数据连接设置窗口)
+            Assert.Equal("FACTORY", GetINI("system", "db", "", ConfigPath))
             Assert.True(f.IsDisposed)
         Finally
             IO.File.WriteAllText(file, saved)

@@ -15,17 +15,4 @@ Public Class 模块1Tests
         Assert.False(重量价钱("12.5", box, "x"))
         Assert.False(重量价钱("", box, "x"))
     End Sub
-
-    <Fact>
-    Public Sub GetINI_gives_the_default_for_a_missing_key_and_reads_back_what_WriteINI_wrote()
-        Dim file = Application.StartupPath & "\ini-test.ini"
-        IO.File.Delete(file.Replace("\", "/"))
-        Assert.Equal("none", GetINI("system", "ip", "none", file))
-        WriteINI("system", "ip", "10.1.1.1", file)
-        WriteINI("reg", "code", "42", file)
-        WriteINI("system", "ip", "127.0.0.1", file)
-        Assert.Equal("127.0.0.1", GetINI("system", "ip", "none", file))
-        Assert.Equal("42", GetINI("reg", "code", "", file))
-        Assert.Equal("none", GetINI("reg", "ip", "none", file))
-    End Sub
 End Class
