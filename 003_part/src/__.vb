@@ -186,6 +186,7 @@ Public Class 颜色
             Catch ex As Exception
                 '提示错误信息
                 MsgBox(ex.Message)
+                conn.Close()
             End Try
         End If
     End Sub

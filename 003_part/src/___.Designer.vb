@@ -157,7 +157,7 @@ Partial Class 主程序
         '
         Me.颜色YToolStripMenuItem.Image = CType(resources.GetObject("颜色YToolStripMenuItem.Image"), System.Drawing.Image)
         Me.颜色YToolStripMenuItem.Name = "颜色YToolStripMenuItem"
-        Me.颜色YToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.颜色YToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Y), System.Windows.Forms.Keys)
         Me.颜色YToolStripMenuItem.Size = New System.Drawing.Size(177, 22)
         Me.颜色YToolStripMenuItem.Text = "颜色(&Y)"
         '

@@ -845,10 +845,11 @@ Public Class 主程序
             cn.Open()
             SDE = ssss.ExecuteReader
             I = 0
-            While SDE.Read
+            ' A failed query leaves SDE Nothing; Resume Next would re-enter the loop for ever.
+            While Err.Number = 0 AndAlso SDE.Read
                 I = I + 1
             End While
-            SDE.Close()
+            If Err.Number = 0 Then SDE.Close()
             cn.Close()
             If Err.Number <> 0 Then
                 Call MsgBox(Err.Description, MsgBoxStyle.Critical, "错误")
@@ -985,10 +986,11 @@ Public Class 主程序
                 End If
                 Me.Refresh()
                 Dim cn As New SqlConnection("server=" & GetINI("system", "ip", "", strFilePath) & ";database=" & GetINI("system", "db", "", strFilePath) & ";uid=" & GetINI("system", "uid", "", strFilePath) & ";pwd=" & GetINI("system", "pwd", "", strFilePath) & ";")
-                ' Only '-', ' ' and ':' are removed from the current date-time text, which follows
+                ' '-', '/', ' ' and ':' are removed from the current date-time text, which follows
                 ' the culture format. A file name "bak" with time text yyyy-MM-dd HH:mm:ss and
                 ' drive "c:" gives c:\bakyyyyMMddHHmmss. Any other separators stay in the name.
                 strFileNameMDF1 = "\" & wenjian & Replace(Now(), "-", "", 1)
+                strFileNameMDF1 = Replace(strFileNameMDF1, "/", "", 1)
                 strFileNameMDF1 = Replace(strFileNameMDF1, " ", "", 1)
                 strFileNameMDF1 = Replace(strFileNameMDF1, ":", "", 1)
                 strFileNameMDF = dizhi & strFileNameMDF1

@@ -12,6 +12,9 @@ Public Class 部门设置
     ''' </summary>
     Private Sub 部门设置_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
+            If 帐号类型 = 0 Then
+                Exit Sub
+            End If
 
             If Len(TextBox4.Text.Trim) = 0 Then
                 MsgBox("请输入部门名称！", MsgBoxStyle.Information, "提示")
@@ -83,11 +86,22 @@ Public Class 部门设置
             cn.Open()
             Dim Rs2 As SqlClient.SqlDataReader = cmd2.ExecuteReader
             ' Only the first row is read, so after this the current department is the first one in
-            ' the table, not the one the user last clicked.
+            ' the table, not the one the user last clicked; its tabs follow the 系统管理 rule again.
             While Rs2.Read()
                 id = Rs2.Item("id")
                 mc = Rs2.Item("部门名称")
                 TextBox1.Text = mc
+                If mc = "系统管理" Then
+                    TabPage3.Parent = Nothing
+                    TabPage4.Parent = Nothing
+                Else
+                    If 权限(39) = 1 Then
+                        TabPage3.Parent = TabControl1
+                    End If
+                    If 权限(40) = 1 Then
+                        TabPage4.Parent = TabControl1
+                    End If
+                End If
                 Exit While
             End While
             Rs2.Close()
@@ -210,6 +224,7 @@ Public Class 部门设置
                 cn.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                cn.Close()
             End Try
 
         End If
@@ -286,6 +301,17 @@ Public Class 部门设置
             id = Rs2.Item("id")
             mc = Rs2.Item("部门名称")
             TextBox1.Text = mc
+            If mc = "系统管理" Then
+                TabPage3.Parent = Nothing
+                TabPage4.Parent = Nothing
+            Else
+                If 权限(39) = 1 Then
+                    TabPage3.Parent = TabControl1
+                End If
+                If 权限(40) = 1 Then
+                    TabPage4.Parent = TabControl1
+                End If
+            End If
             Exit While
         End While
         Rs2.Close()
@@ -379,6 +405,17 @@ Public Class 部门设置
             mc = Rs2.Item("部门名称")
             TextBox1.Text = mc
             TextBox1.Refresh()
+            If mc = "系统管理" Then
+                TabPage3.Parent = Nothing
+                TabPage4.Parent = Nothing
+            Else
+                If 权限(39) = 1 Then
+                    TabPage3.Parent = TabControl1
+                End If
+                If 权限(40) = 1 Then
+                    TabPage4.Parent = TabControl1
+                End If
+            End If
             Exit While
         End While
         Rs2.Close()

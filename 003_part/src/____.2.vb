@@ -151,6 +151,7 @@ Public Class 仓库管理
                 cnn.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                cnn.Close()
             End Try
         End If
     End Sub

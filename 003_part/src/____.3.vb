@@ -181,6 +181,7 @@ Public Class 布料分类
                 myCon.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                myCon.Close()
             End Try
             TabControl1.Visible = True
         End If

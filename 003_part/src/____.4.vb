@@ -4,6 +4,9 @@ Public Class 帐号管理
 
     Private Sub 帐号管理_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
+            If 帐号类型 = 0 Then
+                Exit Sub
+            End If
             If Len(TextBox4.Text.Trim()) = 0 Then
                 MsgBox("请输入用户名！", MsgBoxStyle.Information, "提示")
                 TextBox4.Focus()
@@ -105,6 +108,8 @@ Public Class 帐号管理
                 DataGridView1.Columns(i).Visible = False
 
             Next
+            DataGridView1.Columns(5).Visible = True
+            DataGridView1.Columns(5).HeaderText = "所属部门"
 
             Dim drxx As SqlClient.SqlDataReader
 
@@ -789,6 +794,7 @@ Public Class 帐号管理
         cm1.Parameters.AddWithValue("@bm", ComboBox6.Text.Trim)
         cn1.Open()
         cm1.ExecuteNonQuery()
+        cn1.Close()
         Call writeusercz("修改用户帐号资料：" & TextBox6.Text.Trim)
         TextBox1.Text = TextBox5.Text
         TextBox2.Text = TextBox6.Text

@@ -206,8 +206,8 @@ Public Class 库存材料
             Else
                 Me.TextBox1.Text = ""
                 Me.TextBox2.Text = ""
-                Me.TextBox2.Text = ""
-                Me.TextBox2.Text = ""
+                Me.TextBox3.Text = ""
+                Me.TextBox4.Text = ""
             End If
         End If
         If Err.Number > 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "错误")

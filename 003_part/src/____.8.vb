@@ -201,6 +201,7 @@ Public Class 材料分类
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                conn1.Close()
             End Try
         End If
     End Sub

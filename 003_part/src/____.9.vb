@@ -60,10 +60,10 @@ Public Class 生产明细
 
         Me.Refresh()
 
-        For i = 0 To Me.MdiChildren.Length - 1
+        For i = 0 To 主程序.MdiChildren.Length - 1
 
-            ' This returns True when an MDI child of this form has the same Name as t.
-            If Me.MdiChildren(i).Name Is t.Name Then
+            ' This returns True when an MDI child of 主程序 has the same Name as t.
+            If 主程序.MdiChildren(i).Name Is t.Name Then
 
                 Return True
 

@@ -104,6 +104,7 @@ Partial Class 个人设置
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Label8)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "个人设置"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

@@ -25,16 +25,19 @@ Public Class 报表指定生产单
         ' The report layout is loaded from the report folder under the program's startup
         ' directory.
         rptobject.FileName = Application.StartupPath & "\report\水晶报表指定生产单.rpt"
+        ' With no record the window closes after the message, or its next activation would show it again.
         If 打印记录的id = 0 Then
             MsgBox("出错了，没有找到记录！", vbCritical, "错误")
+            Me.Close()
+            Exit Sub
         End If
 
         CrystalReportViewer1.DisplayGroupTree = False
         Dim configpath As String = Application.StartupPath & "\config.ini"
         Dim cnstr As String
-        ' Without config.ini there is no connection information, so the method stops before
+        ' Without config.ini there is no connection information, so the window closes before
         ' opening any connection.
-        If Dir(configpath) = "" Then MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误") : Exit Sub
+        If Dir(configpath) = "" Then MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误") : Me.Close() : Exit Sub
 
         ' Server, database, user and password all come from the [system] section of config.ini.
         cnstr = "server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";"
@@ -259,6 +262,6 @@ Public Class 报表指定生产单
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
-        CrystalReportViewer1.ShowLastPage()
+        CrystalReportViewer1.ShowPreviousPage()
     End Sub
 End Class

@@ -7,7 +7,12 @@ Public Class AccountTests
     Public Sub 帐号管理_adds_an_account_edits_its_password_and_type_and_deletes_it()
         Dim f = Open(Of 帐号管理)()
         Dim account = Unique("u")
-        f.TextBox4.Text = account : f.TextBox3.Text = "pw1" : f.ComboBox2.Text = "管理员帐号"
+        帐号类型 = 0
+        f.TextBox4.Text = account : f.TextBox3.Text = "pw1"
+        PressKey(f.TextBox4, Keys.Enter)
+        Assert.Equal(0, CInt(Sql("select count(*) from systemuser where 用户帐号=@p0", account)))
+        帐号类型 = 1
+        f.ComboBox2.Text = "管理员帐号"
         Press(f.AxCandyButton6)
         Assert.Equal("pw1", Sql("select password from systemuser where 用户帐号=@p0", account))
         Assert.Equal(1, CInt(Sql("select leixing from systemuser where 用户帐号=@p0", account)))

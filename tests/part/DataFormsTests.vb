@@ -75,6 +75,29 @@ Public Class DataFormsTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub 部门设置_takes_no_Enter_from_a_restricted_account_and_keeps_系统管理_closed_after_an_add()
+        Dim plain = Unique("n"), added = Unique("n")
+        Sql("insert into systembumen(id,部门名称) select coalesce(min(id),1)-1,'系统管理' from systembumen")
+        Sql("insert into systembumen(部门名称) values(@p0)", plain)
+        Try
+            Dim f = Open(Of 部门设置)()
+            帐号类型 = 0
+            f.TextBox4.Text = added
+            PressKey(f.TextBox4, Keys.Enter)
+            Assert.Null(Sql("select id from systembumen where 部门名称=@p0", added))
+            帐号类型 = 1
+            ClickRow(f.DataGridView1, plain)
+            Press(f.AxCandyButton4)
+            Assert.Equal("系统管理", f.TextBox1.Text)
+            Assert.Null(f.TabPage3.Parent)
+            Assert.Null(f.TabPage4.Parent)
+            f.Close()
+        Finally
+            Sql("delete from systembumen where 部门名称 in ('系统管理',@p0,@p1)", plain, added)
+        End Try
+    End Sub
+
     ''' <summary>部门设置, 仓库管理, 布料分类 and 材料分类 share one shape: TextBox4 + Enter or AxCandyButton4 add, TextBox2 + AxCandyButton3 rename, AxCandyButton7 delete.</summary>
     <Theory>
     <InlineData("部门设置", "systembumen", "部门名称")>

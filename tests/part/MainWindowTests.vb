@@ -15,7 +15,7 @@ Public Class MainWindowTests
         Dim main = OpenMain()
         Dim shown = Answering(Sub() main.ToolStripButton1.PerformClick(), inputs:={"c:", "maintest"})
         Assert.Equal(2, shown.Count)
-        Assert.Matches("^数据库备份到 c:\\maintest\S+ 成功$", shown(1))
+        Assert.Matches("^数据库备份到 c:\\maintest[^/\s]+ 成功$", shown(1))
         Assert.Empty(main.MdiChildren)
         main.Dispose()
     End Sub
@@ -37,6 +37,32 @@ Public Class MainWindowTests
         Assert.Contains("rundll32.exe shell32.dll,Control_RunDLL timedate.cpl,,0", lines)
         Assert.Contains("hh.exe " & Application.StartupPath & "\zbcchm.chm", lines)
         main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ctrl_c_in_a_child_windows_text_box_opens_no_window()
+        Dim main = OpenMain()
+        main.部门设置BToolStripMenuItem.PerformClick()
+        Dim box = main.MdiChildren.Single().Controls.Find("TextBox4", True)(0)
+        box.GetType().GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H100, New IntPtr(Keys.C), IntPtr.Zero), Keys.Control Or Keys.C})
+        Assert.Single(main.MdiChildren)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub 生产明细_reports_a_failed_query_and_goes_on()
+        Dim main = OpenMain()
+        ' The 生产明细show it then opens fails to load as well; Mono hands that to Application.ThreadException.
+        Dim failedLoad As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
+        AddHandler Application.ThreadException, failedLoad
+        Sql("alter table systemscd rename to systemscd_away")
+        Try
+            Assert.Contains("systemscd", Answering(Sub() main.生产明细SToolStripMenuItem.PerformClick())(0))
+        Finally
+            Sql("alter table systemscd_away rename to systemscd")
+            RemoveHandler Application.ThreadException, failedLoad
+            main.Dispose()
+        End Try
     End Sub
 
     <Fact>

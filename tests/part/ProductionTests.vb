@@ -59,6 +59,28 @@ Public Class ProductionTests
     End Sub
 
     <Fact>
+    Public Sub 报表指定生产单_without_a_record_or_config_ini_says_so_once_and_closes()
+        Dim opened As 报表指定生产单 = Nothing
+        Dim show = Sub()
+                       opened = Open(Of 报表指定生产单)()
+                       If Not opened.IsDisposed Then Raise(opened, "OnActivated", EventArgs.Empty)
+                   End Sub
+        打印记录的id = 0
+        Assert.Equal({"出错了，没有找到记录！"}, Answering(show))
+        Assert.True(opened.IsDisposed)
+
+        打印记录的id = 1
+        Dim file = ConfigPath.Replace("\", "/")
+        IO.File.Move(file, file & ".away")
+        Try
+            Assert.Equal({"没有找到配置文件！"}, Answering(show))
+            Assert.True(opened.IsDisposed)
+        Finally
+            IO.File.Move(file & ".away", file)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 生产明细_opens_the_order_of_the_double_clicked_row_and_closes()
         Sql("insert into systemscd(mc,bh) values(@p0,@p1)", "列表测试布", "SCL1")
         Dim main = Global.管理系统.My.MyProject.Forms.主程序
