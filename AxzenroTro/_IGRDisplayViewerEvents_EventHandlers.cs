@@ -2,7 +2,7 @@ namespace AxzenroTro
 {
 	/// <summary>
 	/// Handlers of AxGRDisplayViewer's events that carry data: the sender is the viewer and the
-	/// argument is the event's holder class from g1engine.net.cs. Click, DblClick and
+	/// argument is the event's holder class from AxGRDisplayViewerEvents.cs. Click, DblClick and
 	/// ColumnLayoutChange carry none and use System.EventHandler.
 	/// </summary>
 	public delegate void _IGRDisplayViewerEvents_KeyDownEventHandler(object sender, _IGRDisplayViewerEvents_KeyDownEvent e);
