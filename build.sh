@@ -6,7 +6,7 @@ cd "$(dirname "$0")"
 mkdir -p out/app out/tests/part
 gcc -shared -fPIC -O2 -o out/app/libkernel32.so stubs/kernel32/kernel32.c
 cp out/app/libkernel32.so out/tests/part/
-for project in stubs/sqlserver/sqlserver.vbproj 003_part/src/part.vbproj tests/part/PartTests.vbproj \
+for project in stubs/sqlserver/sqlserver.vbproj 管理系统/管理系统.vbproj tests/part/PartTests.vbproj \
                grdesLib/grdesLib.csproj zenroTro/zenroTro.csproj AxzenroTro/AxzenroTro.csproj \
                tests/interop/InteropTests.csproj examples/interop/Example.csproj; do
     dotnet build -nologo -clp:ErrorsOnly "$project"

@@ -6,9 +6,9 @@ cd "$(dirname "$0")"
 bash build.sh
 export MONO_IOMAP=all PATH=$PWD/stubs/bin:$PATH
 work=$(mktemp -d)
-port=$(grep -o 'ip=127.0.0.1,[0-9]*' 003_part/src/config.ini | cut -d, -f2)
-login=(--uid "$(sed -n 's/^uid=//p' 003_part/src/config.ini | tr -d '\r')" --pwd "$(sed -n 's/^pwd=//p' 003_part/src/config.ini | tr -d '\r')")
-dotnet stubs/sqlserver/bin/Debug/net10.0/sqlserver.dll --port "$port" --db "$work/factory.db" --schema 003_part/src/schema.sql "${login[@]}" > "$work/server.log" 2>&1 &
+port=$(grep -o 'ip=127.0.0.1,[0-9]*' 管理系统/config.ini | cut -d, -f2)
+login=(--uid "$(sed -n 's/^uid=//p' 管理系统/config.ini | tr -d '\r')" --pwd "$(sed -n 's/^pwd=//p' 管理系统/config.ini | tr -d '\r')")
+dotnet stubs/sqlserver/bin/Debug/net10.0/sqlserver.dll --port "$port" --db "$work/factory.db" --schema 管理系统/schema.sql "${login[@]}" > "$work/server.log" 2>&1 &
 server=$!
 trap 'kill $server 2>/dev/null' EXIT
 for i in $(seq 100); do grep -q listening "$work/server.log" && break; sleep 0.2; done
