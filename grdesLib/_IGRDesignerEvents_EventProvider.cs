@@ -28,10 +28,8 @@ namespace grdesLib
         /// </summary>
         private void Init()
         {
-            System.Runtime.InteropServices.ComTypes.IConnectionPoint ret;
-            Guid eventsGuid = new Guid(new byte[]{0xf4, 0x92, 0x9f, 0xb8, 0x58, 0x5e, 0x3e, 0x41, 0x8e, 0x73, 0x4a, 0xb, 0x28, 0xb9, 0xe9, 0xbf});
-            m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out ret);
-            m_ConnectionPoint = (System.Runtime.InteropServices.ComTypes.IConnectionPoint) ret;
+            Guid eventsGuid = typeof(_IGRDesignerEvents).GUID;
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out m_ConnectionPoint);
             m_aEventSinkHelpers = new ArrayList();
         }
 
@@ -46,17 +44,15 @@ namespace grdesLib
             Monitor.Enter(this);
             try
             {
-                if (!(m_ConnectionPoint != null))
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
 
                 _IGRDesignerEvents_SinkHelper helper = new _IGRDesignerEvents_SinkHelper();
-                int cookie = 0;
                 // If Advise throws, the helper never reaches the list, so there is nothing to
                 // remove later.
-                m_ConnectionPoint.Advise(helper, out cookie);
-                helper.m_dwCookie = cookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_LayoutPanelContextMenuDelegate = eventHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -85,7 +81,7 @@ namespace grdesLib
                         do
                         {
                             _IGRDesignerEvents_SinkHelper sinkHelper = (_IGRDesignerEvents_SinkHelper) m_aEventSinkHelpers[index];
-                            if (sinkHelper.m_LayoutPanelContextMenuDelegate != null && ((sinkHelper.m_LayoutPanelContextMenuDelegate.Equals(eventHandler) ? 1 : 0) & 0xff) != 0)
+                            if (sinkHelper.m_LayoutPanelContextMenuDelegate != null && sinkHelper.m_LayoutPanelContextMenuDelegate.Equals(eventHandler))
                             {
                                 m_aEventSinkHelpers.RemoveAt(index);
                                 m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -119,15 +115,13 @@ namespace grdesLib
             Monitor.Enter(this);
             try
             {
-                if (!(m_ConnectionPoint != null))
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
 
                 _IGRDesignerEvents_SinkHelper helper = new _IGRDesignerEvents_SinkHelper();
-                int cookie = 0;
-                m_ConnectionPoint.Advise(helper, out cookie);
-                helper.m_dwCookie = cookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_InspectorContextMenuDelegate = eventHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -151,7 +145,7 @@ namespace grdesLib
                         do
                         {
                             _IGRDesignerEvents_SinkHelper sinkHelper = (_IGRDesignerEvents_SinkHelper) m_aEventSinkHelpers[index];
-                            if (sinkHelper.m_InspectorContextMenuDelegate != null && ((sinkHelper.m_InspectorContextMenuDelegate.Equals(eventHandler) ? 1 : 0) & 0xff) != 0)
+                            if (sinkHelper.m_InspectorContextMenuDelegate != null && sinkHelper.m_InspectorContextMenuDelegate.Equals(eventHandler))
                             {
                                 m_aEventSinkHelpers.RemoveAt(index);
                                 m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
@@ -182,15 +176,13 @@ namespace grdesLib
             Monitor.Enter(this);
             try
             {
-                if (!(m_ConnectionPoint != null))
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
 
                 _IGRDesignerEvents_SinkHelper helper = new _IGRDesignerEvents_SinkHelper();
-                int cookie = 0;
-                m_ConnectionPoint.Advise(helper, out cookie);
-                helper.m_dwCookie = cookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_ExplorerContextMenuDelegate = eventHandler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -214,7 +206,7 @@ namespace grdesLib
                         do
                         {
                             _IGRDesignerEvents_SinkHelper sinkHelper = (_IGRDesignerEvents_SinkHelper) m_aEventSinkHelpers[index];
-                            if (sinkHelper.m_ExplorerContextMenuDelegate != null && ((sinkHelper.m_ExplorerContextMenuDelegate.Equals(eventHandler) ? 1 : 0) & 0xff) != 0)
+                            if (sinkHelper.m_ExplorerContextMenuDelegate != null && sinkHelper.m_ExplorerContextMenuDelegate.Equals(eventHandler))
                             {
                                 m_aEventSinkHelpers.RemoveAt(index);
                                 m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
