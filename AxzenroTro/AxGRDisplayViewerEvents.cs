@@ -321,14 +321,12 @@ namespace AxzenroTro
 		{
 			// Events with no payload get a fresh EventArgs rather than a shared empty instance;
 			// this is harmless but keeps every event on the same pattern.
-			System.EventArgs e = new System.EventArgs();
-			parent.RaiseOnClickEvent(parent, e);
+			parent.RaiseOnClickEvent(parent, new System.EventArgs());
 		}
 		
 		public virtual void DblClick()
 		{
-			System.EventArgs e = new System.EventArgs();
-			parent.RaiseOnDblClick(parent, e);
+			parent.RaiseOnDblClick(parent, new System.EventArgs());
 		}
 		
 		/// <summary>
@@ -337,8 +335,7 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void KeyDown(zenroTro.GRShiftStates shift, short key)
 		{
-			_IGRDisplayViewerEvents_KeyDownEvent e = new _IGRDisplayViewerEvents_KeyDownEvent(shift, key);
-			parent.RaiseOnKeyDownEvent(parent, e);
+			parent.RaiseOnKeyDownEvent(parent, new _IGRDisplayViewerEvents_KeyDownEvent(shift, key));
 		}
 		
 		/// <summary>
@@ -347,14 +344,12 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void KeyPress(sbyte key)
 		{
-			_IGRDisplayViewerEvents_KeyPressEvent e = new _IGRDisplayViewerEvents_KeyPressEvent(key);
-			parent.RaiseOnKeyPressEvent(parent, e);
+			parent.RaiseOnKeyPressEvent(parent, new _IGRDisplayViewerEvents_KeyPressEvent(key));
 		}
 		
 		public virtual void KeyUp(zenroTro.GRShiftStates shift, short key)
 		{
-			_IGRDisplayViewerEvents_KeyUpEvent e = new _IGRDisplayViewerEvents_KeyUpEvent(shift, key);
-			parent.RaiseOnKeyUpEvent(parent, e);
+			parent.RaiseOnKeyUpEvent(parent, new _IGRDisplayViewerEvents_KeyUpEvent(shift, key));
 		}
 		
 		/// <summary>
@@ -362,14 +357,12 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void MouseDown(zenroTro.GRMouseButton button, zenroTro.GRShiftStates shift, short xPos, short yPos)
 		{
-			_IGRDisplayViewerEvents_MouseDownEvent e = new _IGRDisplayViewerEvents_MouseDownEvent(button, shift, xPos, yPos);
-			parent.RaiseOnMouseDownEvent(parent, e);
+			parent.RaiseOnMouseDownEvent(parent, new _IGRDisplayViewerEvents_MouseDownEvent(button, shift, xPos, yPos));
 		}
 		
 		public virtual void MouseUp(zenroTro.GRMouseButton button, zenroTro.GRShiftStates shift, short xPos, short yPos)
 		{
-			_IGRDisplayViewerEvents_MouseUpEvent e = new _IGRDisplayViewerEvents_MouseUpEvent(button, shift, xPos, yPos);
-			parent.RaiseOnMouseUpEvent(parent, e);
+			parent.RaiseOnMouseUpEvent(parent, new _IGRDisplayViewerEvents_MouseUpEvent(button, shift, xPos, yPos));
 		}
 		
 		/// <summary>
@@ -378,8 +371,7 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void MouseMove(zenroTro.GRShiftStates shift, short xPos, short yPos)
 		{
-			_IGRDisplayViewerEvents_MouseMoveEvent e = new _IGRDisplayViewerEvents_MouseMoveEvent(shift, xPos, yPos);
-			parent.RaiseOnMouseMoveEvent(parent, e);
+			parent.RaiseOnMouseMoveEvent(parent, new _IGRDisplayViewerEvents_MouseMoveEvent(shift, xPos, yPos));
 		}
 		
 		/// <summary>
@@ -388,50 +380,42 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void ControlClick(zenroTro.IGRControl pSender)
 		{
-			_IGRDisplayViewerEvents_ControlClickEvent e = new _IGRDisplayViewerEvents_ControlClickEvent(pSender);
-			parent.RaiseOnControlClick(parent, e);
+			parent.RaiseOnControlClick(parent, new _IGRDisplayViewerEvents_ControlClickEvent(pSender));
 		}
 		
 		public virtual void ControlDblClick(zenroTro.IGRControl pSender)
 		{
-			_IGRDisplayViewerEvents_ControlDblClickEvent e = new _IGRDisplayViewerEvents_ControlDblClickEvent(pSender);
-			parent.RaiseOnControlDblClick(parent, e);
+			parent.RaiseOnControlDblClick(parent, new _IGRDisplayViewerEvents_ControlDblClickEvent(pSender));
 		}
 		
 		public virtual void SectionClick(zenroTro.IGRSection pSender)
 		{
-			_IGRDisplayViewerEvents_SectionClickEvent e = new _IGRDisplayViewerEvents_SectionClickEvent(pSender);
-			parent.RaiseOnSectionClick(parent, e);
+			parent.RaiseOnSectionClick(parent, new _IGRDisplayViewerEvents_SectionClickEvent(pSender));
 		}
 		
 		public virtual void SectionDblClick(zenroTro.IGRSection pSender)
 		{
-			_IGRDisplayViewerEvents_SectionDblClickEvent e = new _IGRDisplayViewerEvents_SectionDblClickEvent(pSender);
-			parent.RaiseOnSectionDblClick(parent, e);
+			parent.RaiseOnSectionDblClick(parent, new _IGRDisplayViewerEvents_SectionDblClickEvent(pSender));
 		}
 		
 		public virtual void ContentCellClick(zenroTro.IGRColumnContentCell pSender)
 		{
-			_IGRDisplayViewerEvents_ContentCellClickEvent e = new _IGRDisplayViewerEvents_ContentCellClickEvent(pSender);
-			parent.RaiseOnContentCellClick(parent, e);
+			parent.RaiseOnContentCellClick(parent, new _IGRDisplayViewerEvents_ContentCellClickEvent(pSender));
 		}
 		
 		public virtual void ContentCellDblClick(zenroTro.IGRColumnContentCell pSender)
 		{
-			_IGRDisplayViewerEvents_ContentCellDblClickEvent e = new _IGRDisplayViewerEvents_ContentCellDblClickEvent(pSender);
-			parent.RaiseOnContentCellDblClick(parent, e);
+			parent.RaiseOnContentCellDblClick(parent, new _IGRDisplayViewerEvents_ContentCellDblClickEvent(pSender));
 		}
 		
 		public virtual void TitleCellClick(zenroTro.IGRColumnTitleCell pSender)
 		{
-			_IGRDisplayViewerEvents_TitleCellClickEvent e = new _IGRDisplayViewerEvents_TitleCellClickEvent(pSender);
-			parent.RaiseOnTitleCellClick(parent, e);
+			parent.RaiseOnTitleCellClick(parent, new _IGRDisplayViewerEvents_TitleCellClickEvent(pSender));
 		}
 		
 		public virtual void TitleCellDblClick(zenroTro.IGRColumnTitleCell pSender)
 		{
-			_IGRDisplayViewerEvents_TitleCellDblClickEvent e = new _IGRDisplayViewerEvents_TitleCellDblClickEvent(pSender);
-			parent.RaiseOnTitleCellDblClick(parent, e);
+			parent.RaiseOnTitleCellDblClick(parent, new _IGRDisplayViewerEvents_TitleCellDblClickEvent(pSender));
 		}
 		
 		/// <summary>
@@ -439,26 +423,22 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void ChartClickSeries(zenroTro.IGRChart pSender, short seriesIndex, short groupIndex)
 		{
-			_IGRDisplayViewerEvents_ChartClickSeriesEvent e = new _IGRDisplayViewerEvents_ChartClickSeriesEvent(pSender, seriesIndex, groupIndex);
-			parent.RaiseOnChartClickSeries(parent, e);
+			parent.RaiseOnChartClickSeries(parent, new _IGRDisplayViewerEvents_ChartClickSeriesEvent(pSender, seriesIndex, groupIndex));
 		}
 		
 		public virtual void ChartDblClickSeries(zenroTro.IGRChart pSender, short seriesIndex, short groupIndex)
 		{
-			_IGRDisplayViewerEvents_ChartDblClickSeriesEvent e = new _IGRDisplayViewerEvents_ChartDblClickSeriesEvent(pSender, seriesIndex, groupIndex);
-			parent.RaiseOnChartDblClickSeries(parent, e);
+			parent.RaiseOnChartDblClickSeries(parent, new _IGRDisplayViewerEvents_ChartDblClickSeriesEvent(pSender, seriesIndex, groupIndex));
 		}
 		
 		public virtual void ChartClickLegend(zenroTro.IGRChart pSender, short seriesIndex, short groupIndex)
 		{
-			_IGRDisplayViewerEvents_ChartClickLegendEvent e = new _IGRDisplayViewerEvents_ChartClickLegendEvent(pSender, seriesIndex, groupIndex);
-			parent.RaiseOnChartClickLegend(parent, e);
+			parent.RaiseOnChartClickLegend(parent, new _IGRDisplayViewerEvents_ChartClickLegendEvent(pSender, seriesIndex, groupIndex));
 		}
 		
 		public virtual void ChartDblClickLegend(zenroTro.IGRChart pSender, short seriesIndex, short groupIndex)
 		{
-			_IGRDisplayViewerEvents_ChartDblClickLegendEvent e = new _IGRDisplayViewerEvents_ChartDblClickLegendEvent(pSender, seriesIndex, groupIndex);
-			parent.RaiseOnChartDblClickLegend(parent, e);
+			parent.RaiseOnChartDblClickLegend(parent, new _IGRDisplayViewerEvents_ChartDblClickLegendEvent(pSender, seriesIndex, groupIndex));
 		}
 		
 		/// <summary>
@@ -467,8 +447,7 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void ColumnLayoutChange()
 		{
-			System.EventArgs e = new System.EventArgs();
-			parent.RaiseOnColumnLayoutChange(parent, e);
+			parent.RaiseOnColumnLayoutChange(parent, new System.EventArgs());
 		}
 		
 		/// <summary>
@@ -476,8 +455,7 @@ namespace AxzenroTro
 		/// </summary>
 		public virtual void SelectionCellChange(int oldCol, int oldRow)
 		{
-			_IGRDisplayViewerEvents_SelectionCellChangeEvent e = new _IGRDisplayViewerEvents_SelectionCellChangeEvent(oldCol, oldRow);
-			parent.RaiseOnSelectionCellChange(parent, e);
+			parent.RaiseOnSelectionCellChange(parent, new _IGRDisplayViewerEvents_SelectionCellChangeEvent(oldCol, oldRow));
 		}
 	}
 }
