@@ -710,11 +710,7 @@ namespace AxzenroTro
             {
                 if (ocx != null)
                 {
-                    // The default initializer is overwritten immediately; whatever the viewer
-                    // returns, including null, is passed back unchanged.
-                    zenroTro.IGRControl resgr = default(zenroTro.IGRControl);
-                    resgr = ocx.GetControlFromPos(xPos, yPos);
-                    return resgr;
+                    return ocx.GetControlFromPos(xPos, yPos);
                 }
                 else
                     throw new AxHost.InvalidActiveXStateException("GetControlFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
@@ -728,9 +724,7 @@ namespace AxzenroTro
             {
                 if (ocx != null)
                 {
-                    zenroTro.IGRSection resgr = default(zenroTro.IGRSection);
-                    resgr = ocx.GetSectionFromPos(xPos, yPos);
-                    return resgr;
+                    return ocx.GetSectionFromPos(xPos, yPos);
                 }
                 else
                     throw new AxHost.InvalidActiveXStateException("GetSectionFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
@@ -743,9 +737,7 @@ namespace AxzenroTro
             {
                 if (ocx != null)
                 {
-                    zenroTro.IGRColumnContentCell resgr = default(zenroTro.IGRColumnContentCell);
-                    resgr = ocx.GetContentCellFromPos(xPos, yPos);
-                    return resgr;
+                    return ocx.GetContentCellFromPos(xPos, yPos);
                 }
                 else
                     throw new AxHost.InvalidActiveXStateException("GetContentCellFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
@@ -758,9 +750,7 @@ namespace AxzenroTro
             {
                 if (ocx != null)
                 {
-                    zenroTro.IGRColumnTitleCell resgr = default(zenroTro.IGRColumnTitleCell);
-                    resgr = ocx.GetTitleCellFromPos(xPos, yPos);
-                    return resgr;
+                    return ocx.GetTitleCellFromPos(xPos, yPos);
                 }
                 else
                     throw new AxHost.InvalidActiveXStateException("GetTitleCellFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
@@ -785,9 +775,7 @@ namespace AxzenroTro
             {
                 if (ocx != null)
                 {
-                    bool resgr = default(bool);
-                    resgr = ocx.GetColumnVisible(columnName);
-                    return resgr;
+                    return ocx.GetColumnVisible(columnName);
                 }
                 else
                     throw new AxHost.InvalidActiveXStateException("GetColumnVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
