@@ -1,11 +1,8 @@
 using System;
 using System.Runtime.InteropServices;
 using System.Runtime.CompilerServices;
-using System.Drawing.Design;
 using System.ComponentModel;
-using System.Windows.Forms.Design;
 using System.Windows.Forms;
-using UCOMIConnectionPoint = System.Runtime.InteropServices.ComTypes.IConnectionPoint;
 
 namespace AxzenroTro
 {
