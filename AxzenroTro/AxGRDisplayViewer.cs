@@ -80,14 +80,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.Report;
                     else
-                        throw new AxHost.InvalidActiveXStateException("Report", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("Report", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.Report = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("Report", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("Report", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -106,14 +106,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.SelRowNo;
                     else
-                        throw new AxHost.InvalidActiveXStateException("SelRowNo", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("SelRowNo", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.SelRowNo = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("SelRowNo", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("SelRowNo", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -127,14 +127,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.SelColumnNo;
                     else
-                        throw new AxHost.InvalidActiveXStateException("SelColumnNo", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("SelColumnNo", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.SelColumnNo = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("SelColumnNo", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("SelColumnNo", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -148,14 +148,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.VScrollPos;
                     else
-                        throw new AxHost.InvalidActiveXStateException("VScrollPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("VScrollPos", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.VScrollPos = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("VScrollPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("VScrollPos", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -169,14 +169,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.HScrollPos;
                     else
-                        throw new AxHost.InvalidActiveXStateException("HScrollPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("HScrollPos", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.HScrollPos = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("HScrollPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("HScrollPos", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -193,7 +193,7 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.RowCount;
                     else
-                        throw new AxHost.InvalidActiveXStateException("RowCount", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("RowCount", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
 
             }
@@ -207,14 +207,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.SortColumnNo;
                     else
-                        throw new AxHost.InvalidActiveXStateException("SortColumnNo", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("SortColumnNo", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.SortColumnNo = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("SortColumnNo", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("SortColumnNo", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -233,14 +233,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.BorderStyle;
                     else
-                        throw new AxHost.InvalidActiveXStateException("BorderStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("BorderStyle", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.BorderStyle = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("BorderStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("BorderStyle", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -255,14 +255,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.ShowHeader;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ShowHeader", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("ShowHeader", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.ShowHeader = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ShowHeader", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("ShowHeader", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -277,14 +277,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.ShowFooter;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ShowFooter", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("ShowFooter", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.ShowFooter = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ShowFooter", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("ShowFooter", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -303,14 +303,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.LeftGap;
                     else
-                        throw new AxHost.InvalidActiveXStateException("LeftGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("LeftGap", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.LeftGap = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("LeftGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("LeftGap", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -325,14 +325,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.RightGap;
                     else
-                        throw new AxHost.InvalidActiveXStateException("RightGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("RightGap", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.RightGap = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("RightGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("RightGap", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -347,14 +347,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.TopGap;
                     else
-                        throw new AxHost.InvalidActiveXStateException("TopGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("TopGap", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.TopGap = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("TopGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("TopGap", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -369,14 +369,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.BottomGap;
                     else
-                        throw new AxHost.InvalidActiveXStateException("BottomGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("BottomGap", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.BottomGap = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("BottomGap", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("BottomGap", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -391,14 +391,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.Resortable;
                     else
-                        throw new AxHost.InvalidActiveXStateException("Resortable", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("Resortable", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.Resortable = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("Resortable", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("Resortable", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -413,14 +413,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.ResortCaseSensitive;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ResortCaseSensitive", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("ResortCaseSensitive", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.ResortCaseSensitive = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ResortCaseSensitive", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("ResortCaseSensitive", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -435,14 +435,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.ResortDefaultAsc;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ResortDefaultAsc", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("ResortDefaultAsc", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.ResortDefaultAsc = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("ResortDefaultAsc", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("ResortDefaultAsc", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -457,14 +457,14 @@ namespace AxzenroTro
                     if (ocx != null)
                         return ocx.GridTitle3D;
                     else
-                        throw new AxHost.InvalidActiveXStateException("GridTitle3D", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
+                        throw new AxHost.InvalidActiveXStateException("GridTitle3D", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 set
                 {
                     if (ocx != null)
                         ocx.GridTitle3D = value;
                     else
-                        throw new AxHost.InvalidActiveXStateException("GridTitle3D", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
+                        throw new AxHost.InvalidActiveXStateException("GridTitle3D", AxHost.ActiveXInvokeKind.PropertySet);
                 }
 
             }
@@ -676,7 +676,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.Refresh();
                 else
-                    throw new AxHost.InvalidActiveXStateException("Refresh", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("Refresh", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -687,7 +687,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.Start();
                 else
-                    throw new AxHost.InvalidActiveXStateException("Start", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("Start", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             public virtual void Stop()
@@ -695,7 +695,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.Stop();
                 else
-                    throw new AxHost.InvalidActiveXStateException("Stop", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("Stop", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -710,7 +710,7 @@ namespace AxzenroTro
                     return ocx.GetControlFromPos(xPos, yPos);
                 }
                 else
-                    throw new AxHost.InvalidActiveXStateException("GetControlFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("GetControlFromPos", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -724,7 +724,7 @@ namespace AxzenroTro
                     return ocx.GetSectionFromPos(xPos, yPos);
                 }
                 else
-                    throw new AxHost.InvalidActiveXStateException("GetSectionFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("GetSectionFromPos", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -737,7 +737,7 @@ namespace AxzenroTro
                     return ocx.GetContentCellFromPos(xPos, yPos);
                 }
                 else
-                    throw new AxHost.InvalidActiveXStateException("GetContentCellFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("GetContentCellFromPos", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -750,7 +750,7 @@ namespace AxzenroTro
                     return ocx.GetTitleCellFromPos(xPos, yPos);
                 }
                 else
-                    throw new AxHost.InvalidActiveXStateException("GetTitleCellFromPos", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("GetTitleCellFromPos", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -761,7 +761,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.PostColumnLayout();
                 else
-                    throw new AxHost.InvalidActiveXStateException("PostColumnLayout", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("PostColumnLayout", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -775,7 +775,7 @@ namespace AxzenroTro
                     return ocx.GetColumnVisible(columnName);
                 }
                 else
-                    throw new AxHost.InvalidActiveXStateException("GetColumnVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("GetColumnVisible", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -786,7 +786,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.SetColumnVisible(columnName, visible);
                 else
-                    throw new AxHost.InvalidActiveXStateException("SetColumnVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("SetColumnVisible", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             public virtual void UpdateView()
@@ -794,7 +794,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.UpdateView();
                 else
-                    throw new AxHost.InvalidActiveXStateException("UpdateView", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("UpdateView", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -806,7 +806,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.ResortRefresh();
                 else
-                    throw new AxHost.InvalidActiveXStateException("ResortRefresh", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("ResortRefresh", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             public virtual void UpdateSelCell()
@@ -814,7 +814,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.UpdateSelCell();
                 else
-                    throw new AxHost.InvalidActiveXStateException("UpdateSelCell", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("UpdateSelCell", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             public virtual void UpdateSelRow()
@@ -822,7 +822,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.UpdateSelRow();
                 else
-                    throw new AxHost.InvalidActiveXStateException("UpdateSelRow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("UpdateSelRow", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -834,7 +834,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.UpdateControl(pControl);
                 else
-                    throw new AxHost.InvalidActiveXStateException("UpdateControl", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("UpdateControl", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// <summary>
@@ -846,7 +846,7 @@ namespace AxzenroTro
                 if (ocx != null)
                     ocx.Update();
                 else
-                    throw new AxHost.InvalidActiveXStateException("Update", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
+                    throw new AxHost.InvalidActiveXStateException("Update", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
             /// Maps a WinForms event to an event delegate on the ActiveX control
