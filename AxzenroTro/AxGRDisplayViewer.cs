@@ -18,8 +18,8 @@ namespace AxzenroTro
         public class AxGRDisplayViewer : AxHost
         {
             /// <summary>
-            /// Null until AttachInterfaces succeeds and again whenever the wrapped control is not
-            /// created. Each member tests it first and throws InvalidActiveXStateException, naming
+            /// Null until AttachInterfaces succeeds; nothing sets it back to null afterwards.
+            /// Each member tests it first and throws InvalidActiveXStateException, naming
             /// the member and the kind of access, instead of dereferencing null.
             /// </summary>
             private zenroTro.IGRDisplayViewer ocx = null;
@@ -849,7 +849,7 @@ namespace AxzenroTro
                     throw new AxHost.InvalidActiveXStateException("Update", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            /// Maps a WinForms event to an event delegate on the ActiveX control
+            /// Subscribes the multicaster to the viewer's COM events, which it passes on as .NET events.
             protected override void CreateSink()
             {
                 // Request events from the interface reference.
