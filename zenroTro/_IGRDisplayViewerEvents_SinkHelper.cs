@@ -42,82 +42,74 @@ namespace zenroTro
             // The field is read once for the null check and read again for the call. If another
             // thread clears it between the two reads, the call throws a NullReferenceException.
             if (this.m_ClickDelegate != null)
-                {
-                    // Any exception thrown by a handler is not caught here, so it propagates back
-                    // into the component that raised the event.
-                    this.m_ClickDelegate();
-                    return;
-				}
+            {
+                // Any exception thrown by a handler is not caught here, so it propagates back
+                // into the component that raised the event.
+                this.m_ClickDelegate();
+            }
         }
         
         public void DblClick()
         {
             if (this.m_DblClickDelegate != null)
-                {
-                    this.m_DblClickDelegate();
-                    return;
-				}
+            {
+                this.m_DblClickDelegate();
+            }
         }
         
         public void KeyDown(zenroTro.GRShiftStates shift, short keyCode)
         {
             if (this.m_KeyDownDelegate != null)
-                {
-                    // The shift state and the key code are passed through unchanged. A key code
-                    // that does not fit in a short cannot arrive, because the signature fixes the
-                    // width.
-                    this.m_KeyDownDelegate(shift, keyCode);
-                    return;
-				}
+            {
+                // The shift state and the key code are passed through unchanged. A key code
+                // that does not fit in a short cannot arrive, because the signature fixes the
+                // width.
+                this.m_KeyDownDelegate(shift, keyCode);
+            }
         }
         
         public void KeyPress(sbyte keyAscii)
         {
             if (this.m_KeyPressDelegate != null)
-                {
-                    // The key arrives as an sbyte, so only values from -128 to 127 can be passed
-                    // on to the handler.
-                    this.m_KeyPressDelegate(keyAscii);
-                    return;
-				}
+            {
+                // The key arrives as an sbyte, so only values from -128 to 127 can be passed
+                // on to the handler.
+                this.m_KeyPressDelegate(keyAscii);
+            }
         }
         
         public void KeyUp(zenroTro.GRShiftStates shift, short keyCode)
         {
             if (this.m_KeyUpDelegate != null)
-                {
-                    this.m_KeyUpDelegate(shift, keyCode);
-                    return;
-				}
+            {
+                this.m_KeyUpDelegate(shift, keyCode);
+            }
         }
         
         public void MouseDown(zenroTro.GRMouseButton button, zenroTro.GRShiftStates shift, short x, short y)
         {
             if (this.m_MouseDownDelegate != null)
-                {
-                    // The x and y coordinates are shorts and are forwarded as given, with no
-                    // scaling and no range check, so they stay between -32768 and 32767.
-                    this.m_MouseDownDelegate(button, shift, x, y);
-                    return;
-				}
+            {
+                // The x and y coordinates are shorts and are forwarded as given, with no
+                // scaling and no range check, so they stay between -32768 and 32767.
+                this.m_MouseDownDelegate(button, shift, x, y);
+            }
         }
         
         public void MouseUp(zenroTro.GRMouseButton button, zenroTro.GRShiftStates shift, short x, short y)
         {
             if (this.m_MouseUpDelegate != null)
-                {
-                    this.m_MouseUpDelegate(button, shift, x, y);
-                    return;
-				}
+            {
+                this.m_MouseUpDelegate(button, shift, x, y);
+            }
         }
         
         public void MouseMove(zenroTro.GRShiftStates shift, short x, short y)
         {
             if (this.m_MouseMoveDelegate != null)
-                {
-                    this.m_MouseMoveDelegate(shift, x, y);
-                    return;
-				}
+            {
+                this.m_MouseMoveDelegate(shift, x, y);
+            }
         }
         
         /// <summary>
@@ -127,131 +119,117 @@ namespace zenroTro
         public void ControlClick(zenroTro.IGRControl control)
         {
             if (this.m_ControlClickDelegate != null)
-                {
-                    this.m_ControlClickDelegate(control);
-                    return;
-				}
+            {
+                this.m_ControlClickDelegate(control);
+            }
         }
         
         public void ControlDblClick(zenroTro.IGRControl control)
         {
             if (this.m_ControlDblClickDelegate != null)
-                {
-                    this.m_ControlDblClickDelegate(control);
-                    return;
-				}
+            {
+                this.m_ControlDblClickDelegate(control);
+            }
         }
         
         public void SectionClick(zenroTro.IGRSection section)
         {
             if (this.m_SectionClickDelegate != null)
-                {
-                    this.m_SectionClickDelegate(section);
-                    return;
-				}
+            {
+                this.m_SectionClickDelegate(section);
+            }
         }
         
         public void SectionDblClick(zenroTro.IGRSection section)
         {
             if (this.m_SectionDblClickDelegate != null)
-                {
-                    this.m_SectionDblClickDelegate(section);
-                    return;
-				}
+            {
+                this.m_SectionDblClickDelegate(section);
+            }
         }
         
         public void ContentCellClick(zenroTro.IGRColumnContentCell cell)
         {
             if (this.m_ContentCellClickDelegate != null)
-                {
-                    this.m_ContentCellClickDelegate(cell);
-                    return;
-				}
+            {
+                this.m_ContentCellClickDelegate(cell);
+            }
         }
         
         public void ContentCellDblClick(zenroTro.IGRColumnContentCell cell)
         {
             if (this.m_ContentCellDblClickDelegate != null)
-                {
-                    this.m_ContentCellDblClickDelegate(cell);
-                    return;
-				}
+            {
+                this.m_ContentCellDblClickDelegate(cell);
+            }
         }
         
         public void TitleCellClick(zenroTro.IGRColumnTitleCell cell)
         {
             if (this.m_TitleCellClickDelegate != null)
-                {
-                    this.m_TitleCellClickDelegate(cell);
-                    return;
-				}
+            {
+                this.m_TitleCellClickDelegate(cell);
+            }
         }
         
         public void TitleCellDblClick(zenroTro.IGRColumnTitleCell cell)
         {
             if (this.m_TitleCellDblClickDelegate != null)
-                {
-                    this.m_TitleCellDblClickDelegate(cell);
-                    return;
-				}
+            {
+                this.m_TitleCellDblClickDelegate(cell);
+            }
         }
         
         public void ChartClickSeries(zenroTro.IGRChart chart, short seriesIndex, short valueIndex)
         {
             if (this.m_ChartClickSeriesDelegate != null)
-                {
-                    // The series and value indices are shorts and are forwarded unchecked. Whether
-                    // they are valid for this chart is left to the handler.
-                    this.m_ChartClickSeriesDelegate(chart, seriesIndex, valueIndex);
-                    return;
-				}
+            {
+                // The series and value indices are shorts and are forwarded unchecked. Whether
+                // they are valid for this chart is left to the handler.
+                this.m_ChartClickSeriesDelegate(chart, seriesIndex, valueIndex);
+            }
         }
         
         public void ChartDblClickSeries(zenroTro.IGRChart chart, short seriesIndex, short valueIndex)
         {
             if (this.m_ChartDblClickSeriesDelegate != null)
-                {
-                    this.m_ChartDblClickSeriesDelegate(chart, seriesIndex, valueIndex);
-                    return;
-				}
+            {
+                this.m_ChartDblClickSeriesDelegate(chart, seriesIndex, valueIndex);
+            }
         }
         
         public void ChartClickLegend(zenroTro.IGRChart chart, short seriesIndex, short valueIndex)
         {
             if (this.m_ChartClickLegendDelegate != null)
-                {
-                    this.m_ChartClickLegendDelegate(chart, seriesIndex, valueIndex);
-                    return;
-				}
+            {
+                this.m_ChartClickLegendDelegate(chart, seriesIndex, valueIndex);
+            }
         }
         
         public void ChartDblClickLegend(zenroTro.IGRChart chart, short seriesIndex, short valueIndex)
         {
             if (this.m_ChartDblClickLegendDelegate != null)
-                {
-                    this.m_ChartDblClickLegendDelegate(chart, seriesIndex, valueIndex);
-                    return;
-				}
+            {
+                this.m_ChartDblClickLegendDelegate(chart, seriesIndex, valueIndex);
+            }
         }
         
         public void ColumnLayoutChange()
         {
             if (this.m_ColumnLayoutChangeDelegate != null)
-                {
-                    this.m_ColumnLayoutChangeDelegate();
-                    return;
-				}
+            {
+                this.m_ColumnLayoutChangeDelegate();
+            }
         }
         
-        public void SelectionCellChange(int oldRow, int newRow)
+        public void SelectionCellChange(int oldCol, int oldRow)
         {
             if (this.m_SelectionCellChangeDelegate != null)
-                {
-                    // Both row numbers go to the handler unchanged. No comparison is made, so the
-                    // handler is called even when oldRow equals newRow.
-                    this.m_SelectionCellChangeDelegate(oldRow, newRow);
-                    return;
-				}
+            {
+                // The column and row of the cell selected before the change go to the handler
+                // unchanged.
+                this.m_SelectionCellChangeDelegate(oldCol, oldRow);
+            }
         }
         
         /// <summary>
