@@ -6,17 +6,14 @@ namespace zenroTro
 
     #region IGRObject interface
 
-    /// <remarks/>
     [System.Runtime.InteropServices.ComImport()]
     [System.Runtime.InteropServices.GuidAttribute("7D3ED546-3B9A-434F-B79C-0D8E886853CD")]
     public interface IGRObject
     {
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(1000)]
         void _ObjSave();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(1001)]
         void _ObjLoad();
     }
@@ -25,74 +22,57 @@ namespace zenroTro
 
     #region IGRPrintViewer interface
 
-    /// <remarks/>
     [System.Runtime.InteropServices.ComImport()]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
     [System.Runtime.InteropServices.GuidAttribute("0574ABEB-B0DA-465D-9EB7-286C00F3628F")]
     public interface IGRPrintViewer
     {
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(50)]
         void NextPage();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(51)]
         void PriorPage();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(52)]
         void Print([System.Runtime.InteropServices.In()] bool ShowPrintDialog);
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(53)]
         void Refresh();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(54)]
         void Start();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(55)]
         void Stop();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(57)]
         void ZoomToHeight();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(58)]
         void ZoomIn();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(59)]
         void ZoomOut();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(60)]
         void ZoomToFit();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(61)]
         void ZoomToWidth();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(62)]
         void AddToolbarControl([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.ComAliasName("zenroTro.GRToolControlType")] GRToolControlType ControlType);
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(63)]
         void ResetToolbarContent();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(64)]
         void UpdateToolbar();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(65)]
         void LoadFromDocumentFile([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string FileName);
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(66)]
         void ResortRefresh();
     }
@@ -101,14 +81,12 @@ namespace zenroTro
 
     #region IGRPrinter interface
 
-    /// <remarks/>
     [System.Runtime.InteropServices.ComImport()]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
     [System.Runtime.InteropServices.GuidAttribute("17B23325-7316-4098-9FE3-B5A1C24DB296")]
     public interface IGRPrinter
     {
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(1)]
         [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintRangeType")]
         GRPrintRangeType PrintRangeType
@@ -128,7 +106,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(2)]
         [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintPageType")]
         GRPrintPageType PrintPageType
@@ -146,7 +123,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(3)]
         string SelectionPrintPages
         {
@@ -161,7 +137,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(6)]
         short PageCount
         {
@@ -175,7 +150,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(9)]
         short Copies
         {
@@ -187,7 +161,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(10)]
         bool Collate
         {
@@ -199,7 +172,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(11)]
         double LeftMargin
         {
@@ -212,7 +184,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(12)]
         double RightMargin
         {
@@ -223,7 +194,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(13)]
         double TopMargin
         {
@@ -235,7 +205,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(14)]
         double BottomMargin
         {
@@ -246,7 +215,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(15)]
         double PaperWidth
         {
@@ -259,7 +227,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(16)]
         double PaperLength
         {
@@ -270,7 +237,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(17)]
         [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperOrientation")]
         GRPaperOrientation PaperOrientation
@@ -286,7 +252,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(18)]
         short PaperSize
         {
@@ -299,7 +264,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(19)]
         string PaperName
         {
@@ -314,7 +278,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(20)]
         string PrinterName
         {
@@ -328,7 +291,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(22)]
         [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperSourceKind")]
         GRPaperSourceKind PaperSource
@@ -344,19 +306,15 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(51)]
         bool PrintDialog();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(52)]
         bool PrinterSetupDialog();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(53)]
         bool PageSetupDialog();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(60)]
         uint _PrinterDC
         {
@@ -367,7 +325,6 @@ namespace zenroTro
             get;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(61)]
         uint _PrinterHandle
         {
@@ -378,7 +335,6 @@ namespace zenroTro
             get;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(64)]
         short _CurPageNo
         {
@@ -389,12 +345,10 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(71)]
         [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
         void _OpenPrinter();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(72)]
         [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
         void _ClosePrinter();
@@ -404,22 +358,18 @@ namespace zenroTro
 
     #region IGRRecordset interface
 
-    /// <remarks/>
     [System.Runtime.InteropServices.ComImport()]
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
     [System.Runtime.InteropServices.GuidAttribute("93CD76F7-5439-437F-8FA5-A650F2CA773C")]
     public interface IGRRecordset : zenroTro.IGRObject
     {
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(1000)]
         new void _ObjSave();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(1001)]
         new void _ObjLoad();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(1)]
         IGRFields Fields
         {
@@ -430,7 +380,6 @@ namespace zenroTro
             get;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(2)]
         string ConnectionString
         {
@@ -444,7 +393,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(3)]
         string QuerySQL
         {
@@ -458,7 +406,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(4)]
         bool SkipQuery
         {
@@ -470,7 +417,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(5)]
         int RecordCount
         {
@@ -480,7 +426,6 @@ namespace zenroTro
             get;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(6)]
         int RecordNo
         {
@@ -489,7 +434,6 @@ namespace zenroTro
             get;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(7)]
         string SortFields
         {
@@ -503,7 +447,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(8)]
         bool SortAsc
         {
@@ -515,7 +458,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(9)]
         bool SortCaseSensitive
         {
@@ -527,7 +469,6 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(10)]
         bool Editable
         {
@@ -540,72 +481,55 @@ namespace zenroTro
             set;
         }
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(20)]
         void Append();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(21)]
         void Edit();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(22)]
         void Cancel();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(23)]
         void Post();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(24)]
         void First();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(25)]
         void Next();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(26)]
         void Prior();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(27)]
         void Last();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(28)]
         void MoveBy([System.Runtime.InteropServices.In()] int Delta);
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(29)]
         bool Bof();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(30)]
         bool Eof();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(31)]
         void MoveTo([System.Runtime.InteropServices.In()] int RecordNo);
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(32)]
         void _KeepValue();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(33)]
         void Empty();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(34)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
         IGRField AddField([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.ComAliasName("zenroTro.GRFieldType")] GRFieldType FieldType);
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(35)]
         void RemoveAllFields();
 
-        /// <remarks/>
         [System.Runtime.InteropServices.DispId(36)]
         bool Resort([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Fields, [System.Runtime.InteropServices.In()] bool Ascending, [System.Runtime.InteropServices.In()] bool CaseSensitive);
     }
