@@ -98,7 +98,7 @@ namespace zenroTro
             [return: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintRangeType")]
             get;
             // ComAliasName keeps the type library's enum name on the value passed in, so the value
-            // is exchanged as the underlying integer and the enum's member order must stay as
+            // is exchanged as the underlying integer and the enum's member values must stay as
             // declared.
             [System.Runtime.InteropServices.DispId(1)]
             [param: System.Runtime.InteropServices.In()]
@@ -115,8 +115,8 @@ namespace zenroTro
             [System.Runtime.InteropServices.DispId(2)]
             [return: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintPageType")]
             get;
-            // The enum travels as its integer value, so reordering GRPrintPageType members would
-            // change what the component receives.
+            // The enum travels as its integer value, so changing a GRPrintPageType member's value
+            // would change what the component receives.
             [System.Runtime.InteropServices.DispId(2)]
             [param: System.Runtime.InteropServices.In()]
             [param: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPrintPageType")]
@@ -295,8 +295,8 @@ namespace zenroTro
         [System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperSourceKind")]
         GRPaperSourceKind PaperSource
         {
-            // The integer read back is cast to GRPaperSourceKind, so reordering that enum would
-            // change how it is read.
+            // The integer read back is cast to GRPaperSourceKind, so changing that enum's values
+            // would change how it is read.
             [System.Runtime.InteropServices.DispId(22)]
             [return: System.Runtime.InteropServices.ComAliasName("zenroTro.GRPaperSourceKind")]
             get;
