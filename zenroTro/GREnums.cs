@@ -432,7 +432,7 @@ namespace zenroTro {
     }
     
     /// <summary>
-    /// The GUID differs by a single digit from those on GRPrintPageType and GRShiftStates, so check
+    /// The GUID differs by one digit from GRShiftStates' and by two from GRPrintPageType's, so check
     /// it digit by digit before changing it.
     /// </summary>
     [Guid("CE18C8CD-0525-4869-8214-55B766B09AB2")]

@@ -174,7 +174,7 @@ namespace zenroTro
         }
         
         /// <summary>
-        /// DispIds 12–14 come straight after 10. The slot for 11 is skipped, so adding a member
+        /// DispIds 12–14 come straight after 10. The id 11 is skipped, and adding a member
         /// here would change vtable positions.
         /// </summary>
         [DispId(12)]

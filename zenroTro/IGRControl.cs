@@ -240,7 +240,7 @@ namespace zenroTro {
         }
         
         /// <summary>
-        /// AlignColumn is the string paired with AlignColumnSide further down; both cross as BSTR.
+        /// AlignColumn is the string paired with AlignColumnSide further down; it crosses as BSTR.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(21)]
         string AlignColumn {
@@ -486,7 +486,7 @@ namespace zenroTro {
         void LoadCursorFile([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string PathFile);
         
         /// <summary>
-        /// The leading underscore marks a read-only value. Its OLE_COLOR encoding is the same as
+        /// This value is read-only. Its OLE_COLOR encoding is the same as
         /// BackColor's.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(70)]

@@ -5,7 +5,7 @@ namespace zenroTro
     using System.Runtime.InteropServices;
 
     /// <summary>
-    /// COM view of the HTML export settings. Its As* members use DispIds 1 to 9 and 20, the same as
+    /// COM view of the HTML export settings. Its shared members use DispIds 1 to 9 and 20, the same as
     /// the other export option interfaces, while the HTML-only options start at 50.
     /// </summary>
     [ComImport, Guid("F5D15E31-FA9A-42BE-BE9C-8688E7D9D6A0"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
