@@ -9,7 +9,7 @@ namespace zenroTro {
     /// </summary>
     [ComSourceInterfaces(typeof(zenroTro._IGRDisplayViewerEvents))]
     [ClassInterface(ClassInterfaceType.None)]
-    [TypeLibType(((short)(2)))]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [Guid("613F3AE0-D4EB-4F9F-B750-576C0970034E")]
     [ComImport()]
     public class GRDisplayViewerClass : IGRDisplayViewer, GRDisplayViewer, _IGRDisplayViewerEvents_Event {

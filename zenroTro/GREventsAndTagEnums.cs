@@ -137,8 +137,8 @@ namespace zenroTro {
   ///  接口 zenroTro._IGRPrintViewerEvents
   /// </summary>
   [System.Runtime.InteropServices.Guid("A9E920A1-C722-4A81-9FCF-4D5EBFFA21F4")]
-  [System.Runtime.InteropServices.TypeLibType(((System.Int16)(4096)))]
-  [System.Runtime.InteropServices.InterfaceType(((System.Int16)(2)))]
+  [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
+  [System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
   [System.Runtime.InteropServices.ComImport()]
   public interface _IGRPrintViewerEvents {
 
@@ -336,8 +336,8 @@ namespace zenroTro {
   ///  接口 zenroTro._IGridppReportEvents
   /// </summary>
   [System.Runtime.InteropServices.Guid("330F80F5-4568-4F70-BFCB-683D3B90FEBB")]
-  [System.Runtime.InteropServices.TypeLibType(((System.Int16)(4096)))]
-  [System.Runtime.InteropServices.InterfaceType(((System.Int16)(2)))]
+  [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
+  [System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
   [System.Runtime.InteropServices.ComImport()]
   public interface _IGridppReportEvents {
 

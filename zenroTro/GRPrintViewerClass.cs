@@ -9,7 +9,7 @@ namespace zenroTro {
     /// </summary>
     [ComSourceInterfaces(typeof(zenroTro._IGRPrintViewerEvents))]
     [ClassInterface(ClassInterfaceType.None)]
-    [TypeLibType(((short)(2)))]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [Guid("E497F563-E14C-48EC-87FA-E9C514D3BC09")]
     [ComImport()]
     public class GRPrintViewerClass : IGRPrintViewer, GRPrintViewer, _IGRPrintViewerEvents_Event {

@@ -13,7 +13,7 @@ namespace zenroTro {
     /// binding by DispId.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     [System.Runtime.InteropServices.GuidAttribute("07120975-B963-4F75-9B4D-0AC979FEBB5D")]
     public interface IGRControl : zenroTro.IGRObject {
 
@@ -520,7 +520,7 @@ namespace zenroTro {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("48636E6A-758E-46C0-B37A-C2A2CAC9469A")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     public interface IGRControls : System.Collections.IEnumerable {
         
         /// <summary>

@@ -7,7 +7,7 @@ namespace zenroTro
     /// COM interface for one field, bound to the typelib IID; the Guid and DispIds must match the
     /// native library or calls reach the wrong member.
     /// </summary>
-    [ComImport, Guid("04CEA260-DD00-4954-A81F-F0A201343CB9"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("04CEA260-DD00-4954-A81F-F0A201343CB9"), TypeLibType(0x10c0)]
     public interface IGRField : IGRObject
     {
         [MethodImpl(MethodImplOptions.InternalCall), DispId(1000)]

@@ -10,7 +10,7 @@ namespace zenroTro
     /// DispId and declaration order must match the type library exactly; reordering or renumbering
     /// breaks calls at run time.
     /// </summary>
-    [ComImport, Guid("F00CE27D-D1E3-4EF6-9877-BF3233EBF551"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("F00CE27D-D1E3-4EF6-9877-BF3233EBF551"), TypeLibType(0x10c0)]
     public interface IGRFields : IEnumerable
     {
         /// <summary>
@@ -53,7 +53,7 @@ namespace zenroTro
         void RemoveAll();
     }
 
-    [ComImport, Guid("D4708B2F-DC00-4EF6-9559-A5DD9E86047C"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("D4708B2F-DC00-4EF6-9559-A5DD9E86047C"), TypeLibType(0x10c0)]
     public interface IGRFont
     {
         /// <summary>
@@ -89,7 +89,7 @@ namespace zenroTro
     /// Record group. It redeclares _ObjSave and _ObjLoad with DispIds 1000 and 1001 ahead of its
     /// own members; these keep their slots in the vtable layout.
     /// </summary>
-    [ComImport, Guid("F803AE1D-B578-490A-A1FE-38976AD2B625"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("F803AE1D-B578-490A-A1FE-38976AD2B625"), TypeLibType(0x10c0)]
     public interface IGRGroup : IGRObject
     {
         [DispId(0x3e8), MethodImpl(MethodImplOptions.InternalCall)]
@@ -109,27 +109,27 @@ namespace zenroTro
         [DispId(12)]
         bool PageGroup { [MethodImpl(MethodImplOptions.InternalCall), DispId(12)] get; [DispId(12), MethodImpl(MethodImplOptions.InternalCall)] [param: In] set; }
         /// <summary>
-        /// TypeLibFunc 0x40 marks these members hidden in the type library; they are still callable
+        /// FHidden marks these members hidden in the type library; they are still callable
         /// from .NET through this interface.
         /// </summary>
-        [DispId(13), TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(13), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall)]
         void _BeginOneGroup();
-        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc((short) 0x40), DispId(14)]
+        [MethodImpl(MethodImplOptions.InternalCall), TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(14)]
         void _EndOneGroup();
-        [TypeLibFunc((short) 0x40), MethodImpl(MethodImplOptions.InternalCall), DispId(15)]
+        [TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall), DispId(15)]
         void _ProcessGroupRecord();
         /// <summary>
-        /// Also hidden via TypeLibFunc 0x40, and read-only.
+        /// Also hidden via FHidden, and read-only.
         /// </summary>
         [DispId(30)]
-        IGRRecordset _Dataset { [MethodImpl(MethodImplOptions.InternalCall), DispId(30), TypeLibFunc((short) 0x40)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+        IGRRecordset _Dataset { [MethodImpl(MethodImplOptions.InternalCall), DispId(30), TypeLibFunc(TypeLibFuncFlags.FHidden)] [return: MarshalAs(UnmanagedType.Interface)] get; }
     }
 
     /// <summary>
     /// Group footer section. Its members are redeclared in full, including the base section
     /// members, because COM import interfaces must list every vtable slot in order.
     /// </summary>
-    [ComImport, Guid("B753063D-AEBA-4E5E-B53A-F89B68F1F622"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("B753063D-AEBA-4E5E-B53A-F89B68F1F622"), TypeLibType(0x10c0)]
     public interface IGRGroupFooter : IGRGroupSection
     {
         [DispId(0x3e8), MethodImpl(MethodImplOptions.InternalCall)]

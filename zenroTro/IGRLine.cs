@@ -8,7 +8,7 @@ namespace zenroTro
     //     Defines the interface for the Line Control.
 
     [ComImport]
-    [TypeLibType((short)4288)]
+    [TypeLibType(4288)]
     [Guid("C4ACA069-B92C-401A-B175-354E00D538D9")]
     public interface IGRLine : IGRControl
     {

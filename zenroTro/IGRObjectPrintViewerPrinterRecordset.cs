@@ -23,7 +23,7 @@ namespace zenroTro
     #region IGRPrintViewer interface
 
     [System.Runtime.InteropServices.ComImport()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     [System.Runtime.InteropServices.GuidAttribute("0574ABEB-B0DA-465D-9EB7-286C00F3628F")]
     public interface IGRPrintViewer
     {
@@ -82,7 +82,7 @@ namespace zenroTro
     #region IGRPrinter interface
 
     [System.Runtime.InteropServices.ComImport()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     [System.Runtime.InteropServices.GuidAttribute("17B23325-7316-4098-9FE3-B5A1C24DB296")]
     public interface IGRPrinter
     {
@@ -318,10 +318,10 @@ namespace zenroTro
         [System.Runtime.InteropServices.DispId(60)]
         uint _PrinterDC
         {
-            // TypeLibFunc value 64 marks the member as hidden in the type library; it is still
+            // FHidden marks the member as hidden in the type library; it is still
             // callable but is not listed to browsers.
             [System.Runtime.InteropServices.DispId(60)]
-            [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+            [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
             get;
         }
 
@@ -331,7 +331,7 @@ namespace zenroTro
             // This getter is hidden in the same way as _PrinterDC and is read-only because it has
             // no setter.
             [System.Runtime.InteropServices.DispId(61)]
-            [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+            [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
             get;
         }
 
@@ -346,11 +346,11 @@ namespace zenroTro
         }
 
         [System.Runtime.InteropServices.DispId(71)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         void _OpenPrinter();
 
         [System.Runtime.InteropServices.DispId(72)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((short)(64)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FHidden)]
         void _ClosePrinter();
     }
 
@@ -359,7 +359,7 @@ namespace zenroTro
     #region IGRRecordset interface
 
     [System.Runtime.InteropServices.ComImport()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     [System.Runtime.InteropServices.GuidAttribute("93CD76F7-5439-437F-8FA5-A650F2CA773C")]
     public interface IGRRecordset : zenroTro.IGRObject
     {

@@ -8,7 +8,7 @@ namespace zenroTro
     /// are reachable both through the vtable and through IDispatch.
     /// </summary>
     [ComImport, Guid("77FD1006-7067-41FF-A712-0F356A6ACE8C")]
-    [TypeLibType((short)0x10C0)]
+    [TypeLibType(0x10C0)]
     public interface IGRSection : IGRObject
     {
         /// <summary>
@@ -67,7 +67,7 @@ namespace zenroTro
     }
 
     [ComImport, Guid("C4D3E1B2-EB0A-4D06-B2B2-B9A0E5E5708F")]
-    [TypeLibType((short)0x10C0)]
+    [TypeLibType(0x10C0)]
     public interface IGRSections : System.Collections.IEnumerable
     {
         /// <summary>

@@ -10,7 +10,7 @@ namespace zenroTro
     /// member. The flag value passed to TypeLibType is kept as imported rather than rebuilt from
     /// named flags.
     /// </summary>
-    [TypeLibType(((short)4288))]
+    [TypeLibType(4288)]
     [Guid("C04A6143-7500-41EF-8062-BD89A0A92D40")]
     [ComImport]
     public interface IGRShapeBox : IGRControl

@@ -8,7 +8,7 @@ namespace zenroTro
     
     /// <summary>Dispatch interface for Summary Box Control</summary>
     [ComImport]
-    [TypeLibType(((short)(4288)))]
+    [TypeLibType(4288)]
     [Guid("24DE1EBE-5D9C-40EC-A11A-21AF7D0C0D36")]
     public interface IGRSummaryBox : IGRTextBox
     {

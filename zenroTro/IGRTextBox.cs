@@ -7,7 +7,7 @@ namespace zenroTro {
     /// </summary>
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.GuidAttribute("6A246AC9-1715-40B6-A483-DE9F3E8DA43C")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)4288)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     public interface IGRTextBox : IGRControl {
         
         /// <summary>
