@@ -13,7 +13,7 @@ namespace zenroTro {
     /// binding by DispId.
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     [System.Runtime.InteropServices.GuidAttribute("07120975-B963-4F75-9B4D-0AC979FEBB5D")]
     public interface IGRControl : zenroTro.IGRObject {
 
@@ -240,7 +240,7 @@ namespace zenroTro {
         }
         
         /// <summary>
-        /// AlignColumn is the string paired with AlignColumnSide further down; both cross as BSTR.
+        /// AlignColumn is the string paired with AlignColumnSide further down; it crosses as BSTR.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(21)]
         string AlignColumn {
@@ -486,7 +486,7 @@ namespace zenroTro {
         void LoadCursorFile([System.Runtime.InteropServices.InAttribute()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string PathFile);
         
         /// <summary>
-        /// The leading underscore marks a read-only value. Its OLE_COLOR encoding is the same as
+        /// This value is read-only. Its OLE_COLOR encoding is the same as
         /// BackColor's.
         /// </summary>
         [System.Runtime.InteropServices.DispIdAttribute(70)]
@@ -520,7 +520,7 @@ namespace zenroTro {
     /// </summary>
     [System.Runtime.InteropServices.ComImportAttribute()]
     [System.Runtime.InteropServices.GuidAttribute("48636E6A-758E-46C0-B37A-C2A2CAC9469A")]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4288)))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(4288)]
     public interface IGRControls : System.Collections.IEnumerable {
         
         /// <summary>
