@@ -9,10 +9,10 @@ Public Class 库存成品
         End If
         Dim conn As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", file) & ";database=" & GetINI("system", "db", "", file) & ";uid=" & GetINI("system", "uid", "", file) & ";pwd=" & GetINI("system", "pwd", "", file) & ";")
         Dim sql As New SqlClient.SqlCommand("select * from systemblmc", conn)
-        Dim ap As Object = New SqlClient.SqlDataAdapter("select * from systemblmc", conn)
-        Dim ds As Object = New DataTable
-        ap.Fill(ds)
-        Me.DataGridView1.DataSource = ds
+        Dim ap As New SqlClient.SqlDataAdapter("select * from systemblmc", conn)
+        Dim table As New DataTable
+        ap.Fill(table)
+        Me.DataGridView1.DataSource = table
         ' Column 0 is hidden and only the category name in column 1 stays visible.
         DataGridView1.Columns(0).Visible = False
         初始右列表(0)
@@ -21,14 +21,12 @@ Public Class 库存成品
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         ' A double-click on the column header gives row index -1.
         If e.RowIndex < 0 Then Exit Sub
-        初始右列表(Val(e.RowIndex.ToString))
+        初始右列表(e.RowIndex)
     End Sub
-    Public Sub 初始右列表(ByVal idstr As Integer)
+    Public Sub 初始右列表(ByVal rowIndex As Integer)
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
         ' An empty category table leaves the right list and totals untouched.
         If DataGridView1.Rows.Count > 0 Then
-            Dim AAA As Object = idstr
-            Dim id As Integer = AAA
             Dim file As String = System.Windows.Forms.Application.StartupPath + "\config.ini"
             If Dir(file) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
@@ -38,13 +36,11 @@ Public Class 库存成品
             Dim sql As New SqlClient.SqlCommand("select * from systemcc where bl=@bl", conn)
             ' Column 1 of the left list holds the category value that systemcc.bl is matched
             ' against.
-            sql.Parameters.AddWithValue("@bl", DataGridView1.Rows(id).Cells(1).Value.ToString)
-            Dim ap As Object = New SqlClient.SqlDataAdapter(sql)
-            Dim ds As Object = New DataTable
-            ap.Fill(ds)
-            Me.DataGridView2.DataSource = ds
-
-            DataGridView2.Columns(0).Visible = False
+            sql.Parameters.AddWithValue("@bl", DataGridView1.Rows(rowIndex).Cells(1).Value.ToString)
+            Dim ap As New SqlClient.SqlDataAdapter(sql)
+            Dim table As New DataTable
+            ap.Fill(table)
+            Me.DataGridView2.DataSource = table
 
             DataGridView2.Columns(0).Visible = False
             Dim xb As Integer

@@ -12,8 +12,8 @@ Public Class 库存材料
         Dim constr As String = "server=" & GetINI("system", "ip", "", inipath) & ";database=" & GetINI("system", "db", "", inipath) & ";uid=" & GetINI("system", "uid", "", inipath) & ";pwd=" & GetINI("system", "pwd", "", inipath) & ";"
         Dim mycon As New SqlConnection(constr)
         Dim mycmd As New SqlCommand("select * from systemclmc", mycon)
-        Dim myda As Object = New SqlDataAdapter("select * from systemclmc", mycon)
-        Dim table As Object = New DataTable
+        Dim myda As New SqlDataAdapter("select * from systemclmc", mycon)
+        Dim table As New DataTable
         ' Fill opens the closed connection and closes it again, so no Open call is needed.
         myda.Fill(table)
         Me.DataGridView1.DataSource = table
@@ -37,11 +37,10 @@ Public Class 库存材料
             Dim mycmd As New SqlCommand("select * from systemcgjc where ys=@ys", mycon)
             ' Movements are matched on the material's column 1 value, not on its hidden column 0.
             mycmd.Parameters.AddWithValue("@ys", Me.DataGridView1.Rows(ssh).Cells(1).Value.ToString)
-            Dim myda As Object = New SqlDataAdapter(mycmd)
-            Dim table As Object = New DataTable
+            Dim myda As New SqlDataAdapter(mycmd)
+            Dim table As New DataTable
             myda.Fill(table)
             Me.DataGridView2.DataSource = table
-            Me.DataGridView2.Columns(0).Visible = False
             Me.DataGridView2.Columns(0).Visible = False
             Dim count As Integer = Me.DataGridView2.Columns.Count
             ' Every column from index 2 onward is hidden first, and only 3, 10 and 11 are shown
@@ -142,11 +141,10 @@ Public Class 库存材料
             Dim mycon As New SqlConnection(constr)
             Dim mycmd As New SqlCommand("select * from systemcgjc where ys=@ys", mycon)
             mycmd.Parameters.AddWithValue("@ys", Me.DataGridView1.Rows(0).Cells(1).Value.ToString)
-            Dim myda As Object = New SqlDataAdapter(mycmd)
-            Dim table As Object = New DataTable
+            Dim myda As New SqlDataAdapter(mycmd)
+            Dim table As New DataTable
             myda.Fill(table)
             Me.DataGridView2.DataSource = table
-            Me.DataGridView2.Columns(0).Visible = False
             Me.DataGridView2.Columns(0).Visible = False
             Dim count As Integer = Me.DataGridView2.Columns.Count
             For k As Integer = 2 To count - 1
