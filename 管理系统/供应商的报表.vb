@@ -37,7 +37,7 @@ Public Class 供应商的报表
             Exit Sub
         End If
         Dim cn As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
-        Dim da As Object = New SqlClient.SqlDataAdapter("select * from systemgyszl ", cn)
+        Dim da As New SqlClient.SqlDataAdapter("select * from systemgyszl ", cn)
         Dim ds As New DataSet
         da.Fill(ds, "systemgyszl")
         RPT.SetDataSource(ds)

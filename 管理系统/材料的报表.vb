@@ -19,7 +19,7 @@ Public Class 材料的报表
     End Sub
 
     Private Sub CrystalReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CrystalReportViewer1.Load
-        Dim dad As Object, ds As DataSet
+        Dim dad As SqlClient.SqlDataAdapter, ds As DataSet
         Dim cn As SqlClient.SqlConnection
 
         ToolStripComboBox1.Items.Add("25%")

@@ -2,8 +2,8 @@ Imports System.Data
 Imports System.Data.SqlClient
 Public Class 生产明细
     Private Sub 生产明细_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim da As Object
-        Dim dt As Object
+        Dim da As SqlClient.SqlDataAdapter
+        Dim dt As DataTable
         Dim i As Integer
         Dim cmd As SqlClient.SqlCommand
         Dim conn As SqlClient.SqlConnection

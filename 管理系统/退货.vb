@@ -47,8 +47,8 @@ Public Class 退货
     Sub 列表()
         Dim configpath As String = Application.StartupPath & "\config.ini"
         Dim conn As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
-        Dim da As Object = New SqlDataAdapter("select * from systemcc where lx=1", conn)
-        Dim table As Object = New DataTable
+        Dim da As New SqlDataAdapter("select * from systemcc where lx=1", conn)
+        Dim table As New DataTable
         da.Fill(table)
         DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
