@@ -9,31 +9,31 @@ Public Class 报表出仓
         ' On a DropDownList combo this selects the matching item, which raises
         ' SelectedIndexChanged and sets zoom to 100.
         ToolStripComboBox1.Text = "100%"
-        Dim reportfilename As New 系统报表
-        Dim SQLAdapter2 As Object
+        Dim rpt As New 系统报表
+        Dim SQLAdapter2 As SqlDataAdapter
         Dim SQLConn As SqlConnection
         Dim Dataset As DataSet
-        Dim tablefile As String
-        reportfilename.FileName = Application.StartupPath & "\report\出仓报表.rpt"
+        Dim configpath As String
+        rpt.FileName = Application.StartupPath & "\report\出仓报表.rpt"
         CrystalReportViewer1.DisplayGroupTree = False
-        tablefile = Application.StartupPath & "\config.ini"
+        configpath = Application.StartupPath & "\config.ini"
         ' Dir returns an empty string when the file is absent; the handler stops here, so no
         ' connection is made and the viewer gets no report.
-        If Dir(tablefile) = "" Then
+        If Dir(configpath) = "" Then
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
             Exit Sub
         End If
 
-        SQLConn = New SqlConnection("server=" & GetINI("system", "ip", "", tablefile) & ";" _
-        & "database=" & GetINI("system", "db", "", tablefile) & ";" _
-        & "uid=" & GetINI("system", "uid", "", tablefile) & ";" _
-        & "pwd=" & GetINI("system", "pwd", "", tablefile) & ";")
+        SQLConn = New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";" _
+        & "database=" & GetINI("system", "db", "", configpath) & ";" _
+        & "uid=" & GetINI("system", "uid", "", configpath) & ";" _
+        & "pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         SQLAdapter2 = New SqlDataAdapter("select * from systemcc where lx=0", SQLConn)
         Dataset = New DataSet()
         ' Fill opens the closed connection itself and closes it again when done.
         SQLAdapter2.Fill(Dataset, "systemcc")
-        reportfilename.SetDataSource(Dataset)
-        CrystalReportViewer1.ReportSource = reportfilename
+        rpt.SetDataSource(Dataset)
+        CrystalReportViewer1.ReportSource = rpt
         SQLConn.Close()
 
     End Sub

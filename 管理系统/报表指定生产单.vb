@@ -19,8 +19,8 @@ Public Class 报表指定生产单
     ''' </summary>
     Private Sub 打印指定生产单报表_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim rptobject As 系统报表 = New 系统报表
-        Dim sn As Object
-        Dim rs As DataSet, rader As SqlDataReader
+        Dim sn As CrystalDecisions.CrystalReports.Engine.TextObject
+        Dim ds As DataSet, rader As SqlDataReader
 
         ' The report layout is loaded from the report folder under the program's startup
         ' directory.
@@ -42,22 +42,22 @@ Public Class 报表指定生产单
         ' Server, database, user and password all come from the [system] section of config.ini.
         cnstr = "server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";"
 
-        Dim mysql As New SqlConnection(cnstr)
-        Dim mydata As New SqlCommand("select * from systemscd where id=" & 打印记录的id, mysql)
+        Dim conn As New SqlConnection(cnstr)
+        Dim cmd As New SqlCommand("select * from systemscd where id=" & 打印记录的id, conn)
         ' The adapter fills the report's data source, while the reader below fills the named text
         ' objects from the same row.
-        Dim a As Object = New SqlDataAdapter("select * from systemscd where id=" & 打印记录的id, mysql)
-        rs = New DataSet
+        Dim da As New SqlDataAdapter("select * from systemscd where id=" & 打印记录的id, conn)
+        ds = New DataSet
         ' Fill opens and closes the connection itself, so the explicit Open is needed only for the
         ' reader.
-        a.Fill(rs, "systemscd")
+        da.Fill(ds, "systemscd")
         ' The data source is bound before the report is handed to the viewer.
-        rptobject.SetDataSource(rs)
+        rptobject.SetDataSource(ds)
 
         CrystalReportViewer1.ReportSource = rptobject
 
-        mysql.Open()
-        rader = mydata.ExecuteReader()
+        conn.Open()
+        rader = cmd.ExecuteReader()
         ' Only the first matching row is used; Exit While ends the loop after it.
         While rader.Read
             ' Text objects are found by their name in Section2 of the report file, so renaming
@@ -229,7 +229,7 @@ Public Class 报表指定生产单
             Exit While
         End While
         rader.Close()
-        mysql.Close()
+        conn.Close()
     End Sub
 
 

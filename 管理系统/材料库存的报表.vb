@@ -9,16 +9,16 @@ Public Class 材料库存的报表
         ToolStripComboBox1.Items.Add("100%")
         ToolStripComboBox1.Text = "100%"
         '数据库参数*********************************************************
-        Dim thmxcx As SqlCommand
-        Dim thmxsj As Object
-        Dim thmxbb As DataSet
-        Dim thmxcn As SqlConnection
+        Dim cmd As SqlCommand
+        Dim da As SqlDataAdapter
+        Dim ds As DataSet
+        Dim conn As SqlConnection
         Dim dr As SqlDataReader
         Dim inifile As String
         '初始化报表-------------------------------------------------------
-        Dim rptPackingSlip As New 系统报表
-        Dim ReportObject As Object
-        rptPackingSlip.FileName = Application.StartupPath & "\report\报表材料库存.rpt"
+        Dim rpt As New 系统报表
+        Dim txt As CrystalDecisions.CrystalReports.Engine.TextObject
+        rpt.FileName = Application.StartupPath & "\report\报表材料库存.rpt"
         CrystalReportViewer1.DisplayGroupTree = False
         '设置数据库连接----------------------------------------------------
         inifile = Application.StartupPath & "\config.ini"
@@ -26,19 +26,19 @@ Public Class 材料库存的报表
         If Dir(inifile) = "" Then
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
         Else
-            thmxcn = New SqlConnection("server=" & GetINI("system", "ip", "", inifile) & ";" _
+            conn = New SqlConnection("server=" & GetINI("system", "ip", "", inifile) & ";" _
              & "database=" & GetINI("system", "db", "", inifile) & ";" _
              & "uid=" & GetINI("system", "uid", "", inifile) & ";" _
              & "pwd=" & GetINI("system", "pwd", "", inifile) & ";")
-            thmxcx = New SqlCommand("select * from systemcgjc", thmxcn)
-            thmxsj = New SqlDataAdapter("select * from systemcgjc", thmxcn)
-            thmxbb = New DataSet
+            cmd = New SqlCommand("select * from systemcgjc", conn)
+            da = New SqlDataAdapter("select * from systemcgjc", conn)
+            ds = New DataSet
             ' Fill opens and closes the connection itself, which is why Open comes only after it.
-            thmxsj.Fill(thmxbb, "systemcgjc")
-            rptPackingSlip.SetDataSource(thmxbb)
-            CrystalReportViewer1.ReportSource = rptPackingSlip
-            thmxcn.Open()
-            dr = thmxcx.ExecuteReader()
+            da.Fill(ds, "systemcgjc")
+            rpt.SetDataSource(ds)
+            CrystalReportViewer1.ReportSource = rpt
+            conn.Open()
+            dr = cmd.ExecuteReader()
             Do While dr.Read()
                 ' Only jclx codes 0 to 3 are counted. Codes 2 and 3 net into skl, and any other
                 ' code is ignored. Val turns non-numeric text into 0, so such a row counts as code
@@ -49,19 +49,19 @@ Public Class 材料库存的报表
                 If Val(dr.Item("jclx")) = 3 Then skl -= Val(dr.Item("zl"))
             Loop
             ' These names must match text objects in Section2 of the .rpt file.
-            ReportObject = rptPackingSlip.Section2.ReportObjects("Text12")
-            ReportObject.Text = thsl
-            ReportObject = rptPackingSlip.Section2.ReportObjects("Text16")
-            ReportObject.Text = bz
-            ReportObject = rptPackingSlip.Section2.ReportObjects("Text17")
-            ReportObject.Text = skl
-            ReportObject = rptPackingSlip.Section2.ReportObjects("Text18")
+            txt = rpt.Section2.ReportObjects("Text12")
+            txt.Text = thsl
+            txt = rpt.Section2.ReportObjects("Text16")
+            txt.Text = bz
+            txt = rpt.Section2.ReportObjects("Text17")
+            txt.Text = skl
+            txt = rpt.Section2.ReportObjects("Text18")
             ' Remainder shown in Text18. For example, thsl 100, bz 20 and skl 30 give 50.
-            ReportObject.Text = thsl - bz - skl
+            txt.Text = thsl - bz - skl
 
             ToolStripButton1_Click(e, e)
             dr.Close()
-            thmxcn.Close()
+            conn.Close()
         End If
     End Sub
 

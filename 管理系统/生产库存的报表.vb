@@ -35,11 +35,11 @@ Public Class 生产库存的报表
         ToolStripComboBox1.Text = "100%"
         '更新数据集
         Dim cmd As SqlClient.SqlCommand
-        Dim da As Object
+        Dim da As SqlClient.SqlDataAdapter
         Dim ds As DataSet
         Dim rpt As New 系统报表
         Dim Reader As SqlClient.SqlDataReader
-        Dim oInfo As Object
+        Dim oInfo As CrystalDecisions.CrystalReports.Engine.TextObject
         Dim cpsl As Decimal, clsl As Decimal, clsl1 As Decimal
         Dim conn As SqlClient.SqlConnection
         '给报表文件设置路径（文件需放在\report目录）
@@ -83,10 +83,10 @@ Public Class 生产库存的报表
             While Reader.Read()
                 '统计材料数量
                 If (Val(Reader("lx")) = 0) Then
-                    clsl = Val(clsl) + Val(Reader("cczl"))
+                    clsl = clsl + Val(Reader("cczl"))
                 End If
                 If (Val(Reader("lx")) = 1) Then
-                    clsl1 = Val(clsl1) + Val(Reader("cczl"))
+                    clsl1 = clsl1 + Val(Reader("cczl"))
                 End If
 
             End While
