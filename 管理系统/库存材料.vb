@@ -22,11 +22,10 @@ Public Class 库存材料
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-        Dim ssh As Integer = e.RowIndex
         Me.DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
         ' RowIndex is -1 when the header is double-clicked, and then nothing is loaded.
-        If ssh >= 0 Then
-            Dim cjid As Object = Me.DataGridView1.Rows(ssh).Cells(0).Value.ToString
+        If e.RowIndex >= 0 Then
+            Dim cjid As Object = Me.DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString
             Dim inipath As String = Application.StartupPath & "\config.ini"
             If Dir(inipath) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
@@ -36,7 +35,7 @@ Public Class 库存材料
             Dim mycon As New SqlConnection(constr)
             Dim mycmd As New SqlCommand("select * from systemcgjc where ys=@ys", mycon)
             ' Movements are matched on the material's column 1 value, not on its hidden column 0.
-            mycmd.Parameters.AddWithValue("@ys", Me.DataGridView1.Rows(ssh).Cells(1).Value.ToString)
+            mycmd.Parameters.AddWithValue("@ys", Me.DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString)
             Dim myda As New SqlDataAdapter(mycmd)
             Dim table As New DataTable
             myda.Fill(table)

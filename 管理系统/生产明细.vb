@@ -75,14 +75,12 @@ Public Class 生产明细
 
     End Function
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-        Dim i As Integer
         Dim childfrm As 生产明细show
-        i = e.RowIndex
-        If i >= 0 Then
+        If e.RowIndex >= 0 Then
             ' Column 0 is hidden but still carries the order key.
-            scdid = DataGridView1.Rows(i).Cells(0).Value.ToString()
+            scdid = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             ' recordid is 1-based, so row index 0 gives 1.
-            recordid = i + 1
+            recordid = e.RowIndex + 1
             Me.Refresh()
             childfrm = New 生产明细show()
 
