@@ -29,10 +29,10 @@ Public Class 生产明细
                 DataGridView1.Columns.Item(i).Visible = False
             Next
             DataGridView1.Columns(14).Visible = True
-            '成品量(T)
+            '成品量(公斤)
 
             DataGridView1.Columns(12).Visible = True
-            '材料量（T）
+            '材料量(公斤)
             DataGridView1.Columns(39).Visible = True
             '成本（元)
             '设置标题
