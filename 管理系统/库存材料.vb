@@ -12,8 +12,8 @@ Public Class 库存材料
         Dim constr As String = "server=" & GetINI("system", "ip", "", inipath) & ";database=" & GetINI("system", "db", "", inipath) & ";uid=" & GetINI("system", "uid", "", inipath) & ";pwd=" & GetINI("system", "pwd", "", inipath) & ";"
         Dim mycon As New SqlConnection(constr)
         Dim mycmd As New SqlCommand("select * from systemclmc", mycon)
-        Dim myda As Object = New SqlDataAdapter("select * from systemclmc", mycon)
-        Dim table As Object = New DataTable
+        Dim myda As New SqlDataAdapter("select * from systemclmc", mycon)
+        Dim table As New DataTable
         ' Fill opens the closed connection and closes it again, so no Open call is needed.
         myda.Fill(table)
         Me.DataGridView1.DataSource = table
@@ -22,11 +22,10 @@ Public Class 库存材料
     End Sub
 
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-        Dim ssh As Integer = e.RowIndex
         Me.DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
         ' RowIndex is -1 when the header is double-clicked, and then nothing is loaded.
-        If ssh >= 0 Then
-            Dim cjid As Object = Me.DataGridView1.Rows(ssh).Cells(0).Value.ToString
+        If e.RowIndex >= 0 Then
+            Dim cjid As Object = Me.DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString
             Dim inipath As String = Application.StartupPath & "\config.ini"
             If Dir(inipath) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
@@ -36,12 +35,11 @@ Public Class 库存材料
             Dim mycon As New SqlConnection(constr)
             Dim mycmd As New SqlCommand("select * from systemcgjc where ys=@ys", mycon)
             ' Movements are matched on the material's column 1 value, not on its hidden column 0.
-            mycmd.Parameters.AddWithValue("@ys", Me.DataGridView1.Rows(ssh).Cells(1).Value.ToString)
-            Dim myda As Object = New SqlDataAdapter(mycmd)
-            Dim table As Object = New DataTable
+            mycmd.Parameters.AddWithValue("@ys", Me.DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString)
+            Dim myda As New SqlDataAdapter(mycmd)
+            Dim table As New DataTable
             myda.Fill(table)
             Me.DataGridView2.DataSource = table
-            Me.DataGridView2.Columns(0).Visible = False
             Me.DataGridView2.Columns(0).Visible = False
             Dim count As Integer = Me.DataGridView2.Columns.Count
             ' Every column from index 2 onward is hidden first, and only 3, 10 and 11 are shown
@@ -142,11 +140,10 @@ Public Class 库存材料
             Dim mycon As New SqlConnection(constr)
             Dim mycmd As New SqlCommand("select * from systemcgjc where ys=@ys", mycon)
             mycmd.Parameters.AddWithValue("@ys", Me.DataGridView1.Rows(0).Cells(1).Value.ToString)
-            Dim myda As Object = New SqlDataAdapter(mycmd)
-            Dim table As Object = New DataTable
+            Dim myda As New SqlDataAdapter(mycmd)
+            Dim table As New DataTable
             myda.Fill(table)
             Me.DataGridView2.DataSource = table
-            Me.DataGridView2.Columns(0).Visible = False
             Me.DataGridView2.Columns(0).Visible = False
             Dim count As Integer = Me.DataGridView2.Columns.Count
             For k As Integer = 2 To count - 1

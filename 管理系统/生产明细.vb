@@ -2,8 +2,8 @@ Imports System.Data
 Imports System.Data.SqlClient
 Public Class 生产明细
     Private Sub 生产明细_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim da As Object
-        Dim dt As Object
+        Dim da As SqlClient.SqlDataAdapter
+        Dim dt As DataTable
         Dim i As Integer
         Dim cmd As SqlClient.SqlCommand
         Dim conn As SqlClient.SqlConnection
@@ -29,10 +29,10 @@ Public Class 生产明细
                 DataGridView1.Columns.Item(i).Visible = False
             Next
             DataGridView1.Columns(14).Visible = True
-            '成品量(T)
+            '成品量(公斤)
 
             DataGridView1.Columns(12).Visible = True
-            '材料量（T）
+            '材料量(公斤)
             DataGridView1.Columns(39).Visible = True
             '成本（元)
             '设置标题
@@ -75,14 +75,12 @@ Public Class 生产明细
 
     End Function
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
-        Dim i As Integer
         Dim childfrm As 生产明细show
-        i = e.RowIndex
-        If i >= 0 Then
+        If e.RowIndex >= 0 Then
             ' Column 0 is hidden but still carries the order key.
-            scdid = DataGridView1.Rows(i).Cells(0).Value.ToString()
+            scdid = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             ' recordid is 1-based, so row index 0 gives 1.
-            recordid = i + 1
+            recordid = e.RowIndex + 1
             Me.Refresh()
             childfrm = New 生产明细show()
 
