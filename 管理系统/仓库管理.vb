@@ -52,10 +52,10 @@ Public Class 仓库管理
             Me.TextBox4.Text = ""
             Dim cnnSHOWGRID As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
             Dim cmdGri As New SqlCommand("select * from systemckfl", cnnSHOWGRID)
-            Dim adpGri As Object = New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
-            Dim dsGri As Object = New DataTable
-            adpGri.Fill(dsGri)
-            DataGridView1.DataSource = dsGri
+            Dim adapter As New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
+            Dim table As New DataTable
+            adapter.Fill(table)
+            DataGridView1.DataSource = table
             ' Column 0 holds id and is hidden. This relies on select * returning id as the first
             ' column, and the grid click reads it back from that same position.
             DataGridView1.Columns(0).Visible = False
@@ -92,10 +92,10 @@ Public Class 仓库管理
         End If
         Dim cnnSHOWGRID As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         Dim cmdGri As New SqlCommand("select * from systemckfl", cnnSHOWGRID)
-        Dim adpGri As Object = New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
-        Dim dsGri As Object = New DataTable
-        adpGri.Fill(dsGri)
-        DataGridView1.DataSource = dsGri
+        Dim adapter As New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         cnnSHOWGRID.Open()
         Dim rdGri As SqlDataReader = cmdGri.ExecuteReader()
@@ -211,10 +211,10 @@ Public Class 仓库管理
         Me.TextBox4.Text = ""
         Dim cnnSHOWGRID As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         Dim cmdGri As New SqlCommand("select * from systemckfl", cnnSHOWGRID)
-        Dim adpGri As Object = New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
-        Dim dsGri As Object = New DataTable
-        adpGri.Fill(dsGri)
-        DataGridView1.DataSource = dsGri
+        Dim adapter As New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         cnnSHOWGRID.Open()
         Dim rdGri As SqlDataReader = cmdGri.ExecuteReader()
@@ -280,10 +280,10 @@ Public Class 仓库管理
         MsgBox("修改成功！", MsgBoxStyle.Information, "提示")
         Dim cnnSHOWGRID As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         Dim cmdGri As New SqlCommand("select * from systemckfl", cnnSHOWGRID)
-        Dim adpGri As Object = New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
-        Dim dsGri As Object = New DataTable
-        adpGri.Fill(dsGri)
-        DataGridView1.DataSource = dsGri
+        Dim adapter As New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         cnnSHOWGRID.Open()
         Dim rdGri As SqlDataReader = cmdGri.ExecuteReader()
@@ -319,10 +319,10 @@ Public Class 仓库管理
         writeusercz("删除仓库分类记录原ID为：" & id)
         Dim cnnSHOWGRID As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         Dim cmdGri As New SqlCommand("select * from systemckfl", cnnSHOWGRID)
-        Dim adpGri As Object = New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
-        Dim dsGri As Object = New DataTable
-        adpGri.Fill(dsGri)
-        DataGridView1.DataSource = dsGri
+        Dim adapter As New SqlDataAdapter("select * from systemckfl", cnnSHOWGRID)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         cnnSHOWGRID.Open()
         Dim rdGri As SqlDataReader = cmdGri.ExecuteReader()

@@ -13,8 +13,8 @@ Public Class 布料分类
     Private Sub 布料分类_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Enter Then
             Dim ini As String
-            Dim da As Object
-            Dim myDT As Object
+            Dim da As SqlDataAdapter
+            Dim myDT As DataTable
             Dim mycmd, mycmd1, mycmd2 As SqlCommand
             ' A name that is empty or only spaces is refused. Every later lookup and insert uses
             ' the trimmed text.
@@ -99,8 +99,8 @@ Public Class 布料分类
 
     Private Sub 布料分类_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ini As String
-        Dim da As Object
-        Dim myDT As Object
+        Dim da As SqlDataAdapter
+        Dim myDT As DataTable
         Dim mycmd As SqlCommand
         ini = Application.StartupPath & "\config.ini"
         If Dir(ini) = "" Then
@@ -189,8 +189,8 @@ Public Class 布料分类
 
     Private Sub AxCandyButton4_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AxCandyButton4.ClickEvent
         Dim ini As String
-        Dim da As Object
-        Dim myDT As Object
+        Dim da As SqlDataAdapter
+        Dim myDT As DataTable
         Dim mycmd, mycmd0, mycmd1, mycmd2 As SqlCommand
         If Len(TextBox4.Text.Trim) = 0 Then
             MsgBox("请输入布料分类名称！", vbInformation + vbOKOnly, "提示")
@@ -276,8 +276,8 @@ Public Class 布料分类
 
     Private Sub AxCandyButton3_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AxCandyButton3.ClickEvent
         Dim ini As String
-        Dim da As Object
-        Dim myDT As Object
+        Dim da As SqlDataAdapter
+        Dim myDT As DataTable
         Dim mycmd, mycmd1, mycmd2 As SqlCommand
         If Len(TextBox2.Text.Trim) = 0 Then
             MsgBox("请输入新布料分类名称！", vbInformation + vbOKOnly, "提示")
@@ -353,8 +353,8 @@ Public Class 布料分类
 
     Private Sub AxCandyButton7_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AxCandyButton7.ClickEvent
         Dim ini, mysql As String
-        Dim da As Object
-        Dim myDT As Object
+        Dim da As SqlDataAdapter
+        Dim myDT As DataTable
         Dim mycmd, mycmd2 As SqlCommand
         ini = Application.StartupPath & "\config.ini"
         If Dir(ini) = "" Then

@@ -71,12 +71,12 @@ Public Class 颜色
             TextBox4.Text = ""
             Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
             Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-            Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-            Dim DataSet As Object = New DataTable
+            Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+            Dim table As New DataTable
             ' Fill opens and closes conn2 by itself, so the grid is bound before conn2 is opened
             ' for the reader.
-            cmd2k.Fill(DataSet)
-            DataGridView1.DataSource = DataSet
+            adapter.Fill(table)
+            DataGridView1.DataSource = table
             ' Column 0 is the id from select *. It stays hidden, but CellClick reads it.
             DataGridView1.Columns(0).Visible = False
             conn2.Open()
@@ -115,10 +115,10 @@ Public Class 颜色
         End If
         Dim conn As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd As New SqlCommand("select * from systemys", conn)
-        Dim cmd1k As Object = New SqlDataAdapter("select * from systemys", conn)
-        Dim DataSet As Object = New DataTable
-        cmd1k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn.Open()
         Dim READER As SqlDataReader = cmd.ExecuteReader
@@ -243,10 +243,10 @@ Public Class 颜色
         End If
         Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-        Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-        Dim DataSet As Object = New DataTable
-        cmd2k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn2.Open()
         Dim READER2 As SqlDataReader = cmd2.ExecuteReader
@@ -298,10 +298,10 @@ Public Class 颜色
         MsgBox("修改成功！", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "提示")
         Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-        Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-        Dim DataSet As Object = New DataTable
-        cmd2k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn2.Open()
         Dim READER2 As SqlDataReader = cmd2.ExecuteReader
@@ -336,10 +336,10 @@ Public Class 颜色
         conn.Close()
         Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-        Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-        Dim DataSet As Object = New DataTable
-        cmd2k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn2.Open()
         Dim READER2 As SqlDataReader = cmd2.ExecuteReader
