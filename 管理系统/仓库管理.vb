@@ -125,12 +125,11 @@ Public Class 仓库管理
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim rowIndex As Integer = e.RowIndex
         Me.DataGridView1.Columns.Item(1).SortMode = DataGridViewColumnSortMode.NotSortable
-        If rowIndex >= 0 Then
+        If e.RowIndex >= 0 Then
             ' The id is taken from the hidden column 0 of the clicked row. The row is then read
             ' again from the database to fill the current name.
-            id = Me.DataGridView1.Rows(rowIndex).Cells.Item(0).Value.ToString
+            id = Me.DataGridView1.Rows(e.RowIndex).Cells.Item(0).Value
             Dim myini As String = Application.StartupPath & "\config.ini"
             If Dir(myini) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
@@ -139,7 +138,7 @@ Public Class 仓库管理
             Dim cnn As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
             Dim cmd As New SqlCommand("select * from systemckfl where id=" & id, cnn)
             ' If the query returns no row, reading rd.Item throws. The message is shown, and id
-            ' keeps the value just parsed from the grid.
+            ' keeps the value just taken from the grid.
             Try
                 cnn.Open()
                 Dim rd As SqlDataReader = cmd.ExecuteReader()

@@ -150,12 +150,10 @@ Public Class 布料分类
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim i As Integer
-        i = e.RowIndex
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
         ' A header click gives RowIndex -1 and is ignored here.
-        If i >= 0 Then
-            id = DataGridView1.Rows(i).Cells(0).Value.ToString
+        If e.RowIndex >= 0 Then
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             Dim ini As String
             ini = Application.StartupPath & "\config.ini"
             If Dir(ini) = "" Then

@@ -335,11 +335,10 @@ Public Class 帐号管理
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
-        Dim lieindex As Integer = e.RowIndex
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
-        If lieindex >= 0 Then
+        If e.RowIndex >= 0 Then
 
-            id = DataGridView1.Rows(lieindex).Cells(0).Value.ToString
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
 
             Dim ConfigFile As String = Application.StartupPath & "\config.ini"
 

@@ -166,17 +166,13 @@ Public Class 材料分类
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim rowindex As Integer = e.RowIndex
-
-
         ' Turning off sorting on the name column keeps the grid in the order the query returned.
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
 
         ' RowIndex is -1 when a column header is clicked, and such clicks are ignored.
-        If rowindex >= 0 Then
-            ' The hidden id cell is converted to Integer through its string form. The row is then
-            ' read again by that id to load its current name.
-            id = DataGridView1.Rows(rowindex).Cells(0).Value.ToString()
+        If e.RowIndex >= 0 Then
+            ' The row is read again by the id in the hidden cell to load its current name.
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
 
             Dim configfilepath As String = Application.StartupPath() + "\config.ini"
             If Dir(configfilepath) = "" Then '检查是否存在配置文件

@@ -176,15 +176,13 @@ Public Class 部门设置
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim rowindex As Integer
-        rowindex = e.RowIndex
         ' Column 1 is set to not sortable on every click, which keeps the grid in the order the
         ' query returned.
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
-        If rowindex >= 0 Then
+        If e.RowIndex >= 0 Then
             ' The hidden column 0 must stay the id column for this to work. The query is rerun by
             ' that id to fill the name fields.
-            id = DataGridView1.Rows(rowindex).Cells(0).Value.ToString
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             Dim ini As String = Application.StartupPath & "\config.ini"
             Dim SearchFile As String = Dir(ini)
             If SearchFile = "" Then

@@ -154,15 +154,11 @@ Public Class 颜色
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim rowindex As Integer
-        ''赋值行
-        rowindex = e.RowIndex
 
         Me.DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
         ' Clicking a column header gives a row index of -1, which is ignored.
-        If rowindex >= 0 Then
-            ' Value.ToString is converted back to Integer on assignment.
-            id = DataGridView1.Rows(rowindex).Cells(0).Value.ToString
+        If e.RowIndex >= 0 Then
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             Dim configpath As String = Application.StartupPath & "\config.ini"
             If Dir(configpath) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
