@@ -123,13 +123,11 @@ Public Class 主程序
             操作日志CToolStripMenuItem.Enabled = False
             权限设定QToolStripMenuItem.Enabled = False
             ToolStripButton1.Visible = False
-            ToolStripButton1.Visible = False
         Else
             数据库连接SToolStripMenuItem.Enabled = True
             登陆日志DToolStripMenuItem.Enabled = True
             操作日志CToolStripMenuItem.Enabled = True
             权限设定QToolStripMenuItem.Enabled = True
-            ToolStripButton1.Visible = True
             ToolStripButton1.Visible = True
         End If
         Me.Refresh()
@@ -139,19 +137,19 @@ Public Class 主程序
         Select Case Date.Today.DayOfWeek
             ' DayOfWeek counts from Sunday as 0 through Saturday as 6. The initial value covers
             ' Sunday even if no case matched.
-            Case 0
+            Case DayOfWeek.Sunday
                 STRtoday = "星期日"
-            Case 1
+            Case DayOfWeek.Monday
                 STRtoday = "星期一"
-            Case 2
+            Case DayOfWeek.Tuesday
                 STRtoday = "星期二"
-            Case 3
+            Case DayOfWeek.Wednesday
                 STRtoday = "星期三"
-            Case 4
+            Case DayOfWeek.Thursday
                 STRtoday = "星期四"
-            Case 5
+            Case DayOfWeek.Friday
                 STRtoday = "星期五"
-            Case 6
+            Case DayOfWeek.Saturday
                 STRtoday = "星期六"
         End Select
 
@@ -199,13 +197,11 @@ Public Class 主程序
             操作日志CToolStripMenuItem.Enabled = False
             权限设定QToolStripMenuItem.Enabled = False
             ToolStripButton1.Visible = False
-            ToolStripButton1.Visible = False
         Else
             数据库连接SToolStripMenuItem.Enabled = True
             登陆日志DToolStripMenuItem.Enabled = True
             操作日志CToolStripMenuItem.Enabled = True
             权限设定QToolStripMenuItem.Enabled = True
-            ToolStripButton1.Visible = True
             ToolStripButton1.Visible = True
         End If
         Me.Refresh()
@@ -416,7 +412,7 @@ Public Class 主程序
     End Sub
 
     Private Sub 全部关闭AToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 全部关闭AToolStripMenuItem.Click
-        Dim frm As Object
+        Dim frm As Form
         ' Each child gets a Close request. A child that cancels its own closing stays open.
         For Each frm In MdiChildren
             frm.Close()
@@ -451,7 +447,7 @@ Public Class 主程序
     End Sub
 
     Private Sub 重新登陆NToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 重新登陆NToolStripMenuItem.Click
-        Dim frm As Object
+        Dim frm As Form
         For Each frm In MdiChildren
             frm.Close()
         Next
@@ -627,13 +623,11 @@ Public Class 主程序
                 操作日志CToolStripMenuItem.Enabled = False
                 权限设定QToolStripMenuItem.Enabled = False
                 ToolStripButton1.Visible = False
-                ToolStripButton1.Visible = False
             Else
                 数据库连接SToolStripMenuItem.Enabled = True
                 登陆日志DToolStripMenuItem.Enabled = True
                 操作日志CToolStripMenuItem.Enabled = True
                 权限设定QToolStripMenuItem.Enabled = True
-                ToolStripButton1.Visible = True
                 ToolStripButton1.Visible = True
             End If
             ' Throughout, an entry of 0 denies and any other value allows. One index usually gates
@@ -762,26 +756,26 @@ Public Class 主程序
                 ToolStripMenuItem3.Enabled = True
                 ToolStripMenuItem7.Enabled = True
             End If
-            If Val(权限(13)) + Val(权限(29)) = 0 Then
+            If 权限(13) + 权限(29) = 0 Then
                 ToolStripMenuItem9.Enabled = False
             Else
                 ToolStripMenuItem9.Enabled = True
             End If
-            If Val(权限(13)) + Val(权限(29)) = 0 Then
+            If 权限(13) + 权限(29) = 0 Then
                 ToolStripMenuItem8.Enabled = False
             Else
                 ToolStripMenuItem8.Enabled = True
             End If
             ' ToolStripMenuItem8 was set just above. This later test decides its final state from
             ' 权限(13), 权限(5) and 权限(1).
-            If Val(权限(13)) + Val(权限(5)) + Val(权限(1)) = 0 Then
+            If 权限(13) + 权限(5) + 权限(1) = 0 Then
                 ToolStripMenuItem8.Enabled = False
             Else
                 ToolStripMenuItem8.Enabled = True
             End If
             ' Likewise, this last test decides ToolStripMenuItem9 from the sum of 权限(13), 权限(29),
             ' 权限(1) and 权限(5). Only a zero sum disables it.
-            If Val(权限(13)) + Val(权限(29)) + Val(权限(1)) + Val(权限(5)) = 0 Then
+            If 权限(13) + 权限(29) + 权限(1) + 权限(5) = 0 Then
                 ToolStripMenuItem9.Enabled = False
             Else
                 ToolStripMenuItem9.Enabled = True
@@ -806,14 +800,12 @@ Public Class 主程序
     End Sub
     ''' <summary>
     ''' Every open child is returned to normal size before another window opens.
-    ''' FileAttribute.Normal and FormWindowState.Normal both have the value 0, so the comparison and
-    ''' the assignment act on the window state.
     ''' </summary>
     Private Sub 打开非模式窗口()
-        Dim frm2 As Object
+        Dim frm2 As Form
         For Each frm2 In MdiChildren
-            If frm2.WindowState <> FileAttribute.Normal Then
-                frm2.WindowState = FileAttribute.Normal
+            If frm2.WindowState <> FormWindowState.Normal Then
+                frm2.WindowState = FormWindowState.Normal
             End If
         Next
     End Sub
