@@ -831,17 +831,17 @@ Public Class 主程序
         Else
             Dim cn As New SqlConnection("server=" & GetINI("system", "ip", "", strFilePath) & ";database=" & GetINI("system", "db", "", strFilePath) & ";uid=" & GetINI("system", "uid", "", strFilePath) & ";pwd=" & GetINI("system", "pwd", "", strFilePath) & ";")
             ' Rows are read only to count them. The count decides which window opens.
-            Dim ssss As New SqlCommand("select * from systemscd", cn)
-            Dim SDE As SqlDataReader
+            Dim cmd As New SqlCommand("select * from systemscd", cn)
+            Dim reader As SqlDataReader
             Dim I As Integer
             cn.Open()
-            SDE = ssss.ExecuteReader
+            reader = cmd.ExecuteReader
             I = 0
-            ' A failed query leaves SDE Nothing; Resume Next would re-enter the loop for ever.
-            While Err.Number = 0 AndAlso SDE.Read
+            ' A failed query leaves reader Nothing; Resume Next would re-enter the loop for ever.
+            While Err.Number = 0 AndAlso reader.Read
                 I = I + 1
             End While
-            If Err.Number = 0 Then SDE.Close()
+            If Err.Number = 0 Then reader.Close()
             cn.Close()
             If Err.Number <> 0 Then
                 Call MsgBox(Err.Description, MsgBoxStyle.Critical, "错误")
@@ -967,38 +967,38 @@ Public Class 主程序
                 Dim wenjian As String
                 wenjian = InputBox("请输入文件名", "选择盘符")
                 If Len(wenjian) = 0 Then Exit Sub
-                Dim strFileNameMDF, strFileNameMDF1, strRestore As String
+                Dim strFileName, strFileName1, strBackup As String
                 ' This form is shown before the backup and disposed after it. The backup call
                 ' blocks this thread until SQL Server finishes.
-                Dim xingxing As New 数据库备份()
+                Dim frm As New 数据库备份()
                 Me.Refresh()
-                If Not frmExisted(xingxing) Then  '只新建一个窗体
-                    xingxing.MdiParent = Me
-                    xingxing.Show()
+                If Not frmExisted(frm) Then  '只新建一个窗体
+                    frm.MdiParent = Me
+                    frm.Show()
                 End If
                 Me.Refresh()
                 Dim cn As New SqlConnection("server=" & GetINI("system", "ip", "", strFilePath) & ";database=" & GetINI("system", "db", "", strFilePath) & ";uid=" & GetINI("system", "uid", "", strFilePath) & ";pwd=" & GetINI("system", "pwd", "", strFilePath) & ";")
                 ' '-', '/', ' ' and ':' are removed from the current date-time text, which follows
                 ' the culture format. A file name "bak" with time text yyyy-MM-dd HH:mm:ss and
                 ' drive "c:" gives c:\bakyyyyMMddHHmmss. Any other separators stay in the name.
-                strFileNameMDF1 = "\" & wenjian & Replace(Now(), "-", "", 1)
-                strFileNameMDF1 = Replace(strFileNameMDF1, "/", "", 1)
-                strFileNameMDF1 = Replace(strFileNameMDF1, " ", "", 1)
-                strFileNameMDF1 = Replace(strFileNameMDF1, ":", "", 1)
-                strFileNameMDF = dizhi & strFileNameMDF1
+                strFileName1 = "\" & wenjian & Replace(Now(), "-", "", 1)
+                strFileName1 = Replace(strFileName1, "/", "", 1)
+                strFileName1 = Replace(strFileName1, " ", "", 1)
+                strFileName1 = Replace(strFileName1, ":", "", 1)
+                strFileName = dizhi & strFileName1
                 ' Only the target path is a parameter. The database name is taken from config.ini
                 ' and joined into the statement text. The path is resolved on the SQL Server
                 ' machine, not on this client.
-                strRestore = "backup database " & GetINI("system", "db", "", strFilePath) & " to disk=@disk"
-                Dim cm As New SqlCommand(strRestore, cn)
-                cm.Parameters.AddWithValue("@disk", strFileNameMDF)
+                strBackup = "backup database " & GetINI("system", "db", "", strFilePath) & " to disk=@disk"
+                Dim cm As New SqlCommand(strBackup, cn)
+                cm.Parameters.AddWithValue("@disk", strFileName)
                 cn.Open()
                 cm.ExecuteNonQuery()
                 cn.Close()
                 cn.Dispose()
-                xingxing.Dispose()
-                xingxing.Close()
-                If Err.Number = 0 Then Call MsgBox("数据库备份到 " & strFileNameMDF & " 成功", MsgBoxStyle.Information, "提示")
+                frm.Dispose()
+                frm.Close()
+                If Err.Number = 0 Then Call MsgBox("数据库备份到 " & strFileName & " 成功", MsgBoxStyle.Information, "提示")
             End If
             ' Reports any error recorded since error trapping began, including a failed backup.
             If Err.Number > 0 Then Call MsgBox(Err.Description)
