@@ -25,22 +25,21 @@ Public Class 部门设置
             Dim ini As String = Application.StartupPath & "\config.ini"
             ' Dir returns an empty string when config.ini is missing, which stops the handler
             ' before any connection is made.
-            Dim SearchFile As String = Dir(ini)
-            If SearchFile = "" Then
+            If Dir(ini) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "错误")
                 Exit Sub
             End If
             ' The connection uses SQL Server login values from the "system" section of config.ini:
             ' keys ip, db, uid and pwd. The string is rebuilt from the file for every connection.
-            Dim a As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-            Dim cnStr As New SqlConnection(a)
+            Dim constr As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+            Dim cn1 As New SqlConnection(constr)
 
             Dim cn As SqlClient.SqlConnection
             Dim sql As String
 
-            Dim cmd1 As New SqlClient.SqlCommand("select * from systembumen where 部门名称=@mc", cnStr)
+            Dim cmd1 As New SqlClient.SqlCommand("select * from systembumen where 部门名称=@mc", cn1)
             cmd1.Parameters.AddWithValue("@mc", TextBox4.Text.Trim)
-            cnStr.Open()
+            cn1.Open()
             Dim Rs1 As SqlClient.SqlDataReader = cmd1.ExecuteReader
             While Rs1.Read
                 ' Any matching row with a positive id counts as an existing name, and the add
@@ -48,15 +47,15 @@ Public Class 部门设置
                 If Rs1.Item("id") > 0 Then
                     MsgBox("此部门已经存在！", MsgBoxStyle.Information, "提示")
                     Rs1.Close()
-                    cnStr.Close()
+                    cn1.Close()
                     Exit Sub
                 End If
             End While
             Rs1.Close()
-            cnStr.Close()
+            cn1.Close()
 
-            a = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-            cn = New SqlConnection(a)
+            constr = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+            cn = New SqlConnection(constr)
 
             Dim cmd As SqlClient.SqlCommand
 
@@ -70,8 +69,8 @@ Public Class 部门设置
             writeusercz("添加部门：" + TextBox4.Text.Trim)
             TextBox4.Text = ""
 
-            a = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-            cn = New SqlConnection(a)
+            constr = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+            cn = New SqlConnection(constr)
 
             Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
             Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
@@ -115,13 +114,12 @@ Public Class 部门设置
     Private Sub 部门设置_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim ini As String = Application.StartupPath & "\config.ini"
-        Dim SearchFile As String = Dir(ini)
-        If SearchFile = "" Then
+        If Dir(ini) = "" Then
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "错误")
             Exit Sub
         End If
-        Dim a As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        Dim cn As New SqlConnection(a)
+        Dim constr As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        Dim cn As New SqlConnection(constr)
 
         Dim cmd As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
@@ -184,13 +182,12 @@ Public Class 部门设置
             ' that id to fill the name fields.
             id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             Dim ini As String = Application.StartupPath & "\config.ini"
-            Dim SearchFile As String = Dir(ini)
-            If SearchFile = "" Then
+            If Dir(ini) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "错误")
                 Exit Sub
             End If
-            Dim a As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-            Dim cn As New SqlConnection(a)
+            Dim constr As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+            Dim cn As New SqlConnection(constr)
 
             Dim cmd As New SqlClient.SqlCommand("select * from systembumen where id=" & id, cn)
             Try
@@ -241,34 +238,33 @@ Public Class 部门设置
         End If
 
         Dim ini As String = Application.StartupPath & "\config.ini"
-        Dim SearchFile As String = Dir(ini)
-        If SearchFile = "" Then
+        If Dir(ini) = "" Then
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "错误")
             Exit Sub
         End If
-        Dim a As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        Dim cnStr As New SqlConnection(a)
+        Dim constr As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        Dim cn1 As New SqlConnection(constr)
 
         Dim cn As SqlClient.SqlConnection
         Dim sql As String
 
-        Dim cmd1 As New SqlClient.SqlCommand("select * from systembumen where 部门名称=@mc", cnStr)
+        Dim cmd1 As New SqlClient.SqlCommand("select * from systembumen where 部门名称=@mc", cn1)
         cmd1.Parameters.AddWithValue("@mc", TextBox4.Text.Trim)
-        cnStr.Open()
+        cn1.Open()
         Dim Rs1 As SqlClient.SqlDataReader = cmd1.ExecuteReader
         While Rs1.Read
             If Rs1.Item("id") > 0 Then
                 MsgBox("此部门已经存在！", MsgBoxStyle.Information, "提示")
                 Rs1.Close()
-                cnStr.Close()
+                cn1.Close()
                 Exit Sub
             End If
         End While
         Rs1.Close()
-        cnStr.Close()
+        cn1.Close()
 
-        a = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        cn = New SqlConnection(a)
+        constr = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        cn = New SqlConnection(constr)
 
         Dim cmd As SqlClient.SqlCommand
 
@@ -282,8 +278,8 @@ Public Class 部门设置
         writeusercz("添加部门：" + TextBox4.Text.Trim)
         TextBox4.Text = ""
 
-        a = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        cn = New SqlConnection(a)
+        constr = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        cn = New SqlConnection(constr)
 
         Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
@@ -337,34 +333,33 @@ Public Class 部门设置
         End If
 
         Dim ini As String = Application.StartupPath & "\config.ini"
-        Dim SearchFile As String = Dir(ini)
-        If SearchFile = "" Then
+        If Dir(ini) = "" Then
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "错误")
             Exit Sub
         End If
-        Dim a As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        Dim cnStr As New SqlConnection(a)
+        Dim constr As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        Dim cn1 As New SqlConnection(constr)
 
         Dim cn As SqlClient.SqlConnection
         Dim sql As String
 
-        Dim cmd1 As New SqlClient.SqlCommand("select * from systembumen where 部门名称=@mc", cnStr)
+        Dim cmd1 As New SqlClient.SqlCommand("select * from systembumen where 部门名称=@mc", cn1)
         cmd1.Parameters.AddWithValue("@mc", TextBox2.Text.Trim)
-        cnStr.Open()
+        cn1.Open()
         Dim Rs1 As SqlClient.SqlDataReader = cmd1.ExecuteReader
         While Rs1.Read
             If Rs1.Item("id") > 0 Then
                 MsgBox("此部门已经存在！", MsgBoxStyle.Information, "提示")
                 Rs1.Close()
-                cnStr.Close()
+                cn1.Close()
                 Exit Sub
             End If
         End While
         Rs1.Close()
-        cnStr.Close()
+        cn1.Close()
 
-        a = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        cn = New SqlConnection(a)
+        constr = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        cn = New SqlConnection(constr)
 
         Dim cmd As SqlClient.SqlCommand
 
@@ -385,8 +380,8 @@ Public Class 部门设置
         cn.Close()
         MsgBox("修改成功！", MsgBoxStyle.Information, "提示")
 
-        a = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        cn = New SqlConnection(a)
+        constr = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        cn = New SqlConnection(constr)
 
         Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
@@ -430,13 +425,12 @@ Public Class 部门设置
             Exit Sub
         End If
         Dim ini As String = Application.StartupPath & "\config.ini"
-        Dim SearchFile As String = Dir(ini)
-        If SearchFile = "" Then
+        If Dir(ini) = "" Then
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "错误")
             Exit Sub
         End If
-        Dim a As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        Dim cn As New SqlConnection(a)
+        Dim constr As String = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        Dim cn As New SqlConnection(constr)
         '执行删除记录的sql命令
         cn.Open()
         Dim cmd As SqlClient.SqlCommand
@@ -449,8 +443,8 @@ Public Class 部门设置
         writeusercz("删除部门,原记录ID为：" & id)
 
 
-        a = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
-        cn = New SqlConnection(a)
+        constr = "server=" + GetINI("system", "ip", "", ini) + ";database=" + GetINI("system", "db", "", ini) + ";uid=" + GetINI("system", "uid", "", ini) + ";pwd=" + GetINI("system", "pwd", "", ini) + ";"
+        cn = New SqlConnection(constr)
 
         Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
