@@ -39,13 +39,13 @@ Public Class 仓库管理
             End While
             rd.Close()
             cnn.Close()
-            Dim sqlcmd As SqlConnection = New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
+            Dim cnn2 As SqlConnection = New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
             Dim sqlstr As String = "INSERT INTO systemckfl(仓库分类名称) VALUES(@mc)"
-            Dim sqlstr2 As New SqlCommand(sqlstr, sqlcmd)
-            sqlstr2.Parameters.AddWithValue("@mc", Me.TextBox4.Text.Trim)
-            sqlcmd.Open()
-            sqlstr2.ExecuteNonQuery()
-            sqlcmd.Close()
+            Dim cmd2 As New SqlCommand(sqlstr, cnn2)
+            cmd2.Parameters.AddWithValue("@mc", Me.TextBox4.Text.Trim)
+            cnn2.Open()
+            cmd2.ExecuteNonQuery()
+            cnn2.Close()
             ' The log entry uses the trimmed name, so it must be written before the text box is
             ' cleared.
             writeusercz("添加仓库分类：" & Me.TextBox4.Text.Trim)
@@ -199,13 +199,13 @@ Public Class 仓库管理
         End While
         rd1.Close()
         cnn1.Close()
-        Dim sqlcmd As SqlConnection = New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
+        Dim cnn2 As SqlConnection = New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         Dim sqlstr As String = "INSERT INTO systemckfl(仓库分类名称) VALUES(@mc)"
-        Dim sqlstr2 As New SqlCommand(sqlstr, sqlcmd)
-        sqlstr2.Parameters.AddWithValue("@mc", Me.TextBox4.Text.Trim)
-        sqlcmd.Open()
-        sqlstr2.ExecuteNonQuery()
-        sqlcmd.Close()
+        Dim cmd2 As New SqlCommand(sqlstr, cnn2)
+        cmd2.Parameters.AddWithValue("@mc", Me.TextBox4.Text.Trim)
+        cnn2.Open()
+        cmd2.ExecuteNonQuery()
+        cnn2.Close()
         writeusercz("添加仓库分类：" & Me.TextBox4.Text.Trim)
         Me.TextBox4.Text = ""
         Dim cnnSHOWGRID As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
@@ -262,20 +262,20 @@ Public Class 仓库管理
         End While
         rd.Close()
         cnn.Close()
-        Dim xiugaibumen As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
+        Dim cnn1 As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         ' The update targets the row held in id. That is the last clicked row, or the first row
         ' after the most recent reload.
-        Dim xiugaibumenstr As String = "update [systemckfl] set 仓库分类名称=@mc where id=" & id
-        Dim xiugaibumencmd As New SqlCommand(xiugaibumenstr, xiugaibumen)
-        xiugaibumencmd.Parameters.AddWithValue("@mc", Me.TextBox2.Text.Trim)
-        xiugaibumen.Open()
-        xiugaibumencmd.ExecuteNonQuery()
+        Dim sqlstr As String = "update [systemckfl] set 仓库分类名称=@mc where id=" & id
+        Dim cmd1 As New SqlCommand(sqlstr, cnn1)
+        cmd1.Parameters.AddWithValue("@mc", Me.TextBox2.Text.Trim)
+        cnn1.Open()
+        cmd1.ExecuteNonQuery()
         ' The log entry reads the old name from TextBox1. It therefore has to come before TextBox1
         ' is overwritten with the new name.
         writeusercz("修改仓库分类原名称为 " & Me.TextBox1.Text.Trim & " 的新名称为： " & Me.TextBox2.Text.Trim)
         Me.TextBox1.Text = Me.TextBox2.Text
         Me.TextBox2.Text = ""
-        xiugaibumen.Close()
+        cnn1.Close()
         MsgBox("修改成功！", MsgBoxStyle.Information, "提示")
         Dim cnnSHOWGRID As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         Dim cmdGri As New SqlCommand("select * from systemckfl", cnnSHOWGRID)
@@ -310,8 +310,8 @@ Public Class 仓库管理
         Dim cnn As New SqlConnection("server=" & GetINI("system", "ip", "", myini) & ";database=" & GetINI("system", "db", "", myini) & ";uid=" & GetINI("system", "uid", "", myini) & ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         cnn.Open()
         Dim sqlstr As String = "delete from systemckfl where id=" & id
-        Dim sqlstr2 As New SqlCommand(sqlstr, cnn)
-        sqlstr2.ExecuteNonQuery()
+        Dim cmd As New SqlCommand(sqlstr, cnn)
+        cmd.ExecuteNonQuery()
         cnn.Close()
         ' The log entry records the deleted id, not the name. It must be written before the reload
         ' below, because the reload replaces id with the first remaining row.

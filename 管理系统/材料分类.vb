@@ -53,17 +53,17 @@ Public Class 材料分类
             cn.Close()
 
             Dim conns As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
-            Dim conn As SqlCommand
+            Dim cm2 As SqlCommand
 
             Dim sql As String
 
 
             sql = "INSERT INTO systemclmc(材料分类名称) VALUES(@mc)"
-            conn = New SqlCommand(sql, conns)
-            conn.Parameters.AddWithValue("@mc", TextBox4.Text.Trim)
+            cm2 = New SqlCommand(sql, conns)
+            cm2.Parameters.AddWithValue("@mc", TextBox4.Text.Trim)
             conns.Open()
 
-            conn.ExecuteNonQuery()
+            cm2.ExecuteNonQuery()
             conns.Close()
 
             ' The log entry uses the trimmed text, so it must be written before TextBox4 is
@@ -74,10 +74,10 @@ Public Class 材料分类
             ' After the grid is refilled, the first row is read again, so id, mc and TextBox1
             ' point at the first category rather than the one just added.
             Dim cmd As New SqlClient.SqlCommand("select * from systemclmc", conn1)
-            Dim cmd1 As New SqlClient.SqlDataAdapter("select * from systemclmc", conn1)
+            Dim adapter As New SqlClient.SqlDataAdapter("select * from systemclmc", conn1)
             Dim dt As New DataTable
 
-            cmd1.Fill(dt)
+            adapter.Fill(dt)
             DataGridView1.DataSource = dt
             ' Column 0 is the id. It stays in the table for CellClick to read but is hidden from
             ' the user.
@@ -124,10 +124,10 @@ Public Class 材料分类
 
         Dim conn1 As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
         Dim cmd As New SqlClient.SqlCommand("select * from systemclmc", conn1)
-        Dim cmd1 As New SqlClient.SqlDataAdapter("select * from systemclmc", conn1)
+        Dim adapter As New SqlClient.SqlDataAdapter("select * from systemclmc", conn1)
         Dim dt As New DataTable
 
-        cmd1.Fill(dt)
+        adapter.Fill(dt)
         DataGridView1.DataSource = dt
         DataGridView1.Columns(0).Visible = False
 
@@ -254,17 +254,17 @@ Public Class 材料分类
         cn1.Close()
 
         Dim conns As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
-        Dim conn As SqlCommand
+        Dim cm2 As SqlCommand
 
         Dim sql As String
 
 
         sql = "INSERT INTO systemclmc(材料分类名称) VALUES(@mc)"
-        conn = New SqlCommand(sql, conns)
-        conn.Parameters.AddWithValue("@mc", TextBox4.Text.Trim)
+        cm2 = New SqlCommand(sql, conns)
+        cm2.Parameters.AddWithValue("@mc", TextBox4.Text.Trim)
         conns.Open()
 
-        conn.ExecuteNonQuery()
+        cm2.ExecuteNonQuery()
         conns.Close()
 
 
@@ -278,10 +278,10 @@ Public Class 材料分类
         End If
         Dim conn11 As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
         Dim cmd As New SqlClient.SqlCommand("select * from systemclmc", conn11)
-        Dim cmd1 As New SqlClient.SqlDataAdapter("select * from systemclmc", conn11)
+        Dim adapter As New SqlClient.SqlDataAdapter("select * from systemclmc", conn11)
         Dim dt As New DataTable
 
-        cmd1.Fill(dt)
+        adapter.Fill(dt)
         DataGridView1.DataSource = dt
         DataGridView1.Columns(0).Visible = False
 
@@ -347,7 +347,7 @@ Public Class 材料分类
         cn.Close()
 
         Dim conns As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
-        Dim conn As SqlCommand
+        Dim cm2 As SqlCommand
 
         Dim sql As String
 
@@ -355,10 +355,10 @@ Public Class 材料分类
         ' first row after load or a refresh.
         sql = "update [systemclmc] set 材料分类名称=@mc where id=" & id
 
-        conn = New SqlCommand(sql, conns)
-        conn.Parameters.AddWithValue("@mc", TextBox2.Text.Trim)
+        cm2 = New SqlCommand(sql, conns)
+        cm2.Parameters.AddWithValue("@mc", TextBox2.Text.Trim)
         conns.Open()
-        conn.ExecuteNonQuery()
+        cm2.ExecuteNonQuery()
 
         ' The log must be written before TextBox1 is overwritten, because it records both the old
         ' and the new name.
@@ -370,10 +370,10 @@ Public Class 材料分类
 
         Dim conn1 As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
         Dim cmd As New SqlClient.SqlCommand("select * from systemclmc", conn1)
-        Dim cmd1 As New SqlClient.SqlDataAdapter("select * from systemclmc", conn1)
+        Dim adapter As New SqlClient.SqlDataAdapter("select * from systemclmc", conn1)
         Dim dt As New DataTable
 
-        cmd1.Fill(dt)
+        adapter.Fill(dt)
         DataGridView1.DataSource = dt
         DataGridView1.Columns(0).Visible = False
 
@@ -407,25 +407,25 @@ Public Class 材料分类
 
         Dim sql As String
         Dim conns1 As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
-        Dim conn1 As SqlCommand
+        Dim cm2 As SqlCommand
         conns1.Open()
 
 
         sql = "delete from systemclmc where id=" & id
         ' The log entry is written before the delete runs. It records only the id, not the name.
         writeusercz("删除材料分类记录原ID为" & id)
-        conn1 = New SqlCommand(sql, conns1)
-        conn1.ExecuteNonQuery()
+        cm2 = New SqlCommand(sql, conns1)
+        cm2.ExecuteNonQuery()
 
 
         conns1.Close()
 
         Dim conn2 As New SqlClient.SqlConnection("server=" & GetINI("system", "ip", "", configfilepath) & ";database=" & GetINI("system", "db", "", configfilepath) & ";uid=" & GetINI("system", "uid", "", configfilepath) & ";pwd=" & GetINI("system", "pwd", "", configfilepath) & ";")
         Dim cmd1 As New SqlClient.SqlCommand("select * from systemclmc", conn2)
-        Dim cmd2 As New SqlClient.SqlDataAdapter("select * from systemclmc", conn2)
+        Dim adapter As New SqlClient.SqlDataAdapter("select * from systemclmc", conn2)
         Dim dt As New DataTable
 
-        cmd2.Fill(dt)
+        adapter.Fill(dt)
         DataGridView1.DataSource = dt
         DataGridView1.Columns(0).Visible = False
 
