@@ -118,7 +118,7 @@ Public Class 帐号管理
             cnxx.Open()
             drxx = sbxx.ExecuteReader
 
-            '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+            ' The first row returned becomes the current account, shown in the boxes below.
             While drxx.Read
 
                 TextBox2.Text = Trim(drxx("用户帐号"))
@@ -197,12 +197,12 @@ Public Class 帐号管理
         sb1.Fill(data)
         DataGridView1.DataSource = data
 
-        Dim len As Integer
+        Dim lieshu As Integer
 
         DataGridView1.Columns(0).Visible = False
 
-        len = DataGridView1.Columns.Count
-        For i = 2 To len - 1
+        lieshu = DataGridView1.Columns.Count
+        For i = 2 To lieshu - 1
 
             DataGridView1.Columns(i).Visible = False
 
@@ -219,7 +219,7 @@ Public Class 帐号管理
             cn1.Open()
             dr = sb.ExecuteReader
 
-            '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+            ' The first row returned becomes the current account, shown in the boxes below.
             While dr.Read
 
                 TextBox2.Text = Trim(dr("用户帐号"))
@@ -536,7 +536,7 @@ Public Class 帐号管理
 
         drxx = sbxx.ExecuteReader
 
-        '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+        ' The first row returned becomes the current account, shown in the boxes below.
         While drxx.Read
 
             TextBox2.Text = Trim(drxx("用户帐号"))
@@ -626,7 +626,7 @@ Public Class 帐号管理
 
             cn1.Open()
             dr = sb.ExecuteReader
-            '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+            ' The first row returned becomes the current account, shown in the boxes below.
             While dr.Read
 
                 TextBox2.Text = Trim(dr("用户帐号"))
@@ -696,12 +696,12 @@ Public Class 帐号管理
 
         cmxx = New SqlClient.SqlCommand("select * from systemuser", cn1)
 
-        Dim len As Integer
+        Dim lieshu As Integer
 
         DataGridView1.Columns(0).Visible = False
 
-        len = DataGridView1.Columns.Count
-        For i = 2 To len - 1
+        lieshu = DataGridView1.Columns.Count
+        For i = 2 To lieshu - 1
 
             DataGridView1.Columns(i).Visible = False
 
