@@ -38,15 +38,15 @@ Module 模块1
     End Function
     ''' <summary>
     ''' Returns True only when a character other than a digit or "." is found, after showing strerr
-    ''' and focusing str2. An empty str1 returns False, the default Boolean.
+    ''' and focusing box. An empty str1 returns False, the default Boolean.
     ''' </summary>
-    Public Function 重量价钱(ByVal str1 As String, ByVal str2 As TextBox, ByVal strerr As String) As Boolean
+    Public Function 重量价钱(ByVal str1 As String, ByVal box As TextBox, ByVal strerr As String) As Boolean
         If Len(str1) = 0 Then Exit Function
-        Dim i
+        Dim i As Integer
         For i = 1 To Len(str1)
             If Not IsNumeric(Mid(str1, i, 1)) And Mid(str1, i, 1) <> "." Then
                 MsgBox(strerr, vbInformation + vbOKOnly, "提示")
-                str2.Focus()
+                box.Focus()
                 Return True
             End If
         Next
@@ -155,8 +155,6 @@ Module 模块1
             ";uid=" & GetINI("system", "uid", "", myini) & _
             ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         scm = New SqlCommand("select * from systemuser where id= " & id, con)
-        Dim index As Integer
-        index = 0
         con.Open()
         dr = scm.ExecuteReader()
         dr.Read()
@@ -221,8 +219,6 @@ Module 模块1
             ";uid=" & GetINI("system", "uid", "", myini) & _
             ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         scm = New SqlCommand("select * from systemuser where id= " & id, con)
-        Dim index As Integer
-        index = 0
         con.Open()
         dr = scm.ExecuteReader()
         dr.Read()
@@ -334,8 +330,6 @@ Module 模块1
             ";uid=" & GetINI("system", "uid", "", myini) & _
             ";pwd=" & GetINI("system", "pwd", "", myini) & ";")
         scm = New SqlCommand("select * from systembh ", con)
-        Dim index As Integer
-        index = 0
         con.Open()
         dr = scm.ExecuteReader()
         dr.Read()
@@ -359,7 +353,7 @@ Module 模块1
         Dim cha As Integer
         cha = 8 - Len((bb + 1).ToString)
         格式化编号 = UCase(aa)
-        Dim i
+        Dim i As Integer
         For i = 1 To cha
             格式化编号 = 格式化编号 & "0"
         Next
