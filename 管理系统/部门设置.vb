@@ -74,9 +74,9 @@ Public Class 部门设置
 
             Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
             Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
-            Dim ds As New DataTable
-            dadapter.Fill(ds)
-            DataGridView1.DataSource = ds
+            Dim table As New DataTable
+            dadapter.Fill(table)
+            DataGridView1.DataSource = table
             ' Column 0 of "select *" is hidden here and read back as the id on cell click, so the
             ' table's first column must remain id.
             DataGridView1.Columns(0).Visible = False
@@ -123,11 +123,11 @@ Public Class 部门设置
 
         Dim cmd As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
-        Dim ds As New DataTable
+        Dim table As New DataTable
         ' Fill opens and closes the connection itself, so cn is still closed when it is opened
         ' below for the reader.
-        dadapter.Fill(ds)
-        DataGridView1.DataSource = ds
+        dadapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
 
         cn.Open()
@@ -283,9 +283,9 @@ Public Class 部门设置
 
         Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
-        Dim ds As New DataTable
-        dadapter.Fill(ds)
-        DataGridView1.DataSource = ds
+        Dim table As New DataTable
+        dadapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
 
 
@@ -385,9 +385,9 @@ Public Class 部门设置
 
         Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
-        Dim ds As New DataTable
-        dadapter.Fill(ds)
-        DataGridView1.DataSource = ds
+        Dim table As New DataTable
+        dadapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
 
 
@@ -448,9 +448,9 @@ Public Class 部门设置
 
         Dim cmd2 As New SqlClient.SqlCommand("select * from systembumen", cn)
         Dim dadapter As New SqlClient.SqlDataAdapter("select * from systembumen", cn)
-        Dim ds As New DataTable
-        dadapter.Fill(ds)
-        DataGridView1.DataSource = ds
+        Dim table As New DataTable
+        dadapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
 
 
