@@ -21,7 +21,7 @@ Public Class 个人设置
             End If
             Dim path As String
             path = Application.StartupPath & "\config.ini"
-            If Dir(path, 0) = "" Then '文件存在吗？
+            If Dir(path, FileAttribute.Normal) = "" Then '文件存在吗？
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
                 Exit Sub
             End If
@@ -81,7 +81,7 @@ Public Class 个人设置
         End If
         Dim path As String
         path = Application.StartupPath & "\config.ini"
-        If Dir(path, 0) = "" Then '文件存在吗？
+        If Dir(path, FileAttribute.Normal) = "" Then '文件存在吗？
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
             Exit Sub
         End If

@@ -27,7 +27,7 @@ Public Class 软件登陆
         End If
         Dim path As String
         path = Application.StartupPath & "\config.ini"
-        If Dir(path, 0) = "" Then '文件存在吗？
+        If Dir(path, FileAttribute.Normal) = "" Then '文件存在吗？
             MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
             Exit Sub
         End If
