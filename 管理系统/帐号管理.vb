@@ -113,7 +113,7 @@ Public Class 帐号管理
 
             Dim drxx As SqlClient.SqlDataReader
 
-            Dim strmm As String
+            Dim strlx As String
 
             cnxx.Open()
             drxx = sbxx.ExecuteReader
@@ -132,22 +132,22 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(drxx("bumen"))
                 ComboBox6.Text = Trim(drxx("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(drxx("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         If drxx("用户帐号") = "system" Then
                             是数据库连接管理员 = True
                         End If
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
                 Exit While
 
             End While
@@ -214,7 +214,7 @@ Public Class 帐号管理
         Try
 
             Dim dr As SqlClient.SqlDataReader
-            Dim strmm As String
+            Dim strlx As String
 
             cn1.Open()
             dr = sb.ExecuteReader
@@ -233,22 +233,22 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(dr("bumen"))
                 ComboBox6.Text = Trim(dr("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(dr("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         If dr("用户帐号") = "system" Then
                             是数据库连接管理员 = True
                         End If
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
                 strxx = Trim(dr("bumen"))
                 If Trim(dr("用户帐号")) = "system" Then
                     TabPage3.Parent = Nothing
@@ -358,7 +358,7 @@ Public Class 帐号管理
 
                 cn1.Open()
                 Dim drxx As SqlClient.SqlDataReader
-                Dim strmm As String
+                Dim strlx As String
 
                 drxx = cmxx.ExecuteReader
                 drxx.Read()
@@ -372,20 +372,20 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(drxx("bumen"))
                 ComboBox6.Text = Trim(drxx("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(drxx("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         是数据库连接管理员 = True
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
 
                 If Trim(drxx("用户帐号")) = "system" Then
                     TabPage3.Parent = Nothing
@@ -530,7 +530,7 @@ Public Class 帐号管理
 
         Dim drxx As SqlClient.SqlDataReader
 
-        Dim strmm As String
+        Dim strlx As String
 
         cnxx.Open()
 
@@ -550,22 +550,22 @@ Public Class 帐号管理
             ComboBox3.Text = Trim(drxx("bumen"))
             ComboBox6.Text = Trim(drxx("bumen"))
 
-            strmm = ""
+            strlx = ""
             Select Case CInt(drxx("leixing"))
                 Case 0
-                    strmm = "用户帐号"
+                    strlx = "用户帐号"
                     是数据库连接管理员 = False
                 Case 1
-                    strmm = "管理员帐号"
+                    strlx = "管理员帐号"
                     是数据库连接管理员 = False
                 Case 2
-                    strmm = "数据连接设置帐号"
+                    strlx = "数据连接设置帐号"
                     If drxx("用户帐号") = "system" Then
                         是数据库连接管理员 = True
                     End If
             End Select
-            ComboBox4.Text = strmm
-            ComboBox1.Text = strmm
+            ComboBox4.Text = strlx
+            ComboBox1.Text = strlx
 
             Exit While
 
@@ -622,7 +622,7 @@ Public Class 帐号管理
             DataGridView1.DataSource = data
 
             Dim dr As SqlClient.SqlDataReader
-            Dim strmm As String
+            Dim strlx As String
 
             cn1.Open()
             dr = sb.ExecuteReader
@@ -640,22 +640,22 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(dr("bumen"))
                 ComboBox6.Text = Trim(dr("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(dr("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         If dr("用户帐号") = "system" Then
                             是数据库连接管理员 = True
                         End If
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
 
                 If Trim(dr("用户帐号")) = "system" Then
                     TabPage3.Parent = Nothing
@@ -710,7 +710,7 @@ Public Class 帐号管理
 
         cn1.Open()
         Dim drxx As SqlClient.SqlDataReader
-        Dim strmm As String
+        Dim strlx As String
         drxx = cmxx.ExecuteReader
 
         While drxx.Read
@@ -726,22 +726,22 @@ Public Class 帐号管理
             ComboBox3.Text = Trim(drxx("bumen"))
             ComboBox6.Text = Trim(drxx("bumen"))
 
-            strmm = ""
+            strlx = ""
             Select Case CInt(drxx("leixing"))
                 Case 0
-                    strmm = "用户帐号"
+                    strlx = "用户帐号"
                     是数据库连接管理员 = False
                 Case 1
-                    strmm = "管理员帐号"
+                    strlx = "管理员帐号"
                     是数据库连接管理员 = False
                 Case 2
-                    strmm = "数据连接设置帐号"
+                    strlx = "数据连接设置帐号"
                     If drxx("用户帐号") = "system" Then
                         是数据库连接管理员 = True
                     End If
             End Select
-            ComboBox4.Text = strmm
-            ComboBox1.Text = strmm
+            ComboBox4.Text = strlx
+            ComboBox1.Text = strlx
 
             Exit While
 
