@@ -61,18 +61,16 @@ Public Class 帐号管理
                 sx = 1
             End If
 
-            Dim scz0, now1 As String
+            Dim sqlstr As String
 
-            now1 = Now
-
-            scz0 = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
+            sqlstr = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
 
             Dim cmd5 As SqlClient.SqlCommand
-            cmd5 = New SqlClient.SqlCommand(scz0, cn)
+            cmd5 = New SqlClient.SqlCommand(sqlstr, cn)
             cmd5.Parameters.AddWithValue("@zh", TextBox4.Text.Trim)
             cmd5.Parameters.AddWithValue("@mm", TextBox3.Text.Trim)
             cmd5.Parameters.AddWithValue("@lx", sx)
-            cmd5.Parameters.AddWithValue("@sj", now1)
+            cmd5.Parameters.AddWithValue("@sj", CStr(Now))
             cmd5.Parameters.AddWithValue("@bm", ComboBox5.Text.Trim)
             cn.Open()
             cmd5.ExecuteNonQuery()
@@ -492,18 +490,16 @@ Public Class 帐号管理
             sx = 1
         End If
 
-        Dim scz0, now1 As String
+        Dim sqlstr As String
 
-        now1 = Now
-
-        scz0 = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
+        sqlstr = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
 
         Dim cmd5 As SqlClient.SqlCommand
-        cmd5 = New SqlClient.SqlCommand(scz0, cn)
+        cmd5 = New SqlClient.SqlCommand(sqlstr, cn)
         cmd5.Parameters.AddWithValue("@zh", LCase(TextBox4.Text.Trim))
         cmd5.Parameters.AddWithValue("@mm", TextBox3.Text.Trim)
         cmd5.Parameters.AddWithValue("@lx", sx)
-        cmd5.Parameters.AddWithValue("@sj", now1)
+        cmd5.Parameters.AddWithValue("@sj", CStr(Now))
         cmd5.Parameters.AddWithValue("@bm", ComboBox5.Text.Trim)
         cn.Open()
         cmd5.ExecuteNonQuery()
