@@ -61,18 +61,16 @@ Public Class 帐号管理
                 sx = 1
             End If
 
-            Dim scz0, now1 As String
+            Dim sqlstr As String
 
-            now1 = Now
-
-            scz0 = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
+            sqlstr = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
 
             Dim cmd5 As SqlClient.SqlCommand
-            cmd5 = New SqlClient.SqlCommand(scz0, cn)
+            cmd5 = New SqlClient.SqlCommand(sqlstr, cn)
             cmd5.Parameters.AddWithValue("@zh", TextBox4.Text.Trim)
             cmd5.Parameters.AddWithValue("@mm", TextBox3.Text.Trim)
             cmd5.Parameters.AddWithValue("@lx", sx)
-            cmd5.Parameters.AddWithValue("@sj", now1)
+            cmd5.Parameters.AddWithValue("@sj", CStr(Now))
             cmd5.Parameters.AddWithValue("@bm", ComboBox5.Text.Trim)
             cn.Open()
             cmd5.ExecuteNonQuery()
@@ -113,12 +111,12 @@ Public Class 帐号管理
 
             Dim drxx As SqlClient.SqlDataReader
 
-            Dim strmm As String
+            Dim strlx As String
 
             cnxx.Open()
             drxx = sbxx.ExecuteReader
 
-            '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+            ' The first row returned becomes the current account, shown in the boxes below.
             While drxx.Read
 
                 TextBox2.Text = Trim(drxx("用户帐号"))
@@ -132,22 +130,22 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(drxx("bumen"))
                 ComboBox6.Text = Trim(drxx("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(drxx("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         If drxx("用户帐号") = "system" Then
                             是数据库连接管理员 = True
                         End If
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
                 Exit While
 
             End While
@@ -197,12 +195,12 @@ Public Class 帐号管理
         sb1.Fill(data)
         DataGridView1.DataSource = data
 
-        Dim len As Integer
+        Dim lieshu As Integer
 
         DataGridView1.Columns(0).Visible = False
 
-        len = DataGridView1.Columns.Count
-        For i = 2 To len - 1
+        lieshu = DataGridView1.Columns.Count
+        For i = 2 To lieshu - 1
 
             DataGridView1.Columns(i).Visible = False
 
@@ -214,12 +212,12 @@ Public Class 帐号管理
         Try
 
             Dim dr As SqlClient.SqlDataReader
-            Dim strmm As String
+            Dim strlx As String
 
             cn1.Open()
             dr = sb.ExecuteReader
 
-            '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+            ' The first row returned becomes the current account, shown in the boxes below.
             While dr.Read
 
                 TextBox2.Text = Trim(dr("用户帐号"))
@@ -233,22 +231,22 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(dr("bumen"))
                 ComboBox6.Text = Trim(dr("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(dr("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         If dr("用户帐号") = "system" Then
                             是数据库连接管理员 = True
                         End If
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
                 strxx = Trim(dr("bumen"))
                 If Trim(dr("用户帐号")) = "system" Then
                     TabPage3.Parent = Nothing
@@ -335,11 +333,10 @@ Public Class 帐号管理
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
-        Dim lieindex As Integer = e.RowIndex
         DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
-        If lieindex >= 0 Then
+        If e.RowIndex >= 0 Then
 
-            id = DataGridView1.Rows(lieindex).Cells(0).Value.ToString
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
 
             Dim ConfigFile As String = Application.StartupPath & "\config.ini"
 
@@ -359,7 +356,7 @@ Public Class 帐号管理
 
                 cn1.Open()
                 Dim drxx As SqlClient.SqlDataReader
-                Dim strmm As String
+                Dim strlx As String
 
                 drxx = cmxx.ExecuteReader
                 drxx.Read()
@@ -373,20 +370,20 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(drxx("bumen"))
                 ComboBox6.Text = Trim(drxx("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(drxx("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         是数据库连接管理员 = True
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
 
                 If Trim(drxx("用户帐号")) = "system" Then
                     TabPage3.Parent = Nothing
@@ -493,18 +490,16 @@ Public Class 帐号管理
             sx = 1
         End If
 
-        Dim scz0, now1 As String
+        Dim sqlstr As String
 
-        now1 = Now
-
-        scz0 = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
+        sqlstr = "INSERT INTO systemuser(用户帐号,password,leixing,time,bumen) VALUES(@zh,@mm,@lx,@sj,@bm)"
 
         Dim cmd5 As SqlClient.SqlCommand
-        cmd5 = New SqlClient.SqlCommand(scz0, cn)
+        cmd5 = New SqlClient.SqlCommand(sqlstr, cn)
         cmd5.Parameters.AddWithValue("@zh", LCase(TextBox4.Text.Trim))
         cmd5.Parameters.AddWithValue("@mm", TextBox3.Text.Trim)
         cmd5.Parameters.AddWithValue("@lx", sx)
-        cmd5.Parameters.AddWithValue("@sj", now1)
+        cmd5.Parameters.AddWithValue("@sj", CStr(Now))
         cmd5.Parameters.AddWithValue("@bm", ComboBox5.Text.Trim)
         cn.Open()
         cmd5.ExecuteNonQuery()
@@ -531,13 +526,13 @@ Public Class 帐号管理
 
         Dim drxx As SqlClient.SqlDataReader
 
-        Dim strmm As String
+        Dim strlx As String
 
         cnxx.Open()
 
         drxx = sbxx.ExecuteReader
 
-        '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+        ' The first row returned becomes the current account, shown in the boxes below.
         While drxx.Read
 
             TextBox2.Text = Trim(drxx("用户帐号"))
@@ -551,22 +546,22 @@ Public Class 帐号管理
             ComboBox3.Text = Trim(drxx("bumen"))
             ComboBox6.Text = Trim(drxx("bumen"))
 
-            strmm = ""
+            strlx = ""
             Select Case CInt(drxx("leixing"))
                 Case 0
-                    strmm = "用户帐号"
+                    strlx = "用户帐号"
                     是数据库连接管理员 = False
                 Case 1
-                    strmm = "管理员帐号"
+                    strlx = "管理员帐号"
                     是数据库连接管理员 = False
                 Case 2
-                    strmm = "数据连接设置帐号"
+                    strlx = "数据连接设置帐号"
                     If drxx("用户帐号") = "system" Then
                         是数据库连接管理员 = True
                     End If
             End Select
-            ComboBox4.Text = strmm
-            ComboBox1.Text = strmm
+            ComboBox4.Text = strlx
+            ComboBox1.Text = strlx
 
             Exit While
 
@@ -623,11 +618,11 @@ Public Class 帐号管理
             DataGridView1.DataSource = data
 
             Dim dr As SqlClient.SqlDataReader
-            Dim strmm As String
+            Dim strlx As String
 
             cn1.Open()
             dr = sb.ExecuteReader
-            '暂定第一条为当前所登录之帐号，并将此帐号之相 关资料显示到下方之帐号资料中
+            ' The first row returned becomes the current account, shown in the boxes below.
             While dr.Read
 
                 TextBox2.Text = Trim(dr("用户帐号"))
@@ -641,22 +636,22 @@ Public Class 帐号管理
                 ComboBox3.Text = Trim(dr("bumen"))
                 ComboBox6.Text = Trim(dr("bumen"))
 
-                strmm = ""
+                strlx = ""
                 Select Case CInt(dr("leixing"))
                     Case 0
-                        strmm = "用户帐号"
+                        strlx = "用户帐号"
                         是数据库连接管理员 = False
                     Case 1
-                        strmm = "管理员帐号"
+                        strlx = "管理员帐号"
                         是数据库连接管理员 = False
                     Case 2
-                        strmm = "数据连接设置帐号"
+                        strlx = "数据连接设置帐号"
                         If dr("用户帐号") = "system" Then
                             是数据库连接管理员 = True
                         End If
                 End Select
-                ComboBox4.Text = strmm
-                ComboBox1.Text = strmm
+                ComboBox4.Text = strlx
+                ComboBox1.Text = strlx
 
                 If Trim(dr("用户帐号")) = "system" Then
                     TabPage3.Parent = Nothing
@@ -697,12 +692,12 @@ Public Class 帐号管理
 
         cmxx = New SqlClient.SqlCommand("select * from systemuser", cn1)
 
-        Dim len As Integer
+        Dim lieshu As Integer
 
         DataGridView1.Columns(0).Visible = False
 
-        len = DataGridView1.Columns.Count
-        For i = 2 To len - 1
+        lieshu = DataGridView1.Columns.Count
+        For i = 2 To lieshu - 1
 
             DataGridView1.Columns(i).Visible = False
 
@@ -711,7 +706,7 @@ Public Class 帐号管理
 
         cn1.Open()
         Dim drxx As SqlClient.SqlDataReader
-        Dim strmm As String
+        Dim strlx As String
         drxx = cmxx.ExecuteReader
 
         While drxx.Read
@@ -727,22 +722,22 @@ Public Class 帐号管理
             ComboBox3.Text = Trim(drxx("bumen"))
             ComboBox6.Text = Trim(drxx("bumen"))
 
-            strmm = ""
+            strlx = ""
             Select Case CInt(drxx("leixing"))
                 Case 0
-                    strmm = "用户帐号"
+                    strlx = "用户帐号"
                     是数据库连接管理员 = False
                 Case 1
-                    strmm = "管理员帐号"
+                    strlx = "管理员帐号"
                     是数据库连接管理员 = False
                 Case 2
-                    strmm = "数据连接设置帐号"
+                    strlx = "数据连接设置帐号"
                     If drxx("用户帐号") = "system" Then
                         是数据库连接管理员 = True
                     End If
             End Select
-            ComboBox4.Text = strmm
-            ComboBox1.Text = strmm
+            ComboBox4.Text = strlx
+            ComboBox1.Text = strlx
 
             Exit While
 

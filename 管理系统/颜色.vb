@@ -71,12 +71,12 @@ Public Class 颜色
             TextBox4.Text = ""
             Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
             Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-            Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-            Dim DataSet As Object = New DataTable
+            Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+            Dim table As New DataTable
             ' Fill opens and closes conn2 by itself, so the grid is bound before conn2 is opened
             ' for the reader.
-            cmd2k.Fill(DataSet)
-            DataGridView1.DataSource = DataSet
+            adapter.Fill(table)
+            DataGridView1.DataSource = table
             ' Column 0 is the id from select *. It stays hidden, but CellClick reads it.
             DataGridView1.Columns(0).Visible = False
             conn2.Open()
@@ -115,10 +115,10 @@ Public Class 颜色
         End If
         Dim conn As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd As New SqlCommand("select * from systemys", conn)
-        Dim cmd1k As Object = New SqlDataAdapter("select * from systemys", conn)
-        Dim DataSet As Object = New DataTable
-        cmd1k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn.Open()
         Dim READER As SqlDataReader = cmd.ExecuteReader
@@ -154,15 +154,11 @@ Public Class 颜色
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim rowindex As Integer
-        ''赋值行
-        rowindex = e.RowIndex
 
         Me.DataGridView1.Columns(1).SortMode = DataGridViewColumnSortMode.NotSortable
         ' Clicking a column header gives a row index of -1, which is ignored.
-        If rowindex >= 0 Then
-            ' Value.ToString is converted back to Integer on assignment.
-            id = DataGridView1.Rows(rowindex).Cells(0).Value.ToString
+        If e.RowIndex >= 0 Then
+            id = DataGridView1.Rows(e.RowIndex).Cells(0).Value
             Dim configpath As String = Application.StartupPath & "\config.ini"
             If Dir(configpath) = "" Then
                 MsgBox("没有找到配置文件！", MsgBoxStyle.Critical, "错误")
@@ -243,10 +239,10 @@ Public Class 颜色
         End If
         Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-        Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-        Dim DataSet As Object = New DataTable
-        cmd2k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn2.Open()
         Dim READER2 As SqlDataReader = cmd2.ExecuteReader
@@ -298,10 +294,10 @@ Public Class 颜色
         MsgBox("修改成功！", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "提示")
         Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-        Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-        Dim DataSet As Object = New DataTable
-        cmd2k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn2.Open()
         Dim READER2 As SqlDataReader = cmd2.ExecuteReader
@@ -336,10 +332,10 @@ Public Class 颜色
         conn.Close()
         Dim conn2 As New SqlConnection("server=" & GetINI("system", "ip", "", configpath) & ";database=" & GetINI("system", "db", "", configpath) & ";uid=" & GetINI("system", "uid", "", configpath) & ";pwd=" & GetINI("system", "pwd", "", configpath) & ";")
         Dim cmd2 As New SqlCommand("select * from systemys", conn2)
-        Dim cmd2k As Object = New SqlDataAdapter("select * from systemys", conn2)
-        Dim DataSet As Object = New DataTable
-        cmd2k.Fill(DataSet)
-        DataGridView1.DataSource = DataSet
+        Dim adapter As New SqlDataAdapter("select * from systemys", conn2)
+        Dim table As New DataTable
+        adapter.Fill(table)
+        DataGridView1.DataSource = table
         DataGridView1.Columns(0).Visible = False
         conn2.Open()
         Dim READER2 As SqlDataReader = cmd2.ExecuteReader
