@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Public Class 生产库存的报表
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
